@@ -1,0 +1,4 @@
+Partial Class newinvoice
+    Inherits System.Windows.Forms.Form
+
+End Class
