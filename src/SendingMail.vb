@@ -1,0 +1,2 @@
+Public Class SendingMail
+End Class
