@@ -1,0 +1,168 @@
+Imports System.Collections.Generic
+Imports System.Reflection
+Imports System.Threading
+
+''' <summary>
+''' Runs the program's forms as a user would: each test runs on its own UI thread (so it gets
+''' its own default form instances) with its own data folder, and the steps queued with Answer
+''' act on the dialogs that the program opens, from a timer that ticks inside their loops.
+''' </summary>
+Friend Module AppDriver
+    Public Messages As New List(Of String)
+    Private steps As New Queue(Of Func(Of Action))
+    Private poster As Control
+    Public Folder As String
+
+    Public ReadOnly Property F As AutoInvoice_Accountant_2008.My.MyProject.MyForms
+        Get
+            Return AutoInvoice_Accountant_2008.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>The data file as the program names it (LocalApplicationData &amp; "\AutoInvoice Accountant\...").</summary>
+    Public Function DataFile(ByVal name As String) As String
+        Return Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\AutoInvoice Accountant\" & name
+    End Function
+
+    Public Sub RunApp(ByVal body As Action, Optional ByVal keepFolder As Boolean = False)
+        If Not keepFolder OrElse Folder Is Nothing Then
+            Folder = Path.Combine(Path.GetTempPath(), "aia-" & Guid.NewGuid().ToString("N"))
+            Directory.CreateDirectory(Path.Combine(Folder, "data"))
+        End If
+        Environment.SetEnvironmentVariable("XDG_DATA_HOME", Path.Combine(Folder, "data"))
+        Messages.Clear()
+        steps.Clear()
+        Dim failure As Exception = Nothing
+        Dim t As New Thread(Sub()
+                                Dim timer As System.Windows.Forms.Timer = Nothing
+                                Try
+                                    poster = New Control()
+                                    poster.CreateControl()
+                                    timer = New System.Windows.Forms.Timer With {.Interval = 40}
+                                    AddHandler timer.Tick, AddressOf Tick
+                                    timer.Start()
+                                    AddHandler Application.ThreadException, Sub(o, ev) failure = If(failure, ev.Exception)
+                                    body()
+                                Catch ex As Exception
+                                    failure = If(failure, ex)
+                                Finally
+                                    timer.Stop()
+                                    For Each open As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form))
+                                        open.Dispose()
+                                    Next
+                                    CloseProgramFiles()
+                                End Try
+                            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        If Not t.Join(120000) Then Throw New TimeoutException("the forms did not return")
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+        Assert.True(steps.Count = 0, steps.Count & " dialog step(s) were never reached")
+    End Sub
+
+    ''' <summary>Closes the files the program has open, as End does (FileClose closes only the caller's).</summary>
+    Public Sub CloseProgramFiles()
+        GetType(FileSystem).GetMethod("CloseAllFiles", BindingFlags.NonPublic Or BindingFlags.Static, Nothing, New Type() {GetType(Assembly)}, Nothing).Invoke(Nothing, New Object() {GetType(AutoInvoice_Accountant_2008.Main).Assembly})
+    End Sub
+
+    ''' <summary>Queues a step; once it returns an action, that action runs from the message queue.</summary>
+    Public Sub Answer(ByVal [step] As Func(Of Action))
+        steps.Enqueue([step])
+    End Sub
+
+    ''' <summary>Queues a step that acts on the form of type T once it is shown.</summary>
+    Public Sub OnForm(Of T As Form)(ByVal act As Action(Of T))
+        Answer(Function()
+                   Dim found As T = Shown(Of T)()
+                   If found Is Nothing Then Return Nothing
+                   Return Sub() act(found)
+               End Function)
+    End Sub
+
+    ''' <summary>Queues the answer to the next message box, keeping its text in Messages.</summary>
+    Public Sub OnMessage(ByVal button As String)
+        Answer(Function()
+                   For Each open As Form In Application.OpenForms
+                       If open.GetType().Name = "MessageBoxForm" AndAlso open.Visible Then
+                           Messages.Add(CStr(open.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(open)))
+                           For Each b As Button In CType(open.GetType().GetField("buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(open), Button())
+                               If b IsNot Nothing AndAlso b.Text.Replace("&", "") = button Then Return Sub() b.PerformClick()
+                           Next
+                           Throw New Exception("no " & button & " on: " & Messages(Messages.Count - 1))
+                       End If
+                   Next
+                   Return Nothing
+               End Function)
+    End Sub
+
+    Public Function Shown(Of T As Form)() As T
+        For Each open As Form In Application.OpenForms
+            If TypeOf open Is T AndAlso open.Visible Then Return CType(open, T)
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>Raises a control's Click as a mouse click does, for labels and pictures.</summary>
+    Public Sub ClickOn(ByVal c As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Lets the forms' own loops run until the queued steps are done.</summary>
+    Public Sub WaitSteps()
+        Dim until As Date = Date.Now.AddSeconds(30)
+        While steps.Count > 0 AndAlso Date.Now < until
+            Application.DoEvents()
+            Thread.Sleep(10)
+        End While
+        If steps.Count > 0 Then
+            Dim names As String = ""
+            For Each open As Form In Application.OpenForms
+                names &= open.GetType().Name & If(open.Visible, "+ ", "- ")
+            Next
+            Throw New Exception(steps.Count & " step(s) left; forms: " & names & String.Join(" | ", Messages))
+        End If
+    End Sub
+
+    Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs)
+        If steps.Count = 0 Then Exit Sub
+        Dim act As Action = steps.Peek()()
+        If act Is Nothing Then Exit Sub
+        steps.Dequeue()
+        poster.BeginInvoke(act)
+    End Sub
+
+    ''' <summary>
+    ''' A first run as a user makes it: the disclaimer, the first login (admin "admin", password
+    ''' "pw") and the business profile, ending with the main window shown.
+    ''' </summary>
+    Public Sub FirstRun()
+        OnForm(Of AutoInvoice_Accountant_2008.Disclaimer)(Sub(d) d.b_ok.PerformClick())
+        OnForm(Of AutoInvoice_Accountant_2008.login)(Sub(l)
+                                                           l.t_full_name.Text = "Ann Admin"
+                                                           l.t_username.Text = "admin"
+                                                           l.t_password.Text = "pw"
+                                                           l.b_ok.PerformClick()
+                                                       End Sub)
+        OnForm(Of AutoInvoice_Accountant_2008.profile)(Sub(p)
+                                                             p.t_company_name.Text = "Acme Tools"
+                                                             p.t_address1.Text = "1 Main St"
+                                                             p.t_address2.Text = "Springfield"
+                                                             p.t_phone.Text = "555-0100"
+                                                             p.t_email.Text = "shop@acme.test"
+                                                             p.b_ok.PerformClick()
+                                                         End Sub)
+        F.Main.Show()
+        WaitSteps()
+    End Sub
+
+    ''' <summary>A later start: loginall asks, and the given user logs in.</summary>
+    Public Sub LaterStart(Optional ByVal user As String = "admin", Optional ByVal password As String = "pw")
+        OnForm(Of AutoInvoice_Accountant_2008.loginall)(Sub(l)
+                                                              l.t_username.Text = user
+                                                              l.t_password.Text = password
+                                                              l.b_ok.PerformClick()
+                                                          End Sub)
+        F.Main.Show()
+        WaitSteps()
+    End Sub
+End Module
