@@ -41,7 +41,14 @@ Friend Module AppDriver
                                     timer = New System.Windows.Forms.Timer With {.Interval = 40}
                                     AddHandler timer.Tick, AddressOf Tick
                                     timer.Start()
-                                    AddHandler Application.ThreadException, Sub(o, ev) failure = If(failure, ev.Exception)
+                                    AddHandler Application.ThreadException, Sub(o, ev)
+                                                                                failure = If(failure, ev.Exception)
+                                                                                ' Ends the dialogs that wait for steps that will not come.
+                                                                                steps.Clear()
+                                                                                For Each open As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form))
+                                                                                    open.Close()
+                                                                                Next
+                                                                            End Sub
                                     body()
                                 Catch ex As Exception
                                     failure = If(failure, ex)
@@ -102,6 +109,11 @@ Friend Module AppDriver
         Return Nothing
     End Function
 
+    ''' <summary>Raises a timer's Tick as its interval does.</summary>
+    Public Sub TickOf(ByVal t As System.Windows.Forms.Timer)
+        GetType(System.Windows.Forms.Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(t, New Object() {EventArgs.Empty})
+    End Sub
+
     ''' <summary>Raises a control's Click as a mouse click does, for labels and pictures.</summary>
     Public Sub ClickOn(ByVal c As Control)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
@@ -114,6 +126,11 @@ Friend Module AppDriver
             Application.DoEvents()
             Thread.Sleep(10)
         End While
+        ' The last step's action was only posted: let it run.
+        For i As Integer = 1 To 5
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Next
         If steps.Count > 0 Then
             Dim names As String = ""
             For Each open As Form In Application.OpenForms

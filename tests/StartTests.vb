@@ -10,8 +10,15 @@ Public Class StartTests
                    Assert.True(File.Exists(DataFile("logo.jpg")))
                    Assert.True(File.Exists(DataFile("comprev" & Date.Today.Year & ".ccc")))
                End Sub)
-        ' The files as a later start reads them.
+        ' A later start reads the files back; a wrong password is refused first.
         RunApp(Sub()
+                   OnForm(Of loginall)(Sub(l)
+                                           l.t_username.Text = "admin"
+                                           l.t_password.Text = "nope"
+                                           l.b_ok.PerformClick()
+                                           Assert.Equal("Invalid", l.l_access_status.Text)
+                                           Assert.True(l.Visible)
+                                       End Sub)
                    LaterStart()
                    Assert.Equal("Acme Tools", F.Main.Label1.Text)
                    Assert.Equal(6D, taxes)
@@ -19,5 +26,57 @@ Public Class StartTests
                    Assert.Equal("Ann Admin", F.Main.l_cusername.Text)
                    Assert.True(F.Main.b_users.Enabled)
                End Sub, keepFolder:=True)
+    End Sub
+
+    <Fact>
+    Public Sub AboutRegisterRefusesAWrongKeyAndTakesOneFromTheList()
+        RunApp(Sub()
+                   FirstRun()
+                   OnForm(Of about)(Sub(a)
+                                        Assert.Equal("Unregistered", a.l_registered.Text)
+                                        a.b_register.PerformClick()
+                                    End Sub)
+                   OnForm(Of registration)(Sub(r)
+                                               r.TextBox1.Text = "3HFb023Anx"
+                                               r.b_ok.PerformClick()
+                                               Assert.True(r.l_validation.Visible)
+                                               Assert.Equal("Invalid", r.l_validation.Text)
+                                               r.TextBox1.Text = "3HFb023Anb"
+                                               r.b_ok.PerformClick()
+                                           End Sub)
+                   OnMessage("OK")
+                   ' Under Mono, about.Close() from the nested registration dialog leaves About open.
+                   Answer(Function() If(Shown(Of registration)() Is Nothing And Shown(Of about)() IsNot Nothing, Sub() F.about.b_ok.PerformClick(), Nothing))
+                   F.Main.b_about.PerformClick()
+                   Assert.True(isreg1 And isreg2)
+               End Sub)
+        RunApp(Sub()
+                   LaterStart()
+                   Assert.True(isreg1 And isreg2)
+               End Sub, keepFolder:=True)
+    End Sub
+
+    <Fact>
+    Public Sub ADueReminderDeletedWithYesIsNotShownAgain()
+        RunApp(Sub()
+                   FirstRun()
+                   isreg1 = True
+                   isreg2 = True
+                   ClickOn(F.Main.LinkLabel1)
+                   ClickOn(F.schedules.v1)
+                   F.schedules.DateTimePicker1.Value = Date.Today
+                   F.schedules.DateTimePicker2.Value = Date.Today
+                   F.EditSchedule.TextBox1.Text = "Call the bank"
+                   F.EditSchedule.save_sch.PerformClick()
+                   OnForm(Of ScheduleNotice)(Sub(n) n.b_exit.PerformClick())
+                   OnForm(Of DeleteSchedule)(Sub(d) d.b_yes.PerformClick())
+                   TickOf(F.Main.Timer1)
+                   WaitSteps()
+                   Assert.Equal("Call the bank", sc1Text.Trim)
+                   ' The slot is blank now: the next tick reads no date and shows nothing.
+                   TickOf(F.Main.Timer1)
+                   Assert.Equal(#12/30/1899#, sc1Date)
+                   Assert.Null(Shown(Of ScheduleNotice)())
+               End Sub)
     End Sub
 End Class
