@@ -166,93 +166,93 @@ Partial Public Class Main
             ' The time is stored as seconds since midnight. For example, 14:30 is stored as 52200
             ' and is due once TotalSeconds reaches 52200.
             If sc1Time <= Date.Now.TimeOfDay.TotalSeconds Then
-                ' stemp1 keeps the number of the slot being shown, from 1 to 10, after the notice
-                ' has opened.
+                ' stemp1 keeps the number of the slot being shown, from 1 to 10, and the notice
+                ' shows that slot's date and text.
                 stemp1 = 1
-                ScheduleNotice.ShowDialog()
                 ScheduleNotice.l_date.Text = sc1Date
                 ScheduleNotice.l_text.Text = sc1Text
+                ScheduleNotice.ShowDialog()
                 Exit Sub
             End If
         End If
         If sc2Date <> "#12/30/1899#" And sc2Date <= Date.Now Then
             If sc2Time <= Date.Now.TimeOfDay.TotalSeconds Then
                 stemp1 = 2
-                ScheduleNotice.ShowDialog()
                 ScheduleNotice.l_date.Text = sc2Date
                 ScheduleNotice.l_text.Text = sc2Text
+                ScheduleNotice.ShowDialog()
                 Exit Sub
             End If
         End If
         If sc3Date <> " #12/30/1899#" And sc3Date <= Date.Now Then
             If sc3Time <= Date.Now.TimeOfDay.TotalSeconds Then
                 stemp1 = 3
-                ScheduleNotice.ShowDialog()
                 ScheduleNotice.l_date.Text = sc3Date
                 ScheduleNotice.l_text.Text = sc3Text
+                ScheduleNotice.ShowDialog()
                 Exit Sub
             End If
         End If
         If sc4Date <> "#12/30/1899#" And sc4Date <= Date.Now Then
             If sc4Time <= Date.Now.TimeOfDay.TotalSeconds Then
                 stemp1 = 4
-                ScheduleNotice.ShowDialog()
                 ScheduleNotice.l_date.Text = sc4Date
                 ScheduleNotice.l_text.Text = sc4Text
+                ScheduleNotice.ShowDialog()
                 Exit Sub
             End If
         End If
         If sc5Date <> "#12/30/1899#" And sc5Date <= Date.Now Then
             If sc5Time <= Date.Now.TimeOfDay.TotalSeconds Then
                 stemp1 = 5
-                ScheduleNotice.ShowDialog()
                 ScheduleNotice.l_date.Text = sc5Date
                 ScheduleNotice.l_text.Text = sc5Text
+                ScheduleNotice.ShowDialog()
                 Exit Sub
             End If
         End If
         If sc6Date <> "#12/30/1899#" And sc6Date <= Date.Now Then
             If sc6Time <= Date.Now.TimeOfDay.TotalSeconds Then
                 stemp1 = 6
-                ScheduleNotice.ShowDialog()
                 ScheduleNotice.l_date.Text = sc6Date
                 ScheduleNotice.l_text.Text = sc6Text
+                ScheduleNotice.ShowDialog()
                 Exit Sub
             End If
         End If
         If sc7Date <> "#12/30/1899#" And sc7Date <= Date.Now Then
             If sc7Time <= Date.Now.TimeOfDay.TotalSeconds Then
                 stemp1 = 7
-                ScheduleNotice.ShowDialog()
                 ScheduleNotice.l_date.Text = sc7Date
                 ScheduleNotice.l_text.Text = sc7Text
+                ScheduleNotice.ShowDialog()
                 Exit Sub
             End If
         End If
         If sc8Date <> "#12/30/1899#" And sc8Date <= Date.Now Then
             If sc8Time <= Date.Now.TimeOfDay.TotalSeconds Then
                 stemp1 = 8
-                ScheduleNotice.ShowDialog()
                 ScheduleNotice.l_date.Text = sc8Date
                 ScheduleNotice.l_text.Text = sc8Text
+                ScheduleNotice.ShowDialog()
                 Exit Sub
             End If
         End If
         If sc9Date <> "#12/30/1899#" And sc9Date <= Date.Now Then
             If sc9Time <= Date.Now.TimeOfDay.TotalSeconds Then
                 stemp1 = 9
-                ScheduleNotice.ShowDialog()
                 ScheduleNotice.l_date.Text = sc9Date
                 ScheduleNotice.l_text.Text = sc9Text
+                ScheduleNotice.ShowDialog()
                 Exit Sub
             End If
         End If
         If sc10Date <> "#12/30/1899#" And sc10Date <= Date.Now Then
             If sc10Time <= Date.Now.TimeOfDay.TotalSeconds Then
                 stemp1 = 10
-                ScheduleNotice.ShowDialog()
                 ScheduleNotice.l_date.Text = sc10Date
                 ScheduleNotice.l_text.Text = sc10Text
+                ScheduleNotice.ShowDialog()
                 Exit Sub
             End If
         End If

@@ -569,6 +569,9 @@ Public Class clients
 
         If l_add_remove.Text = "adding new client" Then
             cldate = Date.Today
+            ' A new client starts with no revenue and no balance.
+            clrev = 0
+            cmoney = 0
             Dim clnulltext As String = "                                                                                                                                                                                                                                                                                                                                                                                                                                                                                                                                                                                                                                                                                                                            "
             l_client_name.Items.Add(t_company_name.Text)
             ListBox1.Items.Add(t_company_name.Text)
@@ -779,6 +782,9 @@ Public Class clients
         If clstatus = 4 Then
             MsgBox("This user has flagged status and cannot order until an administrator sets this client's status to something other than flagged.", MsgBoxStyle.Information, "User is flagged")
         Else
+            ' The invoice books to this client's balance, as search_clients sets it.
+            cmoney_location = ListBox1.SelectedIndex * 1000 + 980
+            FileGet(2, cmoney, cmoney_location)
             newinvoice.Show()
             newinvoice.l_to.Text = "Ship to: " & t_company_name.Text
             newinvoice.l_to1.Text = t_address1.Text

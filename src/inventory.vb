@@ -327,16 +327,6 @@ Public Class inventory
             Me.t_add_inventory.Text = 0
         End If
 
-        temp = t_add_inventory.Text
-
-        ' Over the cap, the field is set to 500000 and the save stops, so the user has to review
-        ' and save again.
-        If temp > 500000 Then
-            MsgBox("You may only have 500000 items in inventory. Please take note that only 500000 will be added.")
-            t_add_inventory.Text = "500000"
-            Exit Sub
-        End If
-
         If b_add.Visible = False And b_edit.Visible = False Then
             MsgBox("First, you need to search your existing items, then the add or edit button will display (above this save button), then select to add or edit your new or existing item. The curser will be placed where you need to type.")
             t_search_item.Focus()
@@ -368,6 +358,17 @@ Public Class inventory
         ElseIf t_cost_per.Text.Trim = "" Then
             MsgBox("For proper revenue accounting, you must enter the cost for your company to produce the described item.")
             t_cost_per.Focus()
+            Exit Sub
+        End If
+
+        ' The quantity is converted only once the check above has caught a blank one.
+        temp = t_add_inventory.Text
+
+        ' Over the cap, the field is set to 500000 and the save stops, so the user has to review
+        ' and save again.
+        If temp > 500000 Then
+            MsgBox("You may only have 500000 items in inventory. Please take note that only 500000 will be added.")
+            t_add_inventory.Text = "500000"
             Exit Sub
         End If
 

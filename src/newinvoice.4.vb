@@ -341,12 +341,12 @@ Partial Public Class newinvoice
         'Add to cmoney in file 2 and 6 to know how much revenue was gained
 
         cmoney += temp5 'adjusts for currect money gained in file 2 and 6
-        ' clrev only ever grows; cmoney is the running balance.
+        ' clrev only ever grows; cmoney is the running balance. Lifetime revenue sits 790 before
+        ' the current-money record in file 2 (the record's + 190), and grows from what is stored
+        ' there.
+        vloc = (cmoney_location - 790) 'set cmoney location to save LIFETIME REVENUE
+        FileGet(2, clrev, vloc)
         clrev += temp5 'adjusts for lifetime revenue
-
-        ' Lifetime revenue sits 490 before the current-money record in file 2, so with
-        ' cmoney_location at 500 it is written to 10.
-        vloc = (cmoney_location - 490) 'set cmoney location to save LIFETIME REVENUE
         FilePut(2, clrev, vloc)
 
 

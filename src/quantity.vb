@@ -134,10 +134,12 @@ Public Class quantity
         ' below.
         If response = 6 Then
             ' Rows are copied in ascending order so that each source row is read before it is
-            ' overwritten. Copying from the bottom up would spread one row's values down the rest
+            ' overwritten, each row's stock record (tempitemN) with its labels. Copying from the bottom up would spread one row's values down the rest
             ' of the invoice.
             If temp = 1 Then
                 newinvoice.l_q1.Text = newinvoice.l_q2.Text
+                tempitem1quantity = tempitem2quantity
+                tempitem1location = tempitem2location
                 newinvoice.l_num1.Text = newinvoice.l_num2.Text
                 newinvoice.l_d1.Text = newinvoice.l_d2.Text
                 newinvoice.l_p1.Text = newinvoice.l_p2.Text
@@ -145,6 +147,8 @@ Public Class quantity
                 newinvoice.l_total1.Text = newinvoice.l_total2.Text
 
                 newinvoice.l_q2.Text = newinvoice.l_q3.Text
+                tempitem2quantity = tempitem3quantity
+                tempitem2location = tempitem3location
                 newinvoice.l_num2.Text = newinvoice.l_num3.Text
                 newinvoice.l_d2.Text = newinvoice.l_d3.Text
                 newinvoice.l_p2.Text = newinvoice.l_p3.Text
@@ -152,6 +156,8 @@ Public Class quantity
                 newinvoice.l_total2.Text = newinvoice.l_total3.Text
 
                 newinvoice.l_q3.Text = newinvoice.l_q4.Text
+                tempitem3quantity = tempitem4quantity
+                tempitem3location = tempitem4location
                 newinvoice.l_num3.Text = newinvoice.l_num4.Text
                 newinvoice.l_d3.Text = newinvoice.l_d4.Text
                 newinvoice.l_p3.Text = newinvoice.l_p4.Text
@@ -159,6 +165,8 @@ Public Class quantity
                 newinvoice.l_total3.Text = newinvoice.l_total4.Text
 
                 newinvoice.l_q4.Text = newinvoice.l_q5.Text
+                tempitem4quantity = tempitem5quantity
+                tempitem4location = tempitem5location
                 newinvoice.l_num4.Text = newinvoice.l_num5.Text
                 newinvoice.l_d4.Text = newinvoice.l_d5.Text
                 newinvoice.l_p4.Text = newinvoice.l_p5.Text
@@ -166,6 +174,8 @@ Public Class quantity
                 newinvoice.l_total4.Text = newinvoice.l_total5.Text
 
                 newinvoice.l_q5.Text = newinvoice.l_q6.Text
+                tempitem5quantity = tempitem6quantity
+                tempitem5location = tempitem6location
                 newinvoice.l_num5.Text = newinvoice.l_num6.Text
                 newinvoice.l_d5.Text = newinvoice.l_d6.Text
                 newinvoice.l_p5.Text = newinvoice.l_p6.Text
@@ -173,6 +183,8 @@ Public Class quantity
                 newinvoice.l_total5.Text = newinvoice.l_total6.Text
 
                 newinvoice.l_q6.Text = newinvoice.l_q7.Text
+                tempitem6quantity = tempitem7quantity
+                tempitem6location = tempitem7location
                 newinvoice.l_num6.Text = newinvoice.l_num7.Text
                 newinvoice.l_d6.Text = newinvoice.l_d7.Text
                 newinvoice.l_p6.Text = newinvoice.l_p7.Text
@@ -180,6 +192,8 @@ Public Class quantity
                 newinvoice.l_total6.Text = newinvoice.l_total7.Text
 
                 newinvoice.l_q7.Text = newinvoice.l_q8.Text
+                tempitem7quantity = tempitem8quantity
+                tempitem7location = tempitem8location
                 newinvoice.l_num7.Text = newinvoice.l_num8.Text
                 newinvoice.l_d7.Text = newinvoice.l_d8.Text
                 newinvoice.l_p7.Text = newinvoice.l_p8.Text
@@ -187,6 +201,8 @@ Public Class quantity
                 newinvoice.l_total7.Text = newinvoice.l_total8.Text
 
                 newinvoice.l_q8.Text = newinvoice.l_q9.Text
+                tempitem8quantity = tempitem9quantity
+                tempitem8location = tempitem9location
                 newinvoice.l_num8.Text = newinvoice.l_num9.Text
                 newinvoice.l_d8.Text = newinvoice.l_d9.Text
                 newinvoice.l_p8.Text = newinvoice.l_p9.Text
@@ -205,6 +221,8 @@ Public Class quantity
             ' they are.
             If temp = 2 Then
                 newinvoice.l_q2.Text = newinvoice.l_q3.Text
+                tempitem2quantity = tempitem3quantity
+                tempitem2location = tempitem3location
                 newinvoice.l_num2.Text = newinvoice.l_num3.Text
                 newinvoice.l_d2.Text = newinvoice.l_d3.Text
                 newinvoice.l_p2.Text = newinvoice.l_p3.Text
@@ -212,6 +230,8 @@ Public Class quantity
                 newinvoice.l_total2.Text = newinvoice.l_total3.Text
 
                 newinvoice.l_q3.Text = newinvoice.l_q4.Text
+                tempitem3quantity = tempitem4quantity
+                tempitem3location = tempitem4location
                 newinvoice.l_num3.Text = newinvoice.l_num4.Text
                 newinvoice.l_d3.Text = newinvoice.l_d4.Text
                 newinvoice.l_p3.Text = newinvoice.l_p4.Text
@@ -219,6 +239,8 @@ Public Class quantity
                 newinvoice.l_total3.Text = newinvoice.l_total4.Text
 
                 newinvoice.l_q4.Text = newinvoice.l_q5.Text
+                tempitem4quantity = tempitem5quantity
+                tempitem4location = tempitem5location
                 newinvoice.l_num4.Text = newinvoice.l_num5.Text
                 newinvoice.l_d4.Text = newinvoice.l_d5.Text
                 newinvoice.l_p4.Text = newinvoice.l_p5.Text
@@ -226,6 +248,8 @@ Public Class quantity
                 newinvoice.l_total4.Text = newinvoice.l_total5.Text
 
                 newinvoice.l_q5.Text = newinvoice.l_q6.Text
+                tempitem5quantity = tempitem6quantity
+                tempitem5location = tempitem6location
                 newinvoice.l_num5.Text = newinvoice.l_num6.Text
                 newinvoice.l_d5.Text = newinvoice.l_d6.Text
                 newinvoice.l_p5.Text = newinvoice.l_p6.Text
@@ -233,6 +257,8 @@ Public Class quantity
                 newinvoice.l_total5.Text = newinvoice.l_total6.Text
 
                 newinvoice.l_q6.Text = newinvoice.l_q7.Text
+                tempitem6quantity = tempitem7quantity
+                tempitem6location = tempitem7location
                 newinvoice.l_num6.Text = newinvoice.l_num7.Text
                 newinvoice.l_d6.Text = newinvoice.l_d7.Text
                 newinvoice.l_p6.Text = newinvoice.l_p7.Text
@@ -240,6 +266,8 @@ Public Class quantity
                 newinvoice.l_total6.Text = newinvoice.l_total7.Text
 
                 newinvoice.l_q7.Text = newinvoice.l_q8.Text
+                tempitem7quantity = tempitem8quantity
+                tempitem7location = tempitem8location
                 newinvoice.l_num7.Text = newinvoice.l_num8.Text
                 newinvoice.l_d7.Text = newinvoice.l_d8.Text
                 newinvoice.l_p7.Text = newinvoice.l_p8.Text
@@ -247,6 +275,8 @@ Public Class quantity
                 newinvoice.l_total7.Text = newinvoice.l_total8.Text
 
                 newinvoice.l_q8.Text = newinvoice.l_q9.Text
+                tempitem8quantity = tempitem9quantity
+                tempitem8location = tempitem9location
                 newinvoice.l_num8.Text = newinvoice.l_num9.Text
                 newinvoice.l_d8.Text = newinvoice.l_d9.Text
                 newinvoice.l_p8.Text = newinvoice.l_p9.Text
@@ -263,6 +293,8 @@ Public Class quantity
             ' they are.
             If temp = 3 Then
                 newinvoice.l_q3.Text = newinvoice.l_q4.Text
+                tempitem3quantity = tempitem4quantity
+                tempitem3location = tempitem4location
                 newinvoice.l_num3.Text = newinvoice.l_num4.Text
                 newinvoice.l_d3.Text = newinvoice.l_d4.Text
                 newinvoice.l_p3.Text = newinvoice.l_p4.Text
@@ -270,6 +302,8 @@ Public Class quantity
                 newinvoice.l_total3.Text = newinvoice.l_total4.Text
 
                 newinvoice.l_q4.Text = newinvoice.l_q5.Text
+                tempitem4quantity = tempitem5quantity
+                tempitem4location = tempitem5location
                 newinvoice.l_num4.Text = newinvoice.l_num5.Text
                 newinvoice.l_d4.Text = newinvoice.l_d5.Text
                 newinvoice.l_p4.Text = newinvoice.l_p5.Text
@@ -277,6 +311,8 @@ Public Class quantity
                 newinvoice.l_total4.Text = newinvoice.l_total5.Text
 
                 newinvoice.l_q5.Text = newinvoice.l_q6.Text
+                tempitem5quantity = tempitem6quantity
+                tempitem5location = tempitem6location
                 newinvoice.l_num5.Text = newinvoice.l_num6.Text
                 newinvoice.l_d5.Text = newinvoice.l_d6.Text
                 newinvoice.l_p5.Text = newinvoice.l_p6.Text
@@ -284,6 +320,8 @@ Public Class quantity
                 newinvoice.l_total5.Text = newinvoice.l_total6.Text
 
                 newinvoice.l_q6.Text = newinvoice.l_q7.Text
+                tempitem6quantity = tempitem7quantity
+                tempitem6location = tempitem7location
                 newinvoice.l_num6.Text = newinvoice.l_num7.Text
                 newinvoice.l_d6.Text = newinvoice.l_d7.Text
                 newinvoice.l_p6.Text = newinvoice.l_p7.Text
@@ -291,6 +329,8 @@ Public Class quantity
                 newinvoice.l_total6.Text = newinvoice.l_total7.Text
 
                 newinvoice.l_q7.Text = newinvoice.l_q8.Text
+                tempitem7quantity = tempitem8quantity
+                tempitem7location = tempitem8location
                 newinvoice.l_num7.Text = newinvoice.l_num8.Text
                 newinvoice.l_d7.Text = newinvoice.l_d8.Text
                 newinvoice.l_p7.Text = newinvoice.l_p8.Text
@@ -298,6 +338,8 @@ Public Class quantity
                 newinvoice.l_total7.Text = newinvoice.l_total8.Text
 
                 newinvoice.l_q8.Text = newinvoice.l_q9.Text
+                tempitem8quantity = tempitem9quantity
+                tempitem8location = tempitem9location
                 newinvoice.l_num8.Text = newinvoice.l_num9.Text
                 newinvoice.l_d8.Text = newinvoice.l_d9.Text
                 newinvoice.l_p8.Text = newinvoice.l_p9.Text
@@ -314,6 +356,8 @@ Public Class quantity
             ' they are.
             If temp = 4 Then
                 newinvoice.l_q4.Text = newinvoice.l_q5.Text
+                tempitem4quantity = tempitem5quantity
+                tempitem4location = tempitem5location
                 newinvoice.l_num4.Text = newinvoice.l_num5.Text
                 newinvoice.l_d4.Text = newinvoice.l_d5.Text
                 newinvoice.l_p4.Text = newinvoice.l_p5.Text
@@ -321,6 +365,8 @@ Public Class quantity
                 newinvoice.l_total4.Text = newinvoice.l_total5.Text
 
                 newinvoice.l_q5.Text = newinvoice.l_q6.Text
+                tempitem5quantity = tempitem6quantity
+                tempitem5location = tempitem6location
                 newinvoice.l_num5.Text = newinvoice.l_num6.Text
                 newinvoice.l_d5.Text = newinvoice.l_d6.Text
                 newinvoice.l_p5.Text = newinvoice.l_p6.Text
@@ -328,6 +374,8 @@ Public Class quantity
                 newinvoice.l_total5.Text = newinvoice.l_total6.Text
 
                 newinvoice.l_q6.Text = newinvoice.l_q7.Text
+                tempitem6quantity = tempitem7quantity
+                tempitem6location = tempitem7location
                 newinvoice.l_num6.Text = newinvoice.l_num7.Text
                 newinvoice.l_d6.Text = newinvoice.l_d7.Text
                 newinvoice.l_p6.Text = newinvoice.l_p7.Text
@@ -335,6 +383,8 @@ Public Class quantity
                 newinvoice.l_total6.Text = newinvoice.l_total7.Text
 
                 newinvoice.l_q7.Text = newinvoice.l_q8.Text
+                tempitem7quantity = tempitem8quantity
+                tempitem7location = tempitem8location
                 newinvoice.l_num7.Text = newinvoice.l_num8.Text
                 newinvoice.l_d7.Text = newinvoice.l_d8.Text
                 newinvoice.l_p7.Text = newinvoice.l_p8.Text
@@ -342,6 +392,8 @@ Public Class quantity
                 newinvoice.l_total7.Text = newinvoice.l_total8.Text
 
                 newinvoice.l_q8.Text = newinvoice.l_q9.Text
+                tempitem8quantity = tempitem9quantity
+                tempitem8location = tempitem9location
                 newinvoice.l_num8.Text = newinvoice.l_num9.Text
                 newinvoice.l_d8.Text = newinvoice.l_d9.Text
                 newinvoice.l_p8.Text = newinvoice.l_p9.Text
@@ -358,6 +410,8 @@ Public Class quantity
             ' they are.
             If temp = 5 Then
                 newinvoice.l_q5.Text = newinvoice.l_q6.Text
+                tempitem5quantity = tempitem6quantity
+                tempitem5location = tempitem6location
                 newinvoice.l_num5.Text = newinvoice.l_num6.Text
                 newinvoice.l_d5.Text = newinvoice.l_d6.Text
                 newinvoice.l_p5.Text = newinvoice.l_p6.Text
@@ -365,6 +419,8 @@ Public Class quantity
                 newinvoice.l_total5.Text = newinvoice.l_total6.Text
 
                 newinvoice.l_q6.Text = newinvoice.l_q7.Text
+                tempitem6quantity = tempitem7quantity
+                tempitem6location = tempitem7location
                 newinvoice.l_num6.Text = newinvoice.l_num7.Text
                 newinvoice.l_d6.Text = newinvoice.l_d7.Text
                 newinvoice.l_p6.Text = newinvoice.l_p7.Text
@@ -372,6 +428,8 @@ Public Class quantity
                 newinvoice.l_total6.Text = newinvoice.l_total7.Text
 
                 newinvoice.l_q7.Text = newinvoice.l_q8.Text
+                tempitem7quantity = tempitem8quantity
+                tempitem7location = tempitem8location
                 newinvoice.l_num7.Text = newinvoice.l_num8.Text
                 newinvoice.l_d7.Text = newinvoice.l_d8.Text
                 newinvoice.l_p7.Text = newinvoice.l_p8.Text
@@ -379,6 +437,8 @@ Public Class quantity
                 newinvoice.l_total7.Text = newinvoice.l_total8.Text
 
                 newinvoice.l_q8.Text = newinvoice.l_q9.Text
+                tempitem8quantity = tempitem9quantity
+                tempitem8location = tempitem9location
                 newinvoice.l_num8.Text = newinvoice.l_num9.Text
                 newinvoice.l_d8.Text = newinvoice.l_d9.Text
                 newinvoice.l_p8.Text = newinvoice.l_p9.Text
@@ -395,6 +455,8 @@ Public Class quantity
             ' they are.
             If temp = 6 Then
                 newinvoice.l_q6.Text = newinvoice.l_q7.Text
+                tempitem6quantity = tempitem7quantity
+                tempitem6location = tempitem7location
                 newinvoice.l_num6.Text = newinvoice.l_num7.Text
                 newinvoice.l_d6.Text = newinvoice.l_d7.Text
                 newinvoice.l_p6.Text = newinvoice.l_p7.Text
@@ -402,6 +464,8 @@ Public Class quantity
                 newinvoice.l_total6.Text = newinvoice.l_total7.Text
 
                 newinvoice.l_q7.Text = newinvoice.l_q8.Text
+                tempitem7quantity = tempitem8quantity
+                tempitem7location = tempitem8location
                 newinvoice.l_num7.Text = newinvoice.l_num8.Text
                 newinvoice.l_d7.Text = newinvoice.l_d8.Text
                 newinvoice.l_p7.Text = newinvoice.l_p8.Text
@@ -409,6 +473,8 @@ Public Class quantity
                 newinvoice.l_total7.Text = newinvoice.l_total8.Text
 
                 newinvoice.l_q8.Text = newinvoice.l_q9.Text
+                tempitem8quantity = tempitem9quantity
+                tempitem8location = tempitem9location
                 newinvoice.l_num8.Text = newinvoice.l_num9.Text
                 newinvoice.l_d8.Text = newinvoice.l_d9.Text
                 newinvoice.l_p8.Text = newinvoice.l_p9.Text
@@ -425,6 +491,8 @@ Public Class quantity
             ' they are.
             If temp = 7 Then
                 newinvoice.l_q7.Text = newinvoice.l_q8.Text
+                tempitem7quantity = tempitem8quantity
+                tempitem7location = tempitem8location
                 newinvoice.l_num7.Text = newinvoice.l_num8.Text
                 newinvoice.l_d7.Text = newinvoice.l_d8.Text
                 newinvoice.l_p7.Text = newinvoice.l_p8.Text
@@ -432,6 +500,8 @@ Public Class quantity
                 newinvoice.l_total7.Text = newinvoice.l_total8.Text
 
                 newinvoice.l_q8.Text = newinvoice.l_q9.Text
+                tempitem8quantity = tempitem9quantity
+                tempitem8location = tempitem9location
                 newinvoice.l_num8.Text = newinvoice.l_num9.Text
                 newinvoice.l_d8.Text = newinvoice.l_d9.Text
                 newinvoice.l_p8.Text = newinvoice.l_p9.Text
@@ -447,6 +517,8 @@ Public Class quantity
             ' Only row 9 follows this row, so a single copy and the blanking are enough.
             If temp = 8 Then
                 newinvoice.l_q8.Text = newinvoice.l_q9.Text
+                tempitem8quantity = tempitem9quantity
+                tempitem8location = tempitem9location
                 newinvoice.l_num8.Text = newinvoice.l_num9.Text
                 newinvoice.l_d8.Text = newinvoice.l_d9.Text
                 newinvoice.l_p8.Text = newinvoice.l_p9.Text

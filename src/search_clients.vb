@@ -101,12 +101,12 @@ Public Class search_clients
                 vloc = vloc + 160
                 FileGet(2, clstatus, vloc)
                 If clstatus <> 4 Then
-                    ' Both lists get the same names in the same order, which the lookup in the
-                    ' selection handler depends on.
                     l_client.Items.Add(clname)
-                    ListBox1.Items.Add(clname)
                 End If
             End If
+            ' Every record goes into ListBox1, so that its index is the record number that the
+            ' selection handler reads.
+            ListBox1.Items.Add(clname)
             temp = temp + 1
         Loop
 

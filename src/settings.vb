@@ -1,9 +1,9 @@
 Public Class settings
     Public Sub save_file()
         FilePut(1, printlogo, 145)
-        FilePut(1, "                                                                                                                                                                                                                                                                                                            ", vloc, False)
+        FilePut(1, "                                                                                                                                                                                                                                                                                                            ", 150, False)
         FilePut(1, mess1, 150, False)
-        FilePut(1, "                                                                                                                                                                                                                                                                                                            ", vloc, False)
+        FilePut(1, "                                                                                                                                                                                                                                                                                                            ", 450, False)
         FilePut(1, mess2, 450, False)
         FilePut(1, taxes, 750)
         FilePut(1, invprints, 760)
