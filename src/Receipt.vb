@@ -21,7 +21,7 @@ Public Class receipt
         FileGet(1, cfax, 120)
         FileGet(1, mess1, 150)
         FileGet(1, mess2, 450)
-        FileGet(1, cemail, 810)
+        FileGet(1, cemail, 815)
         FileGet(1, EMLsmtp, 870)
         FileGet(1, EMLport, 900)
         FileGet(1, EMLusername, 910)

@@ -74,12 +74,12 @@ Public Class emailer
                 clemail = "                                        "
                 FileGet(2, clemail, vloc)
                 If clemail.Trim <> "" Then
-                    ' Money is at record start + 970, e.g. 2980 for record 2. A negative balance
-                    ' is what counts as owing here.
+                    ' Money is at record start + 970, e.g. 2980 for record 2. A positive balance
+                    ' is what the client owes, as accounts_payable shows it.
                     vloc = vloc + 850 'money
 
                     FileGet(2, cmoney, vloc)
-                    If cmoney < 0 Then
+                    If cmoney > 0 Then
                         ListBox1.Items.Add(clemail.Trim)
                     End If
 
@@ -185,7 +185,7 @@ Public Class emailer
 
             If c_SendLogo.Checked Then
                 'send logo
-                .Attachments.Add(New System.Net.Mail.Attachment(System.IO.Path.Combine(System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "AutoInvoice Accountant\logo.jpg")))
+                .Attachments.Add(New System.Net.Mail.Attachment(System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\AutoInvoice Accountant\logo.jpg"))
             End If
             .Subject = ("Message from " & cname)
             If c_SendLogo.Checked Then

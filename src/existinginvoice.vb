@@ -139,6 +139,9 @@ Public Class existinginvoice
             show_row(.l_d7, .l_q7, .l_p7, inv_d7, inv_q7, inv_p7, inv_tax7)
             show_row(.l_d8, .l_q8, .l_p8, inv_d8, inv_q8, inv_p8, inv_tax8)
             show_row(.l_d9, .l_q9, .l_p9, inv_d9, inv_q9, inv_p9, inv_tax9)
+            ' Focus starts off the P.O. box, whose LostFocus check would find this invoice's own
+            ' P.O. once the viewer closes.
+            .ActiveControl = .b_cancel
         End With
         newinvoice.ShowDialog()
         ' Printing or e-mailing an old invoice closes the viewer without clearing the flag.

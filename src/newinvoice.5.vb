@@ -201,8 +201,8 @@ Partial Public Class newinvoice
 
     Private Sub t_po_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles t_po.LostFocus
 
-        ' An empty P.O. is not checked against the file.
-        If Not t_po.Text = "" Then
+        ' An empty P.O. is not checked against the file, nor that of a saved invoice being viewed.
+        If Not t_po.Text = "" And Not oldinvoice Then
 
             temp1 = 0
             ' The first P.O. is read at position 40 of file 4. Each later one is read 860 further

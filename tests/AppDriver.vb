@@ -61,8 +61,10 @@ Friend Module AppDriver
                                 End Try
                             End Sub)
         t.SetApartmentState(ApartmentState.STA)
+        ' The program formats money for a dollar locale.
+        t.CurrentCulture = New Globalization.CultureInfo("en-US")
         t.Start()
-        If Not t.Join(120000) Then Throw New TimeoutException("the forms did not return")
+        If Not t.Join(90000) Then Throw New TimeoutException("the forms did not return: " & steps.Count & " step(s) left; " & String.Join(" | ", Messages))
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
         Assert.True(steps.Count = 0, steps.Count & " dialog step(s) were never reached")
     End Sub

@@ -1,0 +1,52 @@
+Imports AutoInvoice_Accountant_2008
+
+''' <summary>What a user does through the main window to have clients, items and invoices.</summary>
+Friend Module Helpers
+    Public Sub AddClient(ByVal name As String, Optional ByVal email As String = "")
+        OnForm(Of clients)(Sub(c)
+                               c.t_client_name.Text = name
+                               c.b_add_client.PerformClick()
+                               c.t_address1.Text = "2 Oak Rd"
+                               c.t_address2.Text = "Shelbyville"
+                               c.t_phone.Text = "555-0199"
+                               c.t_email.Text = email
+                               c.b_save.PerformClick()
+                               c.b_exit.PerformClick()
+                           End Sub)
+        F.Main.b_client_profile.PerformClick()
+        WaitSteps()
+    End Sub
+
+    Public Sub AddItem(ByVal description As String, ByVal number As String, ByVal price As String, ByVal quantity As String, Optional ByVal warnAt As String = "1")
+        F.Main.b_inventory.PerformClick()
+        With F.inventory
+            .t_search_item.Text = description
+            .b_add.PerformClick()
+            .t_NewItemNumber.Text = number
+            .t_unit_price.Text = price
+            .r_tax.Checked = True
+            .t_add_inventory.Text = quantity
+            .t_cost_per.Text = "2"
+            .t_inv_trigger.Text = warnAt
+            .b_save.PerformClick()
+            .b_exit.PerformClick()
+        End With
+        WaitSteps()
+    End Sub
+
+    ''' <summary>Starts a new invoice from Main, for a client picked with search_clients.</summary>
+    Public Sub StartInvoice(ByVal client As String, ByVal po As String)
+        F.Main.b_create_invoice.PerformClick()
+        ClickOn(F.newinvoice.l_to1)
+        F.search_clients.t_search_item.Text = client
+        F.search_clients.b_ok.PerformClick()
+        F.newinvoice.t_po.Text = po
+    End Sub
+
+    ''' <summary>Puts an item on row n of the open invoice with search_inv.</summary>
+    Public Sub PickItem(ByVal row As Label, ByVal description As String)
+        ClickOn(row)
+        F.search_inv.t_search_item.Text = description
+        F.search_inv.b_ok.PerformClick()
+    End Sub
+End Module

@@ -1,0 +1,61 @@
+Imports AutoInvoice_Accountant_2008
+
+Public Class InvoiceTests
+    <Fact>
+    Public Sub SaveOnlyBooksStockInvoiceBalanceAndQuarter()
+        RunApp(Sub()
+                   FirstRun()
+                   AddClient("bob's garage", "bob@garage.test")
+                   AddItem("Hammer", "H1", "10", "20")
+                   StartInvoice("bob", "PO-7")
+                   PickItem(F.newinvoice.l_d1, "Hammer")
+                   Assert.Equal("Ship to: bob's garage", F.newinvoice.l_to.Text)
+                   Assert.Equal("$10.60", F.newinvoice.l_total9.Text)
+                   F.newinvoice.b_SaveOnly.PerformClick()
+                   WaitSteps()
+               End Sub)
+    End Sub
+End Class
+Public Class ExistingInvoiceTests
+    <Fact>
+    Public Sub TheSecondSavedInvoiceShowsAsSavedAndANewOneStartsEmpty()
+        RunApp(Sub()
+                   FirstRun()
+                   AddClient("alice co", "al@ice.test")
+                   AddClient("bob's garage", "bob@garage.test")
+                   AddItem("Hammer", "H1", "10", "20")
+                   AddItem("Saw", "S1", "25.50", "20")
+                   StartInvoice("alice", "PO-1")
+                   PickItem(F.newinvoice.l_d1, "Hammer")
+                   F.newinvoice.b_SaveOnly.PerformClick()
+                   StartInvoice("bob", "PO-2")
+                   PickItem(F.newinvoice.l_d1, "Saw")
+                   PickItem(F.newinvoice.l_d2, "Hammer")
+                   F.newinvoice.b_SaveOnly.PerformClick()
+                   OnForm(Of existinginvoice)(Sub(x)
+                                                  Assert.Equal(2, x.l_invoices.Items.Count)
+                                                  x.l_invoices.SelectedIndex = 1
+                                                  x.b_view.PerformClick()
+                                                  x.Close()
+                                              End Sub)
+                   OnForm(Of newinvoice)(Sub(n)
+                                             Assert.Equal("Ship to: bob's garage", n.l_to.Text)
+                                             Assert.Equal("PO-2", n.t_po.Text)
+                                             Assert.Equal("2", n.t_invoice.Text)
+                                             Assert.Equal("Saw", n.l_d1.Text)
+                                             Assert.Equal("Hammer", n.l_d2.Text)
+                                             Assert.Equal("1", n.l_q1.Text)
+                                             Assert.Equal("$25.50", n.l_p1.Text)
+                                             Assert.Equal("$10.00", n.l_p2.Text)
+                                             Assert.Equal("$37.63", n.l_total9.Text)
+                                             n.b_cancel.PerformClick()
+                                         End Sub)
+                   F.Main.b_view_existing_invoice.PerformClick()
+                   Assert.False(oldinvoice)
+                   F.Main.b_create_invoice.PerformClick()
+                   Assert.Equal("3", F.newinvoice.t_invoice.Text)
+                   Assert.Equal("", F.newinvoice.l_d1.Text)
+                   Assert.Equal("", F.newinvoice.l_to.Text.Replace("Ship to:", "").Trim)
+               End Sub)
+    End Sub
+End Class
