@@ -104,6 +104,47 @@ Friend Module AppDriver
                End Function)
     End Sub
 
+    ''' <summary>Queues OK on the next page setup dialog.</summary>
+    Public Sub OnPageSetupOK()
+        Answer(Function()
+                   For Each open As Form In Application.OpenForms
+                       If open.Visible AndAlso open.GetType().Name = "DialogForm" Then
+                           Dim ok As Button = FindButton(open, "OK")
+                           If ok IsNot Nothing Then Return Sub() ok.PerformClick()
+                       End If
+                   Next
+                   Return Nothing
+               End Function)
+    End Sub
+
+    Private Function FindButton(ByVal parent As Control, ByVal text As String) As Button
+        For Each c As Control In parent.Controls
+            If TypeOf c Is Button AndAlso c.Text.Replace("&", "") = text Then Return CType(c, Button)
+            Dim inner As Button = FindButton(c, text)
+            If inner IsNot Nothing Then Return inner
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>The PDF files the printer stand-in wrote after the given time, once it is done.</summary>
+    Public Function PrintedSince(ByVal start As Date, ByVal count As Integer) As List(Of String)
+        Dim folder As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Dim found As New List(Of String)
+        Dim until As Date = Date.Now.AddSeconds(30)
+        While Date.Now < until
+            found.Clear()
+            If Directory.Exists(folder) Then
+                For Each pdf As String In Directory.GetFiles(folder, "*.pdf")
+                    If File.GetLastWriteTime(pdf) >= start Then found.Add(pdf)
+                Next
+            End If
+            If found.Count >= count Then Exit While
+            Thread.Sleep(200)
+        End While
+        Thread.Sleep(500)
+        Return found
+    End Function
+
     Public Function Shown(Of T As Form)() As T
         For Each open As Form In Application.OpenForms
             If TypeOf open Is T AndAlso open.Visible Then Return CType(open, T)

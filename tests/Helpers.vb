@@ -49,4 +49,19 @@ Friend Module Helpers
         F.search_inv.t_search_item.Text = description
         F.search_inv.b_ok.PerformClick()
     End Sub
+    ''' <summary>Opens Settings from Main, lets the caller change it, and saves.</summary>
+    Public Sub ChangeSettings(ByVal change As Action(Of settings))
+        OnForm(Of settings)(Sub(st)
+                                change(st)
+                                If st.t_smtp.Text.Trim = "" Then OnMessage("OK")
+                                st.b_save.PerformClick()
+                            End Sub)
+        F.Main.b_settings.PerformClick()
+        WaitSteps()
+    End Sub
+
+    ''' <summary>The pages of a PDF that the printer stand-in wrote.</summary>
+    Public Function PageCount(ByVal pdf As String) As Integer
+        Return Text.RegularExpressions.Regex.Matches(File.ReadAllText(pdf, Text.Encoding.GetEncoding(28591)), "/Type\s*/Page[^s]").Count
+    End Function
 End Module

@@ -1,6 +1,6 @@
 ' Stand-in for the PowerPacks PrintForm component, which is not to be had here. It holds only
 ' the members the program's forms call, and prints the form as it is drawn: the form's client
-' area is drawn to a bitmap and sent on one page through a PrintDocument to PrinterSettings.
+' area is copied to a bitmap and sent on one page through a PrintDocument to PrinterSettings.
 Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Drawing.Printing
@@ -20,9 +20,15 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
         End Sub
 
         Public Sub Print()
-            Dim area As Rectangle = Form.ClientRectangle
+            ' The client area is taken as it stands on the screen, children included (Mono's
+            ' DrawToBitmap leaves out child controls).
+            ' Repainted first, so no dialog that just closed over it is left in the picture.
+            Form.Refresh()
+            Dim area As Rectangle = Form.RectangleToScreen(Form.ClientRectangle)
             Using image As New Bitmap(area.Width, area.Height)
-                Form.DrawToBitmap(image, New Rectangle(0, 0, area.Width, area.Height))
+                Using screen As Graphics = Graphics.FromImage(image)
+                    screen.CopyFromScreen(area.Location, Point.Empty, area.Size)
+                End Using
                 Using document As New PrintDocument()
                     document.PrinterSettings = PrinterSettings
                     AddHandler document.PrintPage, Sub(sender As Object, e As PrintPageEventArgs)

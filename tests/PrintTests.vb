@@ -1,0 +1,59 @@
+Imports AutoInvoice_Accountant_2008
+
+Public Class PrintTests
+    <Fact>
+    Public Sub AReceiptPrintsOnOnePageAndItsEnvelopeToThePickedClient()
+        RunApp(Sub()
+                   FirstRun()
+                   AddClient("alice co", "al@ice.test")
+                   AddClient("bob's garage", "bob@garage.test")
+                   Dim start As Date = Date.Now.AddSeconds(-1)
+                   OnForm(Of accounts_payable)(Sub(a)
+                                                   a.t_comp_name.Text = "bob"
+                                                   a.t_pmt.Text = "12.5"
+                                                   a.b_pmt_ok.PerformClick()
+                                                   Assert.Equal("Amount paid: $12.50", F.receipt.l_amount_paid.Text)
+                                                   F.receipt.b_print.PerformClick()
+                                                   a.b_exit.PerformClick()
+                                               End Sub)
+                   OnPageSetupOK()
+                   OnMessage("Yes")
+                   OnForm(Of envelope)(Sub(en) ClickOn(en.l_to1))
+                   OnForm(Of search_clients)(Sub(sc)
+                                                 sc.t_search_item.Text = "alice"
+                                                 sc.b_ok.PerformClick()
+                                             End Sub)
+                   OnForm(Of envelope)(Sub(en)
+                                           Assert.Equal("alice co", en.l_to1.Text)
+                                           Assert.Equal("Acme Tools", en.l_from1.Text)
+                                           en.b_print.PerformClick()
+                                       End Sub)
+                   OnPageSetupOK()
+                   F.Main.b_accounts_payable.PerformClick()
+                   WaitSteps()
+                   Dim printed As List(Of String) = PrintedSince(start, 2)
+                   Assert.Equal(2, printed.Count)
+                   Assert.All(printed, Sub(pdf) Assert.Equal(1, PageCount(pdf)))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AnInvoicePrintsItsCopiesAndIsSaved()
+        RunApp(Sub()
+                   FirstRun()
+                   ChangeSettings(Sub(st) st.l_inv_printouts.SelectedIndex = 1)
+                   AddClient("bob's garage", "bob@garage.test")
+                   AddItem("Hammer", "H1", "10", "20")
+                   StartInvoice("bob", "PO-9")
+                   PickItem(F.newinvoice.l_d1, "Hammer")
+                   Dim start As Date = Date.Now.AddSeconds(-1)
+                   OnMessage("OK")
+                   OnPageSetupOK()
+                   F.newinvoice.b_print.PerformClick()
+                   WaitSteps()
+                   Assert.Equal(2, PrintedSince(start, 2).Count)
+                   Assert.True(File.Exists(DataFile("invoice.ccc")))
+                   Assert.Equal(1, inv_nums)
+               End Sub)
+    End Sub
+End Class
