@@ -22,7 +22,12 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
         Public Sub Print()
             ' The client area is taken as it stands on the screen, children included (Mono's
             ' DrawToBitmap leaves out child controls).
-            ' Repainted first, so no dialog that just closed over it is left in the picture.
+            ' The dialogs that just closed over the form are let go and the form repainted first,
+            ' so they are not left in the picture.
+            For i As Integer = 1 To 5
+                Application.DoEvents()
+                Threading.Thread.Sleep(50)
+            Next
             Form.Refresh()
             Dim area As Rectangle = Form.RectangleToScreen(Form.ClientRectangle)
             Using image As New Bitmap(area.Width, area.Height)
