@@ -12,6 +12,16 @@ Friend Module AppDriver
     Private steps As New Queue(Of Func(Of Action))
     Private poster As Control
     Public Folder As String
+    Private failure As Exception
+
+    ''' <summary>Keeps the first failure and ends the dialogs that wait for steps that will not come.</summary>
+    Private Sub Fail(ByVal ex As Exception)
+        failure = If(failure, ex)
+        steps.Clear()
+        For Each open As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form))
+            open.Close()
+        Next
+    End Sub
 
     Public ReadOnly Property F As AutoInvoice_Accountant_2008.My.MyProject.MyForms
         Get
@@ -32,7 +42,11 @@ Friend Module AppDriver
         Environment.SetEnvironmentVariable("XDG_DATA_HOME", Path.Combine(Folder, "data"))
         Messages.Clear()
         steps.Clear()
-        Dim failure As Exception = Nothing
+        failure = Nothing
+        ' Each start is a new process for the program: its shared variables begin empty.
+        For Each variable As FieldInfo In GetType(AutoInvoice_Accountant_2008.Main).Assembly.GetType("AutoInvoice_Accountant_2008.Module1").GetFields(BindingFlags.Public Or BindingFlags.Static)
+            variable.SetValue(Nothing, If(variable.FieldType.IsValueType, Activator.CreateInstance(variable.FieldType), Nothing))
+        Next
         Dim t As New Thread(Sub()
                                 Dim timer As System.Windows.Forms.Timer = Nothing
                                 Try
@@ -41,14 +55,7 @@ Friend Module AppDriver
                                     timer = New System.Windows.Forms.Timer With {.Interval = 40}
                                     AddHandler timer.Tick, AddressOf Tick
                                     timer.Start()
-                                    AddHandler Application.ThreadException, Sub(o, ev)
-                                                                                failure = If(failure, ev.Exception)
-                                                                                ' Ends the dialogs that wait for steps that will not come.
-                                                                                steps.Clear()
-                                                                                For Each open As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form))
-                                                                                    open.Close()
-                                                                                Next
-                                                                            End Sub
+                                    AddHandler Application.ThreadException, Sub(o, ev) Fail(ev.Exception)
                                     body()
                                 Catch ex As Exception
                                     failure = If(failure, ex)
@@ -188,7 +195,14 @@ Friend Module AppDriver
         Dim act As Action = steps.Peek()()
         If act Is Nothing Then Exit Sub
         steps.Dequeue()
-        poster.BeginInvoke(act)
+        ' Mono keeps an exception of a BeginInvoke callback for EndInvoke, so it is passed on here.
+        poster.BeginInvoke(New Action(Sub()
+                                          Try
+                                              act()
+                                          Catch ex As Exception
+                                              Fail(ex)
+                                          End Try
+                                      End Sub))
     End Sub
 
     ''' <summary>
