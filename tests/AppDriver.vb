@@ -71,7 +71,7 @@ Friend Module AppDriver
         ' The program formats money for a dollar locale.
         t.CurrentCulture = New Globalization.CultureInfo("en-US")
         t.Start()
-        If Not t.Join(90000) Then Throw New TimeoutException("the forms did not return: " & steps.Count & " step(s) left; " & String.Join(" | ", Messages))
+        If Not t.Join(45000) Then Throw New TimeoutException("the forms did not return: " & steps.Count & " step(s) left; " & String.Join(" | ", Messages))
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
         Assert.True(steps.Count = 0, steps.Count & " dialog step(s) were never reached")
     End Sub
@@ -162,6 +162,11 @@ Friend Module AppDriver
     ''' <summary>Raises a timer's Tick as its interval does.</summary>
     Public Sub TickOf(ByVal t As System.Windows.Forms.Timer)
         GetType(System.Windows.Forms.Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(t, New Object() {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Follows a link label's link as a click on it does.</summary>
+    Public Sub ClickLink(ByVal l As LinkLabel)
+        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(l, New Object() {New LinkLabelLinkClickedEventArgs(l.Links(0))})
     End Sub
 
     ''' <summary>Raises a control's Click as a mouse click does, for labels and pictures.</summary>

@@ -39,4 +39,85 @@ Public Class MailTests
                    Assert.Equal(1, inv_nums)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub AnEmailedReceiptComesFromTheBusinessAddress()
+        RunApp(Sub()
+                   FirstRun()
+                   UseMailServer()
+                   AddClient("carl's cafe", "carl@cafe.test")
+                   Dim before As Integer = mail.Messages().Count
+                   OnForm(Of accounts_payable)(Sub(a)
+                                                   a.t_comp_name.Text = "carl"
+                                                   a.t_pmt.Text = "7"
+                                                   a.b_pmt_ok.PerformClick()
+                                                   F.receipt.b_email.PerformClick()
+                                                   a.b_exit.PerformClick()
+                                               End Sub)
+                   OnMessage("OK")
+                   F.Main.b_accounts_payable.PerformClick()
+                   WaitSteps()
+                   Assert.Equal("The receipt was emailed successfully.", Messages(0))
+                   Dim sent As String = mail.Messages().Single(Function(m) m.Contains("X-Envelope-To: carl@cafe.test"))
+                   Assert.Contains("X-Envelope-From: shop@acme.test", sent)
+                   Assert.Contains("AAReceipt.jpg", sent)
+                   Assert.Equal(before + 1, mail.Messages().Count)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheOwingGroupReachesOnlyClientsWhoOwe()
+        RunApp(Sub()
+                   FirstRun()
+                   UseMailServer()
+                   AddClient("dan's deli", "dan@deli.test")
+                   AddClient("erin's inn", "erin@inn.test")
+                   AddItem("Hammer", "H1", "10", "20")
+                   StartInvoice("dan", "PO-5")
+                   PickItem(F.newinvoice.l_d1, "Hammer")
+                   F.newinvoice.b_SaveOnly.PerformClick()
+                   OnForm(Of clients)(Sub(c)
+                                          c.t_client_name.Text = "erin"
+                                          ClickLink(c.EmailClient)
+                                      End Sub)
+                   OnForm(Of emailer)(Sub(em)
+                                          em.c_EmailGroup.Checked = True
+                                          em.r_clients_who_owe.Checked = True
+                                          Assert.Equal(New Object() {"dan@deli.test"}, em.ListBox1.Items.Cast(Of Object).ToArray())
+                                          em.RichTextBox1.Text = "Your balance is due."
+                                          em.b_send.PerformClick()
+                                      End Sub)
+                   OnMessage("OK")
+                   OnMessage("OK")
+                   OnForm(Of clients)(Sub(c) c.b_exit.PerformClick())
+                   F.Main.b_client_profile.PerformClick()
+                   WaitSteps()
+                   Assert.Equal("The e-mail has been sent successfully.", Messages(1))
+                   Dim sent As String = mail.Messages().Single(Function(m) m.Contains("Your balance is due."))
+                   Assert.Contains("X-Envelope-To: dan@deli.test", sent)
+                   Assert.DoesNotContain("erin@inn.test", sent)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AWrongPasswordEndsInTheFailureMessageAndNothingIsStored()
+        RunApp(Sub()
+                   FirstRun()
+                   UseMailServer("wrong")
+                   AddClient("fay's farm", "fay@farm.test")
+                   Dim before As Integer = mail.Messages().Count
+                   OnForm(Of accounts_payable)(Sub(a)
+                                                   a.t_comp_name.Text = "fay"
+                                                   a.t_pmt.Text = "3"
+                                                   a.b_pmt_ok.PerformClick()
+                                                   F.receipt.b_email.PerformClick()
+                                                   a.b_exit.PerformClick()
+                                               End Sub)
+                   OnMessage("OK")
+                   F.Main.b_accounts_payable.PerformClick()
+                   WaitSteps()
+                   Assert.StartsWith("There was an error attempting to send the email.", Messages(0))
+                   Assert.Equal(before, mail.Messages().Count)
+               End Sub)
+    End Sub
 End Class

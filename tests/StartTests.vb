@@ -62,7 +62,7 @@ Public Class StartTests
                    FirstRun()
                    isreg1 = True
                    isreg2 = True
-                   ClickOn(F.Main.LinkLabel1)
+                   ClickLink(F.Main.LinkLabel1)
                    ClickOn(F.schedules.v1)
                    F.schedules.DateTimePicker1.Value = Date.Today
                    F.schedules.DateTimePicker2.Value = Date.Today
