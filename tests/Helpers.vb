@@ -49,6 +49,28 @@ Friend Module Helpers
         F.search_inv.t_search_item.Text = description
         F.search_inv.b_ok.PerformClick()
     End Sub
+    ''' <summary>What accounts payable says a client owes.</summary>
+    Public Function Owes(ByVal client As String) As String
+        Dim said As String = ""
+        OnForm(Of accounts_payable)(Sub(a)
+                                        a.t_comp_name.Text = client
+                                        said = a.l_client_owes.Text
+                                        a.b_exit.PerformClick()
+                                    End Sub)
+        F.Main.b_accounts_payable.PerformClick()
+        WaitSteps()
+        Return said
+    End Function
+
+    ''' <summary>The stock that inventory shows for an item.</summary>
+    Public Function StockOf(ByVal description As String) As String
+        F.Main.b_inventory.PerformClick()
+        F.inventory.t_search_item.Text = description
+        Dim shown As String = F.inventory.l_quantity.Text
+        F.inventory.b_exit.PerformClick()
+        Return shown
+    End Function
+
     ''' <summary>Opens Settings from Main, lets the caller change it, and saves.</summary>
     Public Sub ChangeSettings(ByVal change As Action(Of settings))
         OnForm(Of settings)(Sub(st)
