@@ -177,10 +177,15 @@ Public Class users
             vloc = 10
             FilePut(5, numusers, vloc)
             vloc = (ListBox1.Items.Count * 110) + 20
+            ' The slots are blanked first, as editing does, so loginall reads no zero bytes after
+            ' the user name and password.
+            FilePut(5, "          ", vloc)
             FilePut(5, empfname, vloc)
             vloc = vloc + 30
+            FilePut(5, "                    ", vloc)
             FilePut(5, euser, vloc)
             vloc = vloc + 20
+            FilePut(5, "                    ", vloc)
             FilePut(5, epass, vloc)
             vloc = vloc + 20
             FilePut(5, emanager, vloc)

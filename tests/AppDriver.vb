@@ -197,8 +197,9 @@ Friend Module AppDriver
 
     Private Sub Tick(ByVal sender As Object, ByVal e As EventArgs)
         If steps.Count = 0 Then Exit Sub
-        Dim act As Action = steps.Peek()()
-        If act Is Nothing Then Exit Sub
+        Dim [step] As Func(Of Action) = steps.Peek()
+        Dim act As Action = [step]()
+        If act Is Nothing OrElse steps.Count = 0 OrElse steps.Peek() IsNot [step] Then Exit Sub
         steps.Dequeue()
         ' Mono keeps an exception of a BeginInvoke callback for EndInvoke, so it is passed on here.
         poster.BeginInvoke(New Action(Sub()

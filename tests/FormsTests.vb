@@ -152,3 +152,98 @@ Public Class SettingsTests
                End Sub, keepFolder:=True)
     End Sub
 End Class
+
+Public Class UserTests
+    <Fact>
+    Public Sub AnAddedEmployeeLogsInWithoutAdminButtonsTheLastAdminStaysAndARemovedUserIsRefused()
+        RunApp(Sub()
+                   FirstRun()
+                   OnForm(Of users)(Sub(u)
+                                        u.t_e_name.Text = "Bo Clerk"
+                                        u.b_add_user.PerformClick()
+                                        u.t_e_username.Text = "bo"
+                                        u.t_e_password.Text = "pw2"
+                                        u.b_save.PerformClick()
+                                        ' Making the only admin an employee is refused.
+                                        u.t_e_name.Text = "Ann"
+                                        u.b_edit_user.PerformClick()
+                                        u.o_employee.Checked = True
+                                        u.b_save.PerformClick()
+                                        u.b_exit.PerformClick()
+                                    End Sub)
+                   OnMessage("OK")
+                   F.Main.b_users.PerformClick()
+                   WaitSteps()
+                   Assert.StartsWith("You would appear to be the only administrator", Messages(0))
+               End Sub)
+        RunApp(Sub()
+                   LaterStart("bo", "pw2")
+                   Assert.Equal("Bo Clerk", F.Main.l_cusername.Text)
+                   Assert.False(F.Main.b_users.Enabled)
+                   Assert.False(F.Main.b_inventory.Enabled)
+               End Sub, keepFolder:=True)
+        RunApp(Sub()
+                   LaterStart()
+                   Assert.True(F.Main.b_users.Enabled)
+                   OnForm(Of users)(Sub(u)
+                                        u.t_e_name.Text = "Bo"
+                                        u.b_remove_user.PerformClick()
+                                    End Sub)
+                   OnMessage("Yes")
+                   OnMessage("OK")
+                   F.Main.b_users.PerformClick()
+                   WaitSteps()
+                   OnMessage("Yes")
+                   OnForm(Of loginall)(Sub(l)
+                                           l.t_username.Text = "bo"
+                                           l.t_password.Text = "pw2"
+                                           l.b_ok.PerformClick()
+                                           Assert.Equal("Invalid", l.l_access_status.Text)
+                                           l.t_username.Text = "admin"
+                                           l.t_password.Text = "pw"
+                                           l.b_ok.PerformClick()
+                                       End Sub)
+                   F.Main.b_login.PerformClick()
+                   WaitSteps()
+               End Sub, keepFolder:=True)
+    End Sub
+End Class
+
+Public Class RevenueTests
+    <Fact>
+    Public Sub TheQuarterShowsSalesARefundAndAnExpenseThatCanBeRemoved()
+        RunApp(Sub()
+                   FirstRun()
+                   AddClient("bob's garage", "bob@garage.test")
+                   AddItem("Hammer", "H1", "10", "20")
+                   StartInvoice("bob", "PO-1")
+                   PickItem(F.newinvoice.l_d1, "Hammer")
+                   F.newinvoice.b_SaveOnly.PerformClick()
+                   OnForm(Of accounts_payable)(Sub(a)
+                                                   a.t_comp_name.Text = "bob"
+                                                   a.t_clnt_refund.Text = "4"
+                                                   a.b_refund_ok.PerformClick()
+                                                   a.b_exit.PerformClick()
+                                               End Sub)
+                   F.Main.b_accounts_payable.PerformClick()
+                   WaitSteps()
+                   F.Main.b_view_company_revenue.PerformClick()
+                   With F.BusinessRevenue
+                       Assert.Equal("$10.60", .t_totalCash.Text)
+                       Assert.Equal("$10.60", .t_AllCash.Text)
+                       Assert.Equal("$4.00", .t_TotalRefunds.Text)
+                       .r_q4.Checked = True
+                       ClickOn(.r_q4)
+                       .t_ExpDesc.Text = "Rent"
+                       .t_AddExp.Text = "100"
+                       .b_ok.PerformClick()
+                       Assert.Contains("Rent", .l_expense.Items.Cast(Of Object).Select(Function(i) CStr(i)))
+                       .l_expense.SelectedIndex = 0
+                       OnMessage("Yes")
+                       .b_remove.PerformClick()
+                       WaitSteps()
+                       Assert.Empty(.l_expense.Items)
+                   End With
+               End Sub)
+    End Sub
+End Class

@@ -68,7 +68,11 @@ Public Class StartTests
                    F.schedules.DateTimePicker2.Value = Date.Today
                    F.EditSchedule.TextBox1.Text = "Call the bank"
                    F.EditSchedule.save_sch.PerformClick()
-                   OnForm(Of ScheduleNotice)(Sub(n) n.b_exit.PerformClick())
+                   OnForm(Of ScheduleNotice)(Sub(n)
+                                                 Assert.Equal("Call the bank", n.l_text.Text.Trim)
+                                                 Assert.Equal(CStr(Date.Today), n.l_date.Text)
+                                                 n.b_exit.PerformClick()
+                                             End Sub)
                    OnForm(Of DeleteSchedule)(Sub(d) d.b_yes.PerformClick())
                    TickOf(F.Main.Timer1)
                    WaitSteps()
@@ -78,5 +82,28 @@ Public Class StartTests
                    Assert.Equal(#12/30/1899#, sc1Date)
                    Assert.Null(Shown(Of ScheduleNotice)())
                End Sub)
+    End Sub
+End Class
+
+Public Class YearTests
+    <Fact>
+    Public Sub TheFirstStartInANewYearCarriesTheAllYearsTotals()
+        RunApp(Sub()
+                   FirstRun()
+                   AddClient("bob's garage", "bob@garage.test")
+                   AddItem("Hammer", "H1", "10", "20")
+                   StartInvoice("bob", "PO-1")
+                   PickItem(F.newinvoice.l_d1, "Hammer")
+                   F.newinvoice.b_SaveOnly.PerformClick()
+               End Sub)
+        ' Last year's file is all there is when the year turns.
+        File.Move(DataFile("comprev" & Date.Today.Year & ".ccc"), DataFile("comprev" & Date.Today.Year - 1 & ".ccc"))
+        RunApp(Sub()
+                   LaterStart()
+                   Assert.True(File.Exists(DataFile("comprev" & Date.Today.Year & ".ccc")))
+                   F.Main.b_view_company_revenue.PerformClick()
+                   Assert.Equal("$10.60", F.BusinessRevenue.t_AllCash.Text)
+                   Assert.Equal("$0.00", F.BusinessRevenue.t_totalCash.Text)
+               End Sub, keepFolder:=True)
     End Sub
 End Class
