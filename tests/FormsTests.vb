@@ -247,3 +247,74 @@ Public Class RevenueTests
                End Sub)
     End Sub
 End Class
+
+Public Class AccountsPayableTests
+    <Fact>
+    Public Sub APaymentTheMiscNoteAndAFlaggedStatusAreKept()
+        RunApp(Sub()
+                   FirstRun()
+                   AddClient("bob's garage", "bob@garage.test")
+                   OnForm(Of accounts_payable)(Sub(a)
+                                                   a.t_comp_name.Text = "bob"
+                                                   a.t_pmt.Text = "20"
+                                                   a.b_pmt_ok.PerformClick()
+                                                   Assert.Equal("You now have $20.00 credit.", F.receipt.l_owed.Text)
+                                                   F.receipt.b_cancel.PerformClick()
+                                                   a.t_comp_name.Text = ""
+                                                   a.t_comp_name.Text = "bob"
+                                                   a.t_misc_info.Text = "Pays by check"
+                                                   a.b_misc.PerformClick()
+                                                   a.t_comp_name.Text = ""
+                                                   a.t_comp_name.Text = "bob"
+                                                   a.b_st_flagged.PerformClick()
+                                                   a.b_exit.PerformClick()
+                                               End Sub)
+                   OnMessage("Yes")
+                   F.Main.b_accounts_payable.PerformClick()
+                   WaitSteps()
+                   OnForm(Of clients)(Sub(c)
+                                          c.t_client_name.Text = "bob"
+                                          Assert.Equal("Pays by check", c.l_misc.Text.Trim)
+                                          Assert.Equal(Color.Crimson, c.l_st_flagged.ForeColor)
+                                          Assert.False(c.b_create_order.Visible)
+                                          c.b_exit.PerformClick()
+                                      End Sub)
+                   F.Main.b_client_profile.PerformClick()
+                   WaitSteps()
+               End Sub)
+    End Sub
+End Class
+
+Public Class ProfileTests
+    <Fact>
+    Public Sub TheBusinessNameAndPhoneAreKeptAndShown()
+        RunApp(Sub()
+                   FirstRun()
+                   OnForm(Of profile)(Sub(p)
+                                          Assert.Equal("Acme Tools", p.t_company_name.Text)
+                                          p.t_company_name.Text = "Acme Hardware"
+                                          p.t_phone.Text = "555-0111"
+                                          p.b_ok.PerformClick()
+                                      End Sub)
+                   ClickOn(F.Main.Label1)
+                   WaitSteps()
+                   Assert.Equal("Acme Hardware", F.Main.Label1.Text)
+               End Sub)
+        RunApp(Sub()
+                   LaterStart()
+                   Assert.Equal("Acme Hardware", F.Main.Label1.Text)
+                   AddClient("bob's garage")
+                   OnForm(Of accounts_payable)(Sub(a)
+                                                   a.t_comp_name.Text = "bob"
+                                                   a.t_pmt.Text = "5"
+                                                   a.b_pmt_ok.PerformClick()
+                                                   Assert.Equal("Acme Hardware", F.receipt.l_company_name.Text)
+                                                   Assert.Equal("555-0111", F.receipt.l_phone.Text)
+                                                   F.receipt.b_cancel.PerformClick()
+                                                   a.b_exit.PerformClick()
+                                               End Sub)
+                   F.Main.b_accounts_payable.PerformClick()
+                   WaitSteps()
+               End Sub, keepFolder:=True)
+    End Sub
+End Class

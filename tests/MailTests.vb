@@ -37,6 +37,15 @@ Public Class MailTests
                    Assert.Contains("AIA_Invoice.jpg", sent)
                    Assert.Equal(before + 1, mail.Messages().Count)
                    Assert.Equal(1, inv_nums)
+                   ' The e-mail path books the client's lifetime revenue where the clients form reads it.
+                   OnForm(Of clients)(Sub(c)
+                                          c.t_client_name.Text = "bob"
+                                          Assert.Equal("Total revenue from this client to date: 10.60", c.l_total_client_revenue.Text)
+                                          c.b_exit.PerformClick()
+                                      End Sub)
+                   F.Main.Show()
+                   F.Main.b_client_profile.PerformClick()
+                   WaitSteps()
                End Sub)
     End Sub
 
