@@ -301,7 +301,7 @@ Public Class profile
         Info.Text = "Click to cancel any changes."
     End Sub
     Private Sub b_help_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_help.Click
-        System.Diagnostics.Process.Start("http://www.rentavocomputercorp.example/AIA%20Pages/AA_Profile.aspx")
+        Process.Start("http://www.rentavocomputercorp.example/AIA%20Pages/AA_Profile.aspx")
     End Sub
     Private Sub b_help_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles b_help.MouseMove
         Info.Text = "Click the [?] question mark to go to the quick tutorial for your business profile."

@@ -760,7 +760,7 @@ Public Class accounts_payable
     End Sub
     Private Sub b_help_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_help.Click
 
-        System.Diagnostics.Process.Start("http://www.product-help.example/AIA%20Pages/AA_Accounts_Payable.aspx")
+        Process.Start("http://www.product-help.example/AIA%20Pages/AA_Accounts_Payable.aspx")
 
     End Sub
     Private Sub b_help_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles b_help.MouseMove

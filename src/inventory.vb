@@ -838,7 +838,7 @@ Public Class inventory
     End Sub
 
     Private Sub b_help_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles b_help.Click
-        System.Diagnostics.Process.Start("http://www.vendor.example/AIA%20Pages/AA_Inventory.aspx")
+        Process.Start("http://www.vendor.example/AIA%20Pages/AA_Inventory.aspx")
     End Sub
 
     Private Sub b_help_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles b_help.MouseMove

@@ -73,7 +73,7 @@ Public Class loginall
     End Sub
 
     Private Sub b_help_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_help.Click
-        System.Diagnostics.Process.Start("http://www.vendor-help.example/AIA%20Pages/AA_Login.aspx")
+        Process.Start("http://www.vendor-help.example/AIA%20Pages/AA_Login.aspx")
 
     End Sub
 End Class

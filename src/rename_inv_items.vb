@@ -73,7 +73,7 @@ Public Class rename_inv_items
     End Sub
 
     Private Sub b_help_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_help.Click
-        System.Diagnostics.Process.Start("http://support-forum.example/index.htm")
+        Process.Start("http://support-forum.example/index.htm")
     End Sub
 
     Private Sub t_optional2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles t_optional2.TextChanged

@@ -255,7 +255,7 @@ Public Class schedules
 
         ' Process.Start with a web address opens the help page in the default browser. It throws
         ' if no handler is available for the address.
-        System.Diagnostics.Process.Start("http://www.vendor-help.example/AIA%20Pages/AA_Schedule.aspx")
+        Process.Start("http://www.vendor-help.example/AIA%20Pages/AA_Schedule.aspx")
 
     End Sub
 

@@ -205,7 +205,7 @@ Public Class settings
     End Sub
 
     Private Sub b_help_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_help.Click
-        System.Diagnostics.Process.Start("http://www.invoicehelp.example/AIA%20Pages/AA_Settings.aspx")
+        Process.Start("http://www.invoicehelp.example/AIA%20Pages/AA_Settings.aspx")
     End Sub
 
     Private Sub b_help_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles b_help.MouseMove
@@ -218,7 +218,7 @@ Public Class settings
 
     Private Sub link_OpenFolder_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles link_OpenFolder.LinkClicked
         Try
-            System.Diagnostics.Process.Start(System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\AutoInvoice Accountant\")
+            Process.Start(System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\AutoInvoice Accountant\")
         Catch ex As Exception
             MsgBox("You computer's security settings are not permitting the folder to be opened. Please contact our technical support and report that you got an error #1 (unable to open the local settings folder).", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Your local settings folder is probably set as hidden.")
         End Try

@@ -133,23 +133,24 @@ Friend Module AppDriver
         Return Nothing
     End Function
 
-    ''' <summary>The PDF files the printer stand-in wrote after the given time, once it is done.</summary>
-    Public Function PrintedSince(ByVal start As Date, ByVal count As Integer) As List(Of String)
-        Dim folder As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
-        Dim found As New List(Of String)
+    ''' <summary>Waits until the printer has no job left, and gives the time then.</summary>
+    Public Function PrinterIdle() As Date
         Dim until As Date = Date.Now.AddSeconds(30)
-        While Date.Now < until
-            found.Clear()
-            If Directory.Exists(folder) Then
-                For Each pdf As String In Directory.GetFiles(folder, "*.pdf")
-                    If File.GetLastWriteTime(pdf) >= start Then found.Add(pdf)
-                Next
-            End If
-            If found.Count >= count Then Exit While
+        Do
+            Dim queue As Diagnostics.Process = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("lpstat", "-o") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim jobs As String = queue.StandardOutput.ReadToEnd()
+            queue.WaitForExit()
+            If jobs.Trim = "" OrElse Date.Now > until Then Exit Do
             Thread.Sleep(200)
-        End While
-        Thread.Sleep(500)
-        Return found
+        Loop
+        Thread.Sleep(1100)
+        Return Date.Now
+    End Function
+
+    ''' <summary>The PDF files the printer stand-in wrote after the given time, once it is done.</summary>
+    Public Function PrintedSince(ByVal start As Date) As List(Of String)
+        PrinterIdle()
+        Return Directory.GetFiles(Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF"), "*.pdf").Where(Function(pdf) File.GetLastWriteTime(pdf) >= start).ToList()
     End Function
 
     Public Function Shown(Of T As Form)() As T

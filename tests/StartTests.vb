@@ -107,3 +107,35 @@ Public Class YearTests
                End Sub, keepFolder:=True)
     End Sub
 End Class
+
+Public Class HelpTests
+    <Fact>
+    Public Sub HelpAndTheWebsiteLinkOpenTheirPagesInTheBrowser()
+        ' A browser that notes what it is asked to open.
+        Dim bin As String = Path.Combine(Path.GetTempPath(), "aia-browser-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(bin)
+        File.WriteAllText(Path.Combine(bin, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" >> """ & bin & "/opened""" & vbLf)
+        System.Diagnostics.Process.Start("chmod", "+x " & Path.Combine(bin, "xdg-open")).WaitForExit()
+        Dim path0 As String = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", bin & ":" & path0)
+        Try
+            RunApp(Sub()
+                       FirstRun()
+                       F.Main.b_help.PerformClick()
+                       OnForm(Of about)(Sub(a)
+                                            ClickLink(a.LinkLabel1)
+                                            a.b_ok.PerformClick()
+                                        End Sub)
+                       F.Main.b_about.PerformClick()
+                       WaitSteps()
+                   End Sub)
+        Finally
+            Environment.SetEnvironmentVariable("PATH", path0)
+        End Try
+        Dim until As Date = Date.Now.AddSeconds(10)
+        While Date.Now < until AndAlso (Not File.Exists(Path.Combine(bin, "opened")) OrElse File.ReadAllLines(Path.Combine(bin, "opened")).Length < 2)
+            Threading.Thread.Sleep(100)
+        End While
+        Assert.Equal(New String() {"http://www.softwarevendor.example/", "http://www.softwarevendor.example/AIA%20Pages/AA_Main.aspx"}, File.ReadAllLines(Path.Combine(bin, "opened")).OrderBy(Function(l) l))
+    End Sub
+End Class
