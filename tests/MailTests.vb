@@ -94,6 +94,7 @@ Public Class MailTests
                                           em.r_clients_who_owe.Checked = True
                                           Assert.Equal(New Object() {"dan@deli.test"}, em.ListBox1.Items.Cast(Of Object).ToArray())
                                           em.RichTextBox1.Text = "Your balance is due."
+                                          em.c_SendLogo.Checked = True
                                           em.b_send.PerformClick()
                                       End Sub)
                    OnMessage("OK")
@@ -105,6 +106,7 @@ Public Class MailTests
                    Dim sent As String = mail.Messages().Single(Function(m) m.Contains("Your balance is due."))
                    Assert.Contains("X-Envelope-To: dan@deli.test", sent)
                    Assert.DoesNotContain("erin@inn.test", sent)
+                   Assert.Contains("logo.jpg", sent)
                End Sub)
     End Sub
 
