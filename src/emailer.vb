@@ -188,10 +188,10 @@ Public Class emailer
                 .Attachments.Add(New System.Net.Mail.Attachment(System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\AutoInvoice Accountant\logo.jpg"))
             End If
             .Subject = ("Message from " & cname)
+            .Body = ("This email was generated from " & cname & Environment.NewLine & cemail & Environment.NewLine & Environment.NewLine & RichTextBox1.Text.Trim) 'add email text
             If c_SendLogo.Checked Then
                 .Body.Insert(0, "logo.jpg")
             End If
-            .Body = ("This email was generated from " & cname & Environment.NewLine & cemail & Environment.NewLine & Environment.NewLine & RichTextBox1.Text.Trim) 'add email text
         End With
         'smtp SERVER
         SmtpMail = New SmtpClient(EMLsmtp.Trim)
