@@ -79,6 +79,18 @@ Public Class InventoryTests
                    Assert.Equal("Current quantity: 3", StockOf("Nails"))
                    F.Main.b_inventory.PerformClick()
                    Assert.Equal(New Object() {"Nails"}, F.InventoryWarning.ListBox1.Items.Cast(Of Object).Select(Function(i) CStr(i).Trim).ToArray())
+                   With F.inventory
+                       .t_search_item.Text = "Nails"
+                       .b_edit.PerformClick()
+                       .r_add.Checked = True
+                       .t_add_inventory.Text = "5"
+                       .t_unit_price.Text = "1.25"
+                       .b_save.PerformClick()
+                       .b_exit.PerformClick()
+                   End With
+                   Assert.Equal("Current quantity: 8", StockOf("Nails"))
+                   F.Main.b_inventory.PerformClick()
+                   Assert.Empty(F.InventoryWarning.ListBox1.Items)
                End Sub)
     End Sub
 End Class
@@ -102,6 +114,31 @@ Public Class InvoiceBuildingTests
                    F.newinvoice.b_SaveOnly.PerformClick()
                    Assert.Equal("Current quantity: 20", StockOf("Hammer"))
                    Assert.Equal("Current quantity: 29", StockOf("Saw"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ChangingQuantityAndPriceReworksTheTotalAndSaveBooksThem()
+        RunApp(Sub()
+                   FirstRun()
+                   AddClient("bob's garage", "bob@garage.test")
+                   AddItem("Hammer", "H1", "10", "20")
+                   StartInvoice("bob", "PO-1")
+                   PickItem(F.newinvoice.l_d1, "Hammer")
+                   ClickOn(F.newinvoice.l_q1)
+                   F.quantity.t_quantity.Text = "3"
+                   F.quantity.b_ok.PerformClick()
+                   Assert.Equal("$31.80", F.newinvoice.l_total9.Text)
+                   OnForm(Of newprice)(Sub(np)
+                                           np.t_newprice.Text = "8"
+                                           np.b_ok.PerformClick()
+                                       End Sub)
+                   ClickOn(F.newinvoice.l_p1)
+                   WaitSteps()
+                   Assert.Equal("$25.44", F.newinvoice.l_total9.Text)
+                   F.newinvoice.b_SaveOnly.PerformClick()
+                   Assert.Equal("Current quantity: 17", StockOf("Hammer"))
+                   Assert.Equal("This client currently owes: $25.44", Owes("bob"))
                End Sub)
     End Sub
 
@@ -316,5 +353,27 @@ Public Class ProfileTests
                    F.Main.b_accounts_payable.PerformClick()
                    WaitSteps()
                End Sub, keepFolder:=True)
+    End Sub
+End Class
+
+Public Class ScheduleTests
+    <Fact>
+    Public Sub AReminderIsSetShownForEditingAndDeleted()
+        RunApp(Sub()
+                   FirstRun()
+                   isreg1 = True
+                   isreg2 = True
+                   ClickLink(F.Main.LinkLabel1)
+                   F.schedules.DateTimePicker1.Value = Date.Today.AddDays(3)
+                   ClickOn(F.schedules.v2)
+                   F.EditSchedule.TextBox1.Text = "Order nails"
+                   F.EditSchedule.save_sch.PerformClick()
+                   ClickLink(F.Main.LinkLabel1)
+                   Assert.Equal("Order nails", F.schedules.TextBox2.Text.Trim)
+                   ClickOn(F.schedules.v2)
+                   Assert.Equal("Order nails", F.EditSchedule.TextBox1.Text)
+                   F.EditSchedule.delete_sch.PerformClick()
+                   Assert.Equal("nothing set", F.schedules.TextBox2.Text)
+               End Sub)
     End Sub
 End Class
