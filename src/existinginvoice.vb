@@ -93,7 +93,7 @@ Public Class existinginvoice
         FileGet(4, inv_nums, 10)
         For temp1 = 1 To inv_nums
             read_invoice(temp1)
-            l_invoices.Items.Add(inv_number & "   " & inv_date & "   " & inv_to.Trim & "   P.O. " & inv_po.Trim)
+            l_invoices.Items.Add(inv_number & "   " & inv_date & "   " & inv_to.Replace("Ship to: ", "").Trim & "   P.O. " & inv_po.Trim)
         Next
     End Sub
 
@@ -142,6 +142,8 @@ Public Class existinginvoice
             ' Focus starts off the P.O. box, whose LostFocus check would find this invoice's own
             ' P.O. once the viewer closes.
             .ActiveControl = .b_cancel
+            ' Saving again would book the invoice a second time.
+            .b_SaveOnly.Visible = False
         End With
         newinvoice.ShowDialog()
         ' Printing or e-mailing an old invoice closes the viewer without clearing the flag.
