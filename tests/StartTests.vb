@@ -57,6 +57,25 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub UnregisteredTheSixthClientLeadsToAbout()
+        RunApp(Sub()
+                   FirstRun()
+                   For Each name As String In New String() {"a1", "a2", "a3", "a4", "a5"}
+                       AddClient(name)
+                   Next
+                   OnForm(Of clients)(Sub(c)
+                                          c.t_client_name.Text = "a6"
+                                          c.b_add_client.PerformClick()
+                                      End Sub)
+                   OnMessage("OK")
+                   F.Main.b_client_profile.PerformClick()
+                   WaitSteps()
+                   Assert.StartsWith("Please register to continue", Messages(0))
+                   Assert.NotNull(Shown(Of about)())
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ADueReminderDeletedWithYesIsNotShownAgain()
         RunApp(Sub()
                    FirstRun()
