@@ -170,6 +170,11 @@ Friend Module AppDriver
         GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(l, New Object() {New LinkLabelLinkClickedEventArgs(l.Links(0))})
     End Sub
 
+    ''' <summary>Raises a control's DoubleClick as a double click does.</summary>
+    Public Sub DoubleClickOn(ByVal c As Control)
+        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
+    End Sub
+
     ''' <summary>Raises a control's Click as a mouse click does, for labels and pictures.</summary>
     Public Sub ClickOn(ByVal c As Control)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})

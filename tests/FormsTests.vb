@@ -30,6 +30,43 @@ Public Class ClientTests
     End Sub
 
     <Fact>
+    Public Sub AnEditedAddressSinceDateAndRevenueAreKept()
+        RunApp(Sub()
+                   FirstRun()
+                   AddClient("bob's garage", "bob@garage.test")
+                   OnForm(Of clients)(Sub(c)
+                                          c.t_client_name.Text = "bob"
+                                          c.b_edit_client.PerformClick()
+                                          c.t_address1.Text = "7 New Rd"
+                                          c.b_save.PerformClick()
+                                          c.t_client_name.Text = ""
+                                          c.t_client_name.Text = "bob"
+                                          DoubleClickOn(c.l_business_since)
+                                          F.AA_clients_editclientbusiness.t_mm.Text = "03"
+                                          F.AA_clients_editclientbusiness.t_dd.Text = "04"
+                                          F.AA_clients_editclientbusiness.t_yyyy.Text = "2020"
+                                          F.AA_clients_editclientbusiness.b_save.PerformClick()
+                                          DoubleClickOn(c.l_total_client_revenue)
+                                          F.AA_clients_editclientrevenue.t_rev.Text = "99.5"
+                                          F.AA_clients_editclientrevenue.b_save.PerformClick()
+                                          c.b_exit.PerformClick()
+                                      End Sub)
+                   F.Main.b_client_profile.PerformClick()
+                   WaitSteps()
+                   OnForm(Of clients)(Sub(c)
+                                          c.t_client_name.Text = ""
+                                          c.t_client_name.Text = "bob"
+                                          Assert.Equal("7 New Rd", c.t_address1.Text.Trim)
+                                          Assert.Equal("You have been doing business with this client since: 3/4/2020", c.l_business_since.Text)
+                                          Assert.Equal("Total revenue from this client to date: 99.50", c.l_total_client_revenue.Text)
+                                          c.b_exit.PerformClick()
+                                      End Sub)
+                   F.Main.b_client_profile.PerformClick()
+                   WaitSteps()
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AfterARemovalTheInvoiceStillGoesToThePickedClient()
         RunApp(Sub()
                    FirstRun()
@@ -143,6 +180,30 @@ Public Class InvoiceBuildingTests
     End Sub
 
     <Fact>
+    Public Sub NoTaxOnARowAndRenamedFieldsShowOnTheInvoice()
+        RunApp(Sub()
+                   FirstRun()
+                   AddClient("bob's garage", "bob@garage.test")
+                   AddItem("Hammer", "H1", "10", "20")
+                   StartInvoice("bob", "PO-1")
+                   PickItem(F.newinvoice.l_d1, "Hammer")
+                   ClickOn(F.newinvoice.l_t1)
+                   F.tax.b_notax.PerformClick()
+                   Assert.Equal("$0.00", F.newinvoice.l_t1.Text)
+                   Assert.Equal("$10.00", F.newinvoice.l_total9.Text)
+                   DoubleClickOn(F.newinvoice.l_option2)
+                   F.rename_inv_items.t_optional2.Text = "Job"
+                   OnMessage("OK")
+                   F.rename_inv_items.b_ok.PerformClick()
+                   WaitSteps()
+                   F.newinvoice.b_SaveOnly.PerformClick()
+                   Assert.Equal("This client currently owes: $10.00", Owes("bob"))
+                   F.Main.b_create_invoice.PerformClick()
+                   Assert.Equal("Job", F.newinvoice.l_option2.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub CancelBooksNothing()
         RunApp(Sub()
                    FirstRun()
@@ -162,13 +223,22 @@ End Class
 
 Public Class SettingsTests
     <Fact>
-    Public Sub SavingSettingsKeepsTheProfile()
+    Public Sub SavingSettingsKeepsTheProfileAndReminders()
         RunApp(Sub()
                    FirstRun()
+                   isreg1 = True
+                   isreg2 = True
+                   ClickLink(F.Main.LinkLabel1)
+                   F.schedules.DateTimePicker1.Value = Date.Today.AddDays(3)
+                   ClickOn(F.schedules.v1)
+                   F.EditSchedule.TextBox1.Text = "Pay the rent"
+                   F.EditSchedule.save_sch.PerformClick()
                    ChangeSettings(Sub(st)
                                       st.t_tax.Text = "8"
                                       st.t_optional1.Text = "Thanks!"
                                   End Sub)
+                   ClickLink(F.Main.LinkLabel1)
+                   Assert.Equal("Pay the rent", F.schedules.TextBox1.Text.Trim)
                End Sub)
         RunApp(Sub()
                    LaterStart()
@@ -248,7 +318,7 @@ End Class
 
 Public Class RevenueTests
     <Fact>
-    Public Sub TheQuarterShowsSalesARefundAndAnExpenseThatCanBeRemoved()
+    Public Sub TheQuarterShowsSalesARefundAndAnExpenseThatCanBeEditedAndRemoved()
         RunApp(Sub()
                    FirstRun()
                    AddClient("bob's garage", "bob@garage.test")
@@ -275,6 +345,12 @@ Public Class RevenueTests
                        .t_AddExp.Text = "100"
                        .b_ok.PerformClick()
                        Assert.Contains("Rent", .l_expense.Items.Cast(Of Object).Select(Function(i) CStr(i)))
+                       Assert.Equal("$102.00", .t_q4_AddExp.Text)
+                       .l_expense.SelectedIndex = 0
+                       .b_Edit.PerformClick()
+                       .t_AddExp.Text = "80"
+                       .b_ok.PerformClick()
+                       Assert.Equal("$82.00", .t_q4_AddExp.Text)
                        .l_expense.SelectedIndex = 0
                        OnMessage("Yes")
                        .b_remove.PerformClick()
