@@ -20,8 +20,6 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
         End Sub
 
         Public Sub Print()
-            ' The client area is taken as it stands on the screen, children included (Mono's
-            ' DrawToBitmap leaves out child controls).
             ' The dialogs that just closed over the form are let go and the form repainted first,
             ' so they are not left in the picture.
             For i As Integer = 1 To 5
@@ -29,6 +27,8 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
                 Threading.Thread.Sleep(50)
             Next
             Form.Refresh()
+            ' The client area is taken as it stands on the screen, children included (Mono's
+            ' DrawToBitmap leaves out child controls).
             Dim area As Rectangle = Form.RectangleToScreen(Form.ClientRectangle)
             Using image As New Bitmap(area.Width, area.Height)
                 Using screen As Graphics = Graphics.FromImage(image)
