@@ -34,7 +34,29 @@ Friend Module AppDriver
         Return Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\AutoInvoice Accountant\" & name
     End Function
 
+    Private Declare Function XOpenDisplay Lib "libX11.so.6" (ByVal name As IntPtr) As IntPtr
+    Private Declare Function XCloseDisplay Lib "libX11.so.6" (ByVal display As IntPtr) As Integer
+    Private displayChecked As Boolean
+
+    ''' <summary>
+    ''' Waits for the X server before Windows Forms first opens it, since a display that does not
+    ''' answer at that moment fails Windows Forms for the whole test run.
+    ''' </summary>
+    Private Sub WaitForDisplay()
+        If displayChecked Then Exit Sub
+        For attempt As Integer = 1 To 50
+            Dim display As IntPtr = XOpenDisplay(IntPtr.Zero)
+            If display <> IntPtr.Zero Then
+                XCloseDisplay(display)
+                Exit For
+            End If
+            Thread.Sleep(200)
+        Next
+        displayChecked = True
+    End Sub
+
     Public Sub RunApp(ByVal body As Action, Optional ByVal keepFolder As Boolean = False)
+        WaitForDisplay()
         If Not keepFolder OrElse Folder Is Nothing Then
             Folder = Path.Combine(Path.GetTempPath(), "aia-" & Guid.NewGuid().ToString("N"))
             Directory.CreateDirectory(Path.Combine(Folder, "data"))
