@@ -43,6 +43,14 @@ Friend Module Helpers
         F.newinvoice.t_po.Text = po
     End Sub
 
+    ''' <summary>The usual start: a client, bob, and a hammer in stock, on a new invoice for bob.</summary>
+    Public Sub BobBuysAHammer(ByVal po As String)
+        AddClient("bob's garage", "bob@garage.test")
+        AddItem("Hammer", "H1", "10", "20")
+        StartInvoice("bob", po)
+        PickItem(F.newinvoice.l_d1, "Hammer")
+    End Sub
+
     ''' <summary>Puts an item on row n of the open invoice with search_inv.</summary>
     Public Sub PickItem(ByVal row As Label, ByVal description As String)
         ClickOn(row)

@@ -22,10 +22,7 @@ Public Class MailTests
         RunApp(Sub()
                    FirstRun()
                    UseMailServer()
-                   AddClient("bob's garage", "bob@garage.test")
-                   AddItem("Hammer", "H1", "10", "20")
-                   StartInvoice("bob", "PO-3")
-                   PickItem(F.newinvoice.l_d1, "Hammer")
+                   BobBuysAHammer("PO-3")
                    Assert.True(F.newinvoice.b_email.Visible)
                    Dim before As Integer = mail.Messages().Count
                    OnMessage("OK")

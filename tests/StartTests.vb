@@ -109,10 +109,7 @@ Public Class YearTests
     Public Sub TheFirstStartInANewYearCarriesTheAllYearsTotals()
         RunApp(Sub()
                    FirstRun()
-                   AddClient("bob's garage", "bob@garage.test")
-                   AddItem("Hammer", "H1", "10", "20")
-                   StartInvoice("bob", "PO-1")
-                   PickItem(F.newinvoice.l_d1, "Hammer")
+                   BobBuysAHammer("PO-1")
                    F.newinvoice.b_SaveOnly.PerformClick()
                End Sub)
         ' Last year's file is all there is when the year turns.
