@@ -39,10 +39,11 @@ Public Class EditSchedule
     Private Sub delete_sch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles delete_sch.Click
         Dim tempmessage As String
         tempmessage = "                                                                                                                                                                                                                                                                                                                                                                                                                                                                                                                    "
-        ' 1020 is the slot's message field (1000 + 20), so only the message is blanked; the date
-        ' and seconds stay in the file.
+        ' 1020 is the slot's message field (1000 + 20). The date and seconds before it are blanked
+        ' too, so Timer1 no longer finds the slot due.
         vloc = 1020 + (temp1 * 520)
         FilePut(1, tempmessage, vloc)
+        FilePut(1, Space(20), vloc - 20)
         TextBox1.Text = "No Schedule saved."
         ' temp1 picks which of the ten list rows to reset; a value outside 0 to 9 matches no row.
         If temp1 = 0 Then

@@ -164,8 +164,8 @@ Partial Public Class Main
         ' tick.
         If sc1Date <> "#12/30/1899#" And sc1Date <= Date.Today Then
             ' The time is stored as seconds since midnight. For example, 14:30 is stored as 52200
-            ' and is due once TotalSeconds reaches 52200.
-            If sc1Time <= Date.Now.TimeOfDay.TotalSeconds Then
+            ' and is due once the date plus 52200 seconds has passed, on that day or any later one.
+            If sc1Date.AddSeconds(sc1Time) <= Date.Now Then
                 ' stemp1 keeps the number of the slot being shown, from 1 to 10, and the notice
                 ' shows that slot's date and text.
                 stemp1 = 1
@@ -176,7 +176,7 @@ Partial Public Class Main
             End If
         End If
         If sc2Date <> "#12/30/1899#" And sc2Date <= Date.Now Then
-            If sc2Time <= Date.Now.TimeOfDay.TotalSeconds Then
+            If sc2Date.AddSeconds(sc2Time) <= Date.Now Then
                 stemp1 = 2
                 ScheduleNotice.l_date.Text = sc2Date
                 ScheduleNotice.l_text.Text = sc2Text
@@ -185,7 +185,7 @@ Partial Public Class Main
             End If
         End If
         If sc3Date <> " #12/30/1899#" And sc3Date <= Date.Now Then
-            If sc3Time <= Date.Now.TimeOfDay.TotalSeconds Then
+            If sc3Date.AddSeconds(sc3Time) <= Date.Now Then
                 stemp1 = 3
                 ScheduleNotice.l_date.Text = sc3Date
                 ScheduleNotice.l_text.Text = sc3Text
@@ -194,7 +194,7 @@ Partial Public Class Main
             End If
         End If
         If sc4Date <> "#12/30/1899#" And sc4Date <= Date.Now Then
-            If sc4Time <= Date.Now.TimeOfDay.TotalSeconds Then
+            If sc4Date.AddSeconds(sc4Time) <= Date.Now Then
                 stemp1 = 4
                 ScheduleNotice.l_date.Text = sc4Date
                 ScheduleNotice.l_text.Text = sc4Text
@@ -203,7 +203,7 @@ Partial Public Class Main
             End If
         End If
         If sc5Date <> "#12/30/1899#" And sc5Date <= Date.Now Then
-            If sc5Time <= Date.Now.TimeOfDay.TotalSeconds Then
+            If sc5Date.AddSeconds(sc5Time) <= Date.Now Then
                 stemp1 = 5
                 ScheduleNotice.l_date.Text = sc5Date
                 ScheduleNotice.l_text.Text = sc5Text
@@ -212,7 +212,7 @@ Partial Public Class Main
             End If
         End If
         If sc6Date <> "#12/30/1899#" And sc6Date <= Date.Now Then
-            If sc6Time <= Date.Now.TimeOfDay.TotalSeconds Then
+            If sc6Date.AddSeconds(sc6Time) <= Date.Now Then
                 stemp1 = 6
                 ScheduleNotice.l_date.Text = sc6Date
                 ScheduleNotice.l_text.Text = sc6Text
@@ -221,7 +221,7 @@ Partial Public Class Main
             End If
         End If
         If sc7Date <> "#12/30/1899#" And sc7Date <= Date.Now Then
-            If sc7Time <= Date.Now.TimeOfDay.TotalSeconds Then
+            If sc7Date.AddSeconds(sc7Time) <= Date.Now Then
                 stemp1 = 7
                 ScheduleNotice.l_date.Text = sc7Date
                 ScheduleNotice.l_text.Text = sc7Text
@@ -230,7 +230,7 @@ Partial Public Class Main
             End If
         End If
         If sc8Date <> "#12/30/1899#" And sc8Date <= Date.Now Then
-            If sc8Time <= Date.Now.TimeOfDay.TotalSeconds Then
+            If sc8Date.AddSeconds(sc8Time) <= Date.Now Then
                 stemp1 = 8
                 ScheduleNotice.l_date.Text = sc8Date
                 ScheduleNotice.l_text.Text = sc8Text
@@ -239,7 +239,7 @@ Partial Public Class Main
             End If
         End If
         If sc9Date <> "#12/30/1899#" And sc9Date <= Date.Now Then
-            If sc9Time <= Date.Now.TimeOfDay.TotalSeconds Then
+            If sc9Date.AddSeconds(sc9Time) <= Date.Now Then
                 stemp1 = 9
                 ScheduleNotice.l_date.Text = sc9Date
                 ScheduleNotice.l_text.Text = sc9Text
@@ -248,7 +248,7 @@ Partial Public Class Main
             End If
         End If
         If sc10Date <> "#12/30/1899#" And sc10Date <= Date.Now Then
-            If sc10Time <= Date.Now.TimeOfDay.TotalSeconds Then
+            If sc10Date.AddSeconds(sc10Time) <= Date.Now Then
                 stemp1 = 10
                 ScheduleNotice.l_date.Text = sc10Date
                 ScheduleNotice.l_text.Text = sc10Text

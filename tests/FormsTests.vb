@@ -422,13 +422,14 @@ End Class
 
 Public Class ScheduleTests
     <Fact>
-    Public Sub AReminderIsSetShownForEditingAndDeleted()
+    Public Sub ADueReminderDeletedInEditScheduleIsNotShownAndStaysUnset()
         RunApp(Sub()
                    FirstRun()
                    isreg1 = True
                    isreg2 = True
                    ClickLink(F.Main.LinkLabel1)
-                   F.schedules.DateTimePicker1.Value = Date.Today.AddDays(3)
+                   F.schedules.DateTimePicker1.Value = Date.Today
+                   F.schedules.DateTimePicker2.Value = Date.Today
                    ClickOn(F.schedules.v2)
                    F.EditSchedule.TextBox1.Text = "Order nails"
                    F.EditSchedule.save_sch.PerformClick()
@@ -438,6 +439,40 @@ Public Class ScheduleTests
                    Assert.Equal("Order nails", F.EditSchedule.TextBox1.Text)
                    F.EditSchedule.delete_sch.PerformClick()
                    Assert.Equal("nothing set", F.schedules.TextBox2.Text)
+                   F.schedules.b_exit.PerformClick()
+                   TickOf(F.Main.Timer1)
+                   Assert.Null(Shown(Of ScheduleNotice)())
+               End Sub)
+        RunApp(Sub()
+                   LaterStart()
+                   isreg1 = True
+                   isreg2 = True
+                   ClickLink(F.Main.LinkLabel1)
+                   Assert.Equal("nothing set", F.schedules.TextBox2.Text)
+               End Sub, keepFolder:=True)
+    End Sub
+
+    <Fact>
+    Public Sub AReminderFromAnEarlierDayShowsAtOnceAndOneLaterTodayWaits()
+        RunApp(Sub()
+                   FirstRun()
+                   isreg1 = True
+                   isreg2 = True
+                   For Each day As Date In New Date() {Date.Today, Date.Today.AddDays(-1)}
+                       ClickLink(F.Main.LinkLabel1)
+                       F.schedules.DateTimePicker1.Value = day
+                       F.schedules.DateTimePicker2.Value = Date.Today.AddSeconds(86399)
+                       ClickOn(If(day = Date.Today, F.schedules.v1, F.schedules.v2))
+                       F.EditSchedule.TextBox1.Text = "Due " & day.ToShortDateString
+                       F.EditSchedule.save_sch.PerformClick()
+                   Next
+                   OnForm(Of ScheduleNotice)(Sub(n)
+                                                 Assert.Equal("Due " & Date.Today.AddDays(-1).ToShortDateString, n.l_text.Text.Trim)
+                                                 n.b_exit.PerformClick()
+                                             End Sub)
+                   OnForm(Of DeleteSchedule)(Sub(d) d.b_no.PerformClick())
+                   TickOf(F.Main.Timer1)
+                   WaitSteps()
                End Sub)
     End Sub
 End Class
