@@ -124,6 +124,9 @@ Public Class existinginvoice
             .l_to1.Text = inv_to1.Trim
             .l_to2.Text = inv_to2.Trim
             .l_to3.Text = inv_to3.Trim
+            ' The invoice goes again to the client it was saved for, as search_clients allows it.
+            clemail = inv_to_email
+            .b_email.Visible = clemail.Trim <> "" And cemail.Trim <> "" And EMLsmtp.Trim <> "" And EMLusername.Trim <> "" And EMLpassword.Trim <> ""
             .l_from.Text = "Ship from: " + cname
             .l_from1.Text = caddr1
             .l_from2.Text = caddr2

@@ -241,6 +241,7 @@ Partial Public Class newinvoice
         inv_to1 = l_to1.Text
         inv_to2 = l_to2.Text
         inv_to3 = l_to3.Text
+        inv_to_email = clemail
 
         ' A blank quantity or price leaves the matching inv_ variable with whatever it held
         ' before.
@@ -312,65 +313,65 @@ Partial Public Class newinvoice
 
         inv_taxp = taxes
 
-        ' A row counts as taxed when its tax label has any text; this must run before the blanks
+        ' A row counts as taxed when its tax label carries tax; this must run before the blanks
         ' are filled with 0 below.
-        If l_t1.Text <> "" Then
+        If row_taxed(1) Then
             '0 or 1
             inv_tax1 = True
         Else
             inv_tax1 = False
         End If
 
-        If l_t2.Text <> "" Then
+        If row_taxed(2) Then
             '0 or 1
             inv_tax2 = True
         Else
             inv_tax2 = False
         End If
 
-        If l_t3.Text <> "" Then
+        If row_taxed(3) Then
             '0 or 1
             inv_tax3 = True
         Else
             inv_tax3 = False
         End If
 
-        If l_t4.Text <> "" Then
+        If row_taxed(4) Then
             '0 or 1
             inv_tax4 = True
         Else
             inv_tax4 = False
         End If
 
-        If l_t5.Text <> "" Then
+        If row_taxed(5) Then
             '0 or 1
             inv_tax5 = True
         Else
             inv_tax5 = False
         End If
 
-        If l_t6.Text <> "" Then
+        If row_taxed(6) Then
             '0 or 1
             inv_tax6 = True
         Else
             inv_tax6 = False
         End If
 
-        If l_t7.Text <> "" Then
+        If row_taxed(7) Then
             '0 or 1
             inv_tax7 = True
         Else
             inv_tax7 = False
         End If
 
-        If l_t8.Text <> "" Then
+        If row_taxed(8) Then
             '0 or 1
             inv_tax8 = True
         Else
             inv_tax8 = False
         End If
 
-        If l_t9.Text <> "" Then
+        If row_taxed(9) Then
             '0 or 1
             inv_tax9 = True
         Else

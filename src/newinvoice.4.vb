@@ -214,6 +214,7 @@ Partial Public Class newinvoice
         inv_to1 = l_to1.Text
         inv_to2 = l_to2.Text
         inv_to3 = l_to3.Text
+        inv_to_email = clemail
         If l_q1.Text <> "" Then inv_q1 = CInt(l_q1.Text)
         If l_q2.Text <> "" Then inv_q2 = CInt(l_q2.Text)
         If l_q3.Text <> "" Then inv_q3 = CInt(l_q3.Text)
@@ -245,10 +246,10 @@ Partial Public Class newinvoice
 
         'DECIDE IF TAXABLE
 
-        If l_t1.Text <> "" Then
+        If row_taxed(1) Then
 
-            ' A row counts as taxed when its tax label has any text at all. This must be read
-            ' before the empty labels are filled with 0 further down.
+            ' A row counts as taxed when its tax label carries tax. This must be read before the
+            ' empty labels are filled with 0 further down.
             inv_tax1 = True
 
         Else
@@ -256,7 +257,7 @@ Partial Public Class newinvoice
             inv_tax1 = False
 
         End If
-        If l_t2.Text <> "" Then
+        If row_taxed(2) Then
 
             inv_tax2 = True
 
@@ -265,7 +266,7 @@ Partial Public Class newinvoice
             inv_tax2 = False
 
         End If
-        If l_t3.Text <> "" Then
+        If row_taxed(3) Then
 
             inv_tax3 = True
 
@@ -274,7 +275,7 @@ Partial Public Class newinvoice
             inv_tax3 = False
 
         End If
-        If l_t4.Text <> "" Then
+        If row_taxed(4) Then
 
             inv_tax4 = True
 
@@ -283,7 +284,7 @@ Partial Public Class newinvoice
             inv_tax4 = False
 
         End If
-        If l_t5.Text <> "" Then
+        If row_taxed(5) Then
 
             inv_tax5 = True
 
@@ -292,7 +293,7 @@ Partial Public Class newinvoice
             inv_tax5 = False
 
         End If
-        If l_t6.Text <> "" Then
+        If row_taxed(6) Then
 
             inv_tax6 = True
 
@@ -301,7 +302,7 @@ Partial Public Class newinvoice
             inv_tax6 = False
 
         End If
-        If l_t7.Text <> "" Then
+        If row_taxed(7) Then
 
             inv_tax7 = True
 
@@ -310,7 +311,7 @@ Partial Public Class newinvoice
             inv_tax7 = False
 
         End If
-        If l_t8.Text <> "" Then
+        If row_taxed(8) Then
 
             inv_tax8 = True
 
@@ -319,7 +320,7 @@ Partial Public Class newinvoice
             inv_tax8 = False
 
         End If
-        If l_t9.Text <> "" Then
+        If row_taxed(9) Then
 
             inv_tax9 = True
 

@@ -111,6 +111,7 @@ Partial Public Class newinvoice
         inv_to1 = l_to1.Text
         inv_to2 = l_to2.Text
         inv_to3 = l_to3.Text
+        inv_to_email = clemail
 
         'ENTER QUANTITIES IF ITEM HAS BEEN ENTERED BY YOU
         If Not l_q1.Text = "" Then
@@ -200,57 +201,57 @@ Partial Public Class newinvoice
 
         inv_taxp = taxes
 
-        ' Any text in an item's tax label marks that item as taxed.
-        If Not l_t1.Text = "" Then
+        ' Tax in an item's tax label marks that item as taxed.
+        If row_taxed(1) Then
             inv_tax1 = True
         Else
             inv_tax1 = False
         End If
 
-        If Not l_t2.Text = "" Then
+        If row_taxed(2) Then
             inv_tax2 = True
         Else
             inv_tax2 = False
         End If
 
-        If Not l_t3.Text = "" Then
+        If row_taxed(3) Then
             inv_tax3 = True
         Else
             inv_tax3 = False
         End If
 
-        If Not l_t4.Text = "" Then
+        If row_taxed(4) Then
             inv_tax4 = True
         Else
             inv_tax4 = False
         End If
 
-        If Not l_t5.Text = "" Then
+        If row_taxed(5) Then
             inv_tax5 = True
         Else
             inv_tax5 = False
         End If
 
 
-        If Not l_t6.Text = "" Then
+        If row_taxed(6) Then
             inv_tax6 = True
         Else
             inv_tax6 = False
         End If
 
-        If Not l_t7.Text = "" Then
+        If row_taxed(7) Then
             inv_tax7 = True
         Else
             inv_tax7 = False
         End If
 
-        If Not l_t8.Text = "" Then
+        If row_taxed(8) Then
             inv_tax8 = True
         Else
             inv_tax8 = False
         End If
 
-        If Not l_t9.Text = "" Then
+        If row_taxed(9) Then
             inv_tax9 = True
         Else
             inv_tax9 = False

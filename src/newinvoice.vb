@@ -1,6 +1,12 @@
 Partial Public Class newinvoice
     Inherits System.Windows.Forms.Form
 
+    ''' <summary>Whether row n carries tax: its tax label shows an amount other than 0.</summary>
+    Function row_taxed(ByVal n As Integer) As Boolean
+        Dim t As String = Controls.Find("l_t" & n, True)(0).Text
+        Return t <> "" AndAlso CDec(t) <> 0
+    End Function
+
     Sub save_invoice_file()
 
         ' The file handle 4 is opened here only when invoice.ccc does not exist yet; every FilePut

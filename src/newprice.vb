@@ -12,7 +12,8 @@ Public Class newprice
         End If
 
         ' temp picks the invoice line from 1 to 9; any other value changes nothing, yet the dialog
-        ' still closes.
+        ' still closes. The row is taxed again only if it carried tax.
+        taxable = newinvoice.row_taxed(temp)
         If (temp = 1) Then
             newinvoice.l_p1.Text = t_newprice.Text
             ' Shown in the current culture's currency format, e.g. 12.5 becomes $12.50 under US

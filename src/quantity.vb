@@ -35,7 +35,8 @@ Public Class quantity
             Else
                 ' temp chooses which of the nine rows is being edited. Each branch checks only
                 ' that row's available stock and writes only that row's quantity label. The other
-                ' eight branches do nothing.
+                ' eight branches do nothing. The row is taxed again only if it carried tax.
+                taxable = newinvoice.row_taxed(temp)
                 If temp = 1 Then
                     ' The comparison is between the raw text and the stock value, so its result
                     ' depends on the type of tempitem1quantity.

@@ -14,6 +14,10 @@ Public Class rename_inv_items
         FilePut(1, t_optional3.Text, vloc)
         vloc = 805
         FilePut(1, t_optional4.Text, vloc)
+        ' The open invoice shows and saves the new names.
+        newinvoice.l_option2.Text = t_optional2.Text
+        newinvoice.l_option3.Text = t_optional3.Text
+        newinvoice.l_option4.Text = t_optional4.Text
         Me.Close()
 
     End Sub

@@ -158,21 +158,31 @@ Public Class InvoiceBuildingTests
     Public Sub ChangingQuantityAndPriceReworksTheTotalAndSaveBooksThem()
         RunApp(Sub()
                    FirstRun()
-                   BobBuysAHammer("PO-1")
+                   AddClient("bob's garage", "bob@garage.test")
+                   AddItem("Hammer", "H1", "10", "20")
+                   AddItem("Labour", "L1", "40", "20", taxed:=False)
+                   StartInvoice("bob", "PO-1")
+                   PickItem(F.newinvoice.l_d1, "Hammer")
+                   ' Each row keeps its own tax, whatever was picked or changed last.
+                   PickItem(F.newinvoice.l_d2, "Labour")
                    ClickOn(F.newinvoice.l_q1)
                    F.quantity.t_quantity.Text = "3"
                    F.quantity.b_ok.PerformClick()
-                   Assert.Equal("$31.80", F.newinvoice.l_total9.Text)
+                   Assert.Equal("$71.80", F.newinvoice.l_total9.Text)
                    OnForm(Of newprice)(Sub(np)
                                            np.t_newprice.Text = "8"
                                            np.b_ok.PerformClick()
                                        End Sub)
                    ClickOn(F.newinvoice.l_p1)
                    WaitSteps()
-                   Assert.Equal("$25.44", F.newinvoice.l_total9.Text)
+                   Assert.Equal("$65.44", F.newinvoice.l_total9.Text)
+                   ClickOn(F.newinvoice.l_q2)
+                   F.quantity.t_quantity.Text = "2"
+                   F.quantity.b_ok.PerformClick()
+                   Assert.Equal("$105.44", F.newinvoice.l_total9.Text)
                    F.newinvoice.b_SaveOnly.PerformClick()
                    Assert.Equal("Current quantity: 17", StockOf("Hammer"))
-                   Assert.Equal("This client currently owes: $25.44", Owes("bob"))
+                   Assert.Equal("This client currently owes: $105.44", Owes("bob"))
                End Sub)
     End Sub
 
@@ -190,10 +200,22 @@ Public Class InvoiceBuildingTests
                    OnMessage("OK")
                    F.rename_inv_items.b_ok.PerformClick()
                    WaitSteps()
+                   Assert.Equal("Job", F.newinvoice.l_option2.Text)
                    F.newinvoice.b_SaveOnly.PerformClick()
                    Assert.Equal("This client currently owes: $10.00", Owes("bob"))
-                   F.Main.b_create_invoice.PerformClick()
-                   Assert.Equal("Job", F.newinvoice.l_option2.Text)
+                   ' Viewed, the invoice is as it was saved: the row untaxed, the field renamed.
+                   OnForm(Of existinginvoice)(Sub(x)
+                                                  x.l_invoices.SelectedIndex = 0
+                                                  x.b_view.PerformClick()
+                                                  x.Close()
+                                              End Sub)
+                   OnForm(Of newinvoice)(Sub(n)
+                                             Assert.Equal("Job", n.l_option2.Text)
+                                             Assert.Equal("$10.00", n.l_total9.Text)
+                                             n.b_cancel.PerformClick()
+                                         End Sub)
+                   F.Main.b_view_existing_invoice.PerformClick()
+                   WaitSteps()
                End Sub)
     End Sub
 

@@ -17,14 +17,14 @@ Friend Module Helpers
         WaitSteps()
     End Sub
 
-    Public Sub AddItem(ByVal description As String, ByVal number As String, ByVal price As String, ByVal quantity As String, Optional ByVal warnAt As String = "1")
+    Public Sub AddItem(ByVal description As String, ByVal number As String, ByVal price As String, ByVal quantity As String, Optional ByVal warnAt As String = "1", Optional ByVal taxed As Boolean = True)
         F.Main.b_inventory.PerformClick()
         With F.inventory
             .t_search_item.Text = description
             .b_add.PerformClick()
             .t_NewItemNumber.Text = number
             .t_unit_price.Text = price
-            .r_tax.Checked = True
+            .r_tax.Checked = taxed
             .t_add_inventory.Text = quantity
             .t_cost_per.Text = "2"
             .t_inv_trigger.Text = warnAt

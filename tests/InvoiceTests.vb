@@ -26,7 +26,8 @@ Public Class ExistingInvoiceTests
                    AddClient("alice co", "al@ice.test")
                    AddClient("bob's garage", "bob@garage.test")
                    AddItem("Hammer", "H1", "10", "20")
-                   AddItem("Saw", "S1", "25.50", "20")
+                   ' The saw is not taxable: viewed, its row stays untaxed.
+                   AddItem("Saw", "S1", "25.50", "20", taxed:=False)
                    StartInvoice("alice", "PO-1")
                    PickItem(F.newinvoice.l_d1, "Hammer")
                    F.newinvoice.b_SaveOnly.PerformClick()
@@ -49,7 +50,7 @@ Public Class ExistingInvoiceTests
                                              Assert.Equal("1", n.l_q1.Text)
                                              Assert.Equal("$25.50", n.l_p1.Text)
                                              Assert.Equal("$10.00", n.l_p2.Text)
-                                             Assert.Equal("$37.63", n.l_total9.Text)
+                                             Assert.Equal("$36.10", n.l_total9.Text)
                                              n.b_cancel.PerformClick()
                                          End Sub)
                    F.Main.b_view_existing_invoice.PerformClick()

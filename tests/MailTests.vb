@@ -47,6 +47,38 @@ Public Class MailTests
     End Sub
 
     <Fact>
+    Public Sub AViewedInvoiceIsEmailedAgainToItsClientAndNothingIsBookedAgain()
+        RunApp(Sub()
+                   FirstRun()
+                   UseMailServer()
+                   AddClient("hal's hut", "hal@hut.test")
+                   AddItem("Hammer", "H1", "10", "20")
+                   StartInvoice("hal", "PO-6")
+                   PickItem(F.newinvoice.l_d1, "Hammer")
+                   F.newinvoice.b_SaveOnly.PerformClick()
+                   Dim before As Integer = mail.Messages().Count
+                   OnForm(Of existinginvoice)(Sub(x)
+                                                  x.l_invoices.SelectedIndex = 0
+                                                  x.b_view.PerformClick()
+                                                  x.Close()
+                                              End Sub)
+                   OnForm(Of newinvoice)(Sub(n)
+                                             Assert.True(n.b_email.Visible)
+                                             n.b_email.PerformClick()
+                                         End Sub)
+                   OnMessage("OK")
+                   F.Main.b_view_existing_invoice.PerformClick()
+                   WaitSteps()
+                   Assert.Equal("The invoice was emailed successfully.", Messages(0))
+                   Assert.Contains("AIA_Invoice.jpg", mail.Messages().Single(Function(m) m.Contains("X-Envelope-To: hal@hut.test")))
+                   Assert.Equal(before + 1, mail.Messages().Count)
+                   Assert.Equal(1, inv_nums)
+                   Assert.Equal("Current quantity: 19", StockOf("Hammer"))
+                   Assert.Equal("This client currently owes: $10.60", Owes("hal"))
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AnEmailedReceiptComesFromTheBusinessAddress()
         RunApp(Sub()
                    FirstRun()
