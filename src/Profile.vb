@@ -288,8 +288,9 @@ Public Class profile
         Info.Text = "Click to accept changes."
     End Sub
     Private Sub b_cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_cancel.Click
-        ' When Main is disabled, cancel ends the program instead of going back to it.
-        If Main.Enabled = False Then
+        ' When Main is not there, cancel ends the program instead of going back to it. (Under
+        ' Mono, Main reads disabled while this dialog is open over it, so Created is asked.)
+        If Main.Created = False Then
 
             endtheprogram()
 

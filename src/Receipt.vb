@@ -145,6 +145,8 @@ Public Class receipt
             Exit Sub
         End If
         envelope.ShowDialog()
+        ' The envelope hid its buttons and borders to print; the next one starts anew.
+        envelope.Dispose()
         Me.Close()
 
 

@@ -161,9 +161,13 @@ Public Class clients
         ' removed ones included, so the fifth add runs at cnums = 4 and the sixth is stopped at 5.
         If cnums > 4 And isreg1 = False And isreg2 = False Then
             MsgBox("Please register to continue using this program. Registration is only $49.95. With it, you get free technical support and upgrades until our next price increase. At that time you will pay only half the amount of the increase to get the upgrade (if already registered)")
+            ' Main was hidden by this form; it is back behind About.
+            Main.Show()
             about.Show()
             Me.Close()
         Else
+            ' A new client starts with no status picked, which b_save saves as 1 (good).
+            clstatus = 0
             b_add_client.Visible = False
             b_edit_client.Visible = False
             b_remove_client.Visible = False
@@ -785,6 +789,8 @@ Public Class clients
             ' The invoice books to this client's balance, as search_clients sets it.
             cmoney_location = ListBox1.SelectedIndex * 1000 + 980
             FileGet(2, cmoney, cmoney_location)
+            ' Main was hidden by this form; it is back behind the new invoice.
+            Main.Show()
             newinvoice.Show()
             newinvoice.l_to.Text = "Ship to: " & t_company_name.Text
             newinvoice.l_to1.Text = t_address1.Text

@@ -737,6 +737,8 @@ Public Class inventory
         ' Checked before adding, so a sixth item cannot be started while unregistered.
         If (numofitems > 4) And (isreg1 = False) And (isreg2 = False) Then
             MsgBox("Please register to continue using this program. Registration is only $49.95. With it, you get free technical support and upgrades until our next price increase. At that time you will pay only half the amount of the increase to get the upgrade (if already registered)")
+            ' Main was hidden while inventory is open; it is back behind About.
+            Main.Show()
             about.Show()
             Me.Close()
             Exit Sub

@@ -56,10 +56,13 @@ Public Class loginall
                     l_access_status.Visible = False
                     temp = numusers
                     Me.Close()
+                    Exit Sub
                 End If
             End If
         Loop
+        ' A good login hid the status above, so a failure shows it again.
         l_access_status.Text = "Invalid"
+        l_access_status.Visible = True
     End Sub
 
     Private Sub t_password_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles t_password.Click

@@ -19,8 +19,7 @@ Public Class ClientTests
                    F.newinvoice.t_po.Text = "PO-1"
                    PickItem(F.newinvoice.l_d1, "Hammer")
                    F.newinvoice.b_SaveOnly.PerformClick()
-                   ' The clients screen hid Main, and nothing in this path shows it again.
-                   F.Main.Show()
+                   Assert.True(F.Main.Visible)
                    Assert.Equal("This client currently owes: $10.60", Owes("bob"))
                    Assert.Equal("This client is paid in full.", Owes("alice"))
                    ' Viewed last, bob's balance and revenue are what a new client must not take.
@@ -319,6 +318,7 @@ Public Class UserTests
                                            l.t_password.Text = "pw2"
                                            l.b_ok.PerformClick()
                                            Assert.Equal("Invalid", l.l_access_status.Text)
+                                           Assert.True(l.l_access_status.Visible)
                                            l.t_username.Text = "admin"
                                            l.t_password.Text = "pw"
                                            l.b_ok.PerformClick()
@@ -400,6 +400,13 @@ Public Class AccountsPayableTests
                                           Assert.Equal("Pays by check", c.l_misc.Text.Trim)
                                           Assert.Equal(Color.Crimson, c.l_st_flagged.ForeColor)
                                           Assert.False(c.b_create_order.Visible)
+                                          ' A client added after the flagged one is good.
+                                          c.t_client_name.Text = "carl"
+                                          c.b_add_client.PerformClick()
+                                          c.b_save.PerformClick()
+                                          c.t_client_name.Text = ""
+                                          c.t_client_name.Text = "carl"
+                                          Assert.True(c.b_create_order.Visible)
                                           c.b_exit.PerformClick()
                                       End Sub)
                    F.Main.b_client_profile.PerformClick()
@@ -422,6 +429,11 @@ Public Class ProfileTests
                    ClickOn(F.Main.Label1)
                    WaitSteps()
                    Assert.Equal("Acme Hardware", F.Main.Label1.Text)
+                   ' Cancel closes the profile, and the program goes on.
+                   OnForm(Of profile)(Sub(p) p.b_cancel.PerformClick())
+                   F.Main.b_business_profile.PerformClick()
+                   WaitSteps()
+                   Assert.True(F.Main.Visible)
                End Sub)
         RunApp(Sub()
                    LaterStart()

@@ -14,6 +14,11 @@ Public Class PrintTests
                                                    a.b_pmt_ok.PerformClick()
                                                    Assert.Equal("Amount paid: $12.50", F.receipt.l_amount_paid.Text)
                                                    F.receipt.b_print.PerformClick()
+                                                   a.t_comp_name.Text = ""
+                                                   a.t_comp_name.Text = "bob"
+                                                   a.t_pmt.Text = "1"
+                                                   a.b_pmt_ok.PerformClick()
+                                                   F.receipt.b_print.PerformClick()
                                                    a.b_exit.PerformClick()
                                                End Sub)
                    OnPageSetupOK()
@@ -29,10 +34,18 @@ Public Class PrintTests
                                            en.b_print.PerformClick()
                                        End Sub)
                    OnPageSetupOK()
+                   ' The next receipt's envelope opens as the first one did.
+                   OnPageSetupOK()
+                   OnMessage("Yes")
+                   OnForm(Of envelope)(Sub(en)
+                                           Assert.True(en.b_print.Visible)
+                                           Assert.Equal(BorderStyle.FixedSingle, en.l_to1.BorderStyle)
+                                           en.b_cancel.PerformClick()
+                                       End Sub)
                    F.Main.b_accounts_payable.PerformClick()
                    WaitSteps()
                    Dim printed As List(Of String) = PrintedSince(start)
-                   Assert.Equal(2, printed.Count)
+                   Assert.Equal(3, printed.Count)
                    Assert.All(printed, Sub(pdf) Assert.Equal(1, PageCount(pdf)))
                End Sub)
     End Sub

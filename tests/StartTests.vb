@@ -57,11 +57,12 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub UnregisteredTheSixthClientLeadsToAbout()
+    Public Sub UnregisteredTheSixthClientOrItemLeadsToAboutWithMainBehind()
         RunApp(Sub()
                    FirstRun()
-                   For Each name As String In New String() {"a1", "a2", "a3", "a4", "a5"}
-                       AddClient(name)
+                   For i As Integer = 1 To 5
+                       AddClient("a" & i)
+                       AddItem("Item" & i, "I" & i, "1", "5")
                    Next
                    OnForm(Of clients)(Sub(c)
                                           c.t_client_name.Text = "a6"
@@ -72,6 +73,15 @@ Public Class StartTests
                    WaitSteps()
                    Assert.StartsWith("Please register to continue", Messages(0))
                    Assert.NotNull(Shown(Of about)())
+                   Assert.True(F.Main.Visible)
+                   F.about.b_ok.PerformClick()
+                   F.Main.b_inventory.PerformClick()
+                   F.inventory.t_search_item.Text = "Item6"
+                   OnMessage("OK")
+                   F.inventory.b_add.PerformClick()
+                   WaitSteps()
+                   Assert.NotNull(Shown(Of about)())
+                   Assert.True(F.Main.Visible)
                End Sub)
     End Sub
 
@@ -143,15 +153,21 @@ Public Class HelpTests
                                             a.b_ok.PerformClick()
                                         End Sub)
                        F.Main.b_about.PerformClick()
+                       ' The data folder opens where the program's files lie.
+                       OnForm(Of settings)(Sub(st)
+                                               ClickLink(st.link_OpenFolder)
+                                               st.b_cancel.PerformClick()
+                                           End Sub)
+                       F.Main.b_settings.PerformClick()
                        WaitSteps()
                    End Sub)
         Finally
             Environment.SetEnvironmentVariable("PATH", path0)
         End Try
         Dim until As Date = Date.Now.AddSeconds(10)
-        While Date.Now < until AndAlso (Not File.Exists(Path.Combine(bin, "opened")) OrElse File.ReadAllLines(Path.Combine(bin, "opened")).Length < 2)
+        While Date.Now < until AndAlso (Not File.Exists(Path.Combine(bin, "opened")) OrElse File.ReadAllLines(Path.Combine(bin, "opened")).Length < 3)
             Threading.Thread.Sleep(100)
         End While
-        Assert.Equal(New String() {"http://www.softwarevendor.example/", "http://www.softwarevendor.example/AIA%20Pages/AA_Main.aspx"}, File.ReadAllLines(Path.Combine(bin, "opened")).OrderBy(Function(l) l))
+        Assert.Equal(New String() {Folder, "http://www.softwarevendor.example/", "http://www.softwarevendor.example/AIA%20Pages/AA_Main.aspx"}.OrderBy(Function(l) l), File.ReadAllLines(Path.Combine(bin, "opened")).OrderBy(Function(l) l))
     End Sub
 End Class

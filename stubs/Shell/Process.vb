@@ -7,6 +7,10 @@ Imports System.Diagnostics
 Namespace AutoInvoice_Accountant_2008
     Public Class Process
         Public Shared Function Start(ByVal target As String) As System.Diagnostics.Process
+            ' A folder is named as the program names its files (LocalApplicationData &
+            ' "\AutoInvoice Accountant\"), so xdg-open gets the folder in which those files lie; a
+            ' web address goes as it is.
+            If Not target.Contains("://") Then target = IO.Path.GetDirectoryName(target)
             Return System.Diagnostics.Process.Start(New ProcessStartInfo("xdg-open", """" & target & """") With {.UseShellExecute = False})
         End Function
     End Class
