@@ -203,18 +203,11 @@ Public Class InvoiceBuildingTests
                    F.newinvoice.b_SaveOnly.PerformClick()
                    Assert.Equal("This client currently owes: $10.00", Owes("bob"))
                    ' Viewed, the invoice is as it was saved: the row untaxed, the field renamed.
-                   OnForm(Of existinginvoice)(Sub(x)
-                                                  x.l_invoices.SelectedIndex = 0
-                                                  x.b_view.PerformClick()
-                                                  x.Close()
-                                              End Sub)
-                   OnForm(Of newinvoice)(Sub(n)
-                                             Assert.Equal("Job", n.l_option2.Text)
-                                             Assert.Equal("$10.00", n.l_total9.Text)
-                                             n.b_cancel.PerformClick()
-                                         End Sub)
-                   F.Main.b_view_existing_invoice.PerformClick()
-                   WaitSteps()
+                   ViewInvoice(0, Sub(n)
+                                      Assert.Equal("Job", n.l_option2.Text)
+                                      Assert.Equal("$10.00", n.l_total9.Text)
+                                      n.b_cancel.PerformClick()
+                                  End Sub)
                End Sub)
     End Sub
 

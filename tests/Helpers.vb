@@ -57,6 +57,18 @@ Friend Module Helpers
         F.search_inv.t_search_item.Text = description
         F.search_inv.b_ok.PerformClick()
     End Sub
+    ''' <summary>Opens saved invoice n (from 0) with View Existing Invoice, and acts on it.</summary>
+    Public Sub ViewInvoice(ByVal n As Integer, ByVal act As Action(Of newinvoice))
+        OnForm(Of existinginvoice)(Sub(x)
+                                       x.l_invoices.SelectedIndex = n
+                                       x.b_view.PerformClick()
+                                       x.Close()
+                                   End Sub)
+        OnForm(Of newinvoice)(act)
+        F.Main.b_view_existing_invoice.PerformClick()
+        WaitSteps()
+    End Sub
+
     ''' <summary>What accounts payable says a client owes.</summary>
     Public Function Owes(ByVal client As String) As String
         Dim said As String = ""
