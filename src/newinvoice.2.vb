@@ -383,6 +383,10 @@ Partial Public Class newinvoice
         ' The amount added to revenue is read from l_total9.
         temp5 = l_total9.Text
         cmoney = cmoney + temp5
+        vloc = (cmoney_location - 790) 'LIFETIME REVENUE, as the e-mail path
+        FileGet(2, clrev, vloc)
+        clrev += temp5
+        FilePut(2, clrev, vloc)
 
         vloc = cmoney_location
         FilePut(2, cmoney, vloc)

@@ -271,6 +271,10 @@ Partial Public Class newinvoice
 
         ' The revenue added is the amount in l_total9, written to file 2 at cmoney_location.
         cmoney = cmoney + temp5
+        vloc = (cmoney_location - 790) 'LIFETIME REVENUE, as the e-mail path
+        FileGet(2, clrev, vloc)
+        clrev += temp5
+        FilePut(2, clrev, vloc)
         vloc = cmoney_location
         FilePut(2, cmoney, vloc)
 

@@ -5,8 +5,9 @@
 Public Class tax
 
     Private Sub b_ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_ok.Click
-        ' taxable is set to True before the rate is validated, so an answer of Yes stays in effect
-        ' even if the entered rate is then rejected.
+        ' taxable is read from the clicked row and set to True before the rate is validated, so an
+        ' answer of Yes stays in effect even if the entered rate is then rejected.
+        taxable = newinvoice.row_taxed(temp)
         If taxable = False Then
             response = MsgBox( _
         "You are adding tax to a non-taxable item. Are you sure?", MsgBoxStyle.Critical Or MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Add tax?")

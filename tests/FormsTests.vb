@@ -66,6 +66,34 @@ Public Class ClientTests
     End Sub
 
     <Fact>
+    Public Sub EachSavedInvoiceCountsOnceInTheClientsRevenue()
+        RunApp(Sub()
+                   FirstRun()
+                   BobBuysAHammer("PO-1")
+                   F.newinvoice.b_SaveOnly.PerformClick()
+                   StartInvoice("bob", "PO-2")
+                   PickItem(F.newinvoice.l_d1, "Hammer")
+                   OnMessage("OK")
+                   OnPageSetupOK()
+                   F.newinvoice.b_print.PerformClick()
+                   WaitSteps()
+                   ' Printed again from the viewer, the first invoice adds nothing.
+                   ViewInvoice(0, Sub(n)
+                                      OnMessage("OK")
+                                      OnPageSetupOK()
+                                      n.b_print.PerformClick()
+                                  End Sub)
+                   OnForm(Of clients)(Sub(c)
+                                          c.t_client_name.Text = "bob"
+                                          Assert.Equal("Total revenue from this client to date: 21.20", c.l_total_client_revenue.Text)
+                                          c.b_exit.PerformClick()
+                                      End Sub)
+                   F.Main.b_client_profile.PerformClick()
+                   WaitSteps()
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AfterARemovalTheInvoiceStillGoesToThePickedClient()
         RunApp(Sub()
                    FirstRun()
@@ -208,6 +236,34 @@ Public Class InvoiceBuildingTests
                                       Assert.Equal("$10.00", n.l_total9.Text)
                                       n.b_cancel.PerformClick()
                                   End Sub)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheTaxDialogWarnsOnAnUntaxedRowOnly()
+        RunApp(Sub()
+                   FirstRun()
+                   AddClient("bob's garage", "bob@garage.test")
+                   AddItem("Hammer", "H1", "10", "20")
+                   AddItem("Labour", "L1", "40", "20", taxed:=False)
+                   StartInvoice("bob", "PO-1")
+                   PickItem(F.newinvoice.l_d1, "Hammer")
+                   PickItem(F.newinvoice.l_d2, "Labour")
+                   ' The taxed row takes a new rate without the warning, though Labour was picked last.
+                   ClickOn(F.newinvoice.l_t1)
+                   F.tax.t_tax.Text = "8"
+                   OnMessage("OK")
+                   F.tax.b_ok.PerformClick()
+                   WaitSteps()
+                   Assert.Equal("$0.80", F.newinvoice.l_t1.Text)
+                   ' The untaxed row warns, and No leaves it untaxed.
+                   ClickOn(F.newinvoice.l_t2)
+                   F.tax.t_tax.Text = "8"
+                   OnMessage("No")
+                   F.tax.b_ok.PerformClick()
+                   WaitSteps()
+                   Assert.Equal("You are adding tax to a non-taxable item. Are you sure?", Messages(Messages.Count - 1))
+                   Assert.Equal("$0.00", F.newinvoice.l_t2.Text)
                End Sub)
     End Sub
 
