@@ -124,6 +124,7 @@ Public Class receipt
         ' first. Refresh repaints the form without them before printing.
         b_print.Visible = False
         b_cancel.Visible = False
+        b_email.Visible = False
         StatusStrip1.Visible = False
         If printlogo = False Then
             p_logo.Visible = False

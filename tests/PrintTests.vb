@@ -21,6 +21,7 @@ Public Class PrintTests
                                                    F.receipt.b_print.PerformClick()
                                                    a.b_exit.PerformClick()
                                                End Sub)
+                   OnForm(Of receipt)(Sub(r) Assert.False(r.b_email.Visible))
                    OnPageSetupOK()
                    OnMessage("Yes")
                    OnForm(Of envelope)(Sub(en) ClickOn(en.l_to1))
