@@ -166,6 +166,7 @@ Public Class receipt
     Private Sub b_email_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_email.Click
         b_print.Visible = False
         b_cancel.Visible = False
+        b_email.Visible = False
         StatusStrip1.Visible = False
         If printlogo = False Then
             p_logo.Visible = False

@@ -85,6 +85,7 @@ Public Class MailTests
                                                    F.receipt.b_email.PerformClick()
                                                    a.b_exit.PerformClick()
                                                End Sub)
+                   OnForm(Of receipt)(Sub(r) Assert.False(r.b_email.Visible))
                    OnMessage("OK")
                    F.Main.b_accounts_payable.PerformClick()
                    WaitSteps()
