@@ -95,9 +95,9 @@ Public Class AA_clients_editclientbusiness
             Exit Sub
         End If
 
-        ' CDate reads this text in the current culture's date order.
+        ' The text is month/day/year whatever the culture's date order, so it is read as such.
         total_client_date = t_mm.Text & "/" & t_dd.Text & "/" & t_yyyy.Text
-        cldate = CDate(total_client_date)
+        cldate = Date.Parse(total_client_date, Globalization.CultureInfo.InvariantCulture)
 
         ' Client records are 1000 apart and the date sits at offset 180, so index 2 writes at
         ' 2180. File number 2 must already be open.

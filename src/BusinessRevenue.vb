@@ -152,7 +152,7 @@ Public Class BusinessRevenue
             ' All four quarters are summed, but only the current quarter's descriptions are
             ' listed, matching the radio checked above.
             If bquarter = 1 Then
-                ListBox1.Items.Add(ExpenseDescription)
+                ListBox1.Items.Add(ExpenseDescription.Trim)
                 l_expense.Items.Add(ExpenseDescription.Trim)
             End If
             FileGet(6, temp5, vloc + 20)
@@ -176,7 +176,7 @@ Public Class BusinessRevenue
             ExpenseDescription = "                    "
             FileGet(6, ExpenseDescription, vloc, False)
             If bquarter = 2 Then
-                ListBox1.Items.Add(ExpenseDescription)
+                ListBox1.Items.Add(ExpenseDescription.Trim)
                 l_expense.Items.Add(ExpenseDescription.Trim)
             End If
             FileGet(6, temp5, vloc + 20)
@@ -200,7 +200,7 @@ Public Class BusinessRevenue
             ExpenseDescription = "                    "
             FileGet(6, ExpenseDescription, vloc, False)
             If bquarter = 3 Then
-                ListBox1.Items.Add(ExpenseDescription)
+                ListBox1.Items.Add(ExpenseDescription.Trim)
                 l_expense.Items.Add(ExpenseDescription.Trim)
             End If
             FileGet(6, temp5, vloc + 20)
@@ -224,7 +224,7 @@ Public Class BusinessRevenue
             ExpenseDescription = "                    "
             FileGet(6, ExpenseDescription, vloc, False)
             If bquarter = 4 Then
-                ListBox1.Items.Add(ExpenseDescription)
+                ListBox1.Items.Add(ExpenseDescription.Trim)
                 l_expense.Items.Add(ExpenseDescription.Trim)
             End If
             FileGet(6, temp5, vloc + 20)
@@ -496,7 +496,7 @@ Public Class BusinessRevenue
 
             ExpenseDescription = "                    "
             FileGet(6, ExpenseDescription, vloc, False)
-            ListBox1.Items.Add(ExpenseDescription)
+            ListBox1.Items.Add(ExpenseDescription.Trim)
             l_expense.Items.Add(ExpenseDescription.Trim)
             FileGet(6, temp5, vloc + 20)
             temp2 = temp2 + temp5
@@ -590,9 +590,14 @@ Public Class BusinessRevenue
         t_TotalProfits.Text = FormatCurrency(t_TotalProfits.Text)
         t_TotalSales.Text = FormatCurrency(t_TotalSales.Text)
 
-        ' Reset edit mode and hide Edit, because the selected record no longer exists.
+        ' Reset edit mode and hide Edit, because the selected record no longer exists, and unlock
+        ' the quarter choice that b_Edit_Click disabled.
         b_Edit.Enabled = True
         b_Edit.Visible = False
+        r_q1.Enabled = True
+        r_q2.Enabled = True
+        r_q3.Enabled = True
+        r_q4.Enabled = True
         t_AddExp.Text = ""
         t_ExpDesc.Text = ""
 
@@ -635,10 +640,10 @@ Public Class BusinessRevenue
 
         searchstring = l_expense.Text
 
-        ' FindString matches case-insensitively on a prefix and returns the first hit. When one
-        ' description starts with another, the earlier one in file order is selected. If nothing
-        ' matches, ListBox1 keeps its previous selection.
-        founditem = ListBox1.FindString(searchstring) 'see if the search string is found in any items
+        ' FindStringExact matches the whole description, ignoring case, so a description that
+        ' starts another one maps to its own slot. If nothing matches, ListBox1 keeps its previous
+        ' selection.
+        founditem = ListBox1.FindStringExact(searchstring) 'see if the search string is found in any items
         If Not (founditem = ListBox1.NoMatches) Then
             ListBox1.SetSelected(founditem, True)
         End If
@@ -695,7 +700,11 @@ Public Class BusinessRevenue
             vloc = 6350
         End If
 
-        ' This needs numeric text. t_AddExp_LostFocus only warns and leaves the text as entered.
+        ' t_AddExp_LostFocus only warns and leaves the text as entered, so it is refused here.
+        If Not IsNumeric(t_AddExp.Text) Then
+            MsgBox("You must enter a numeric amount only for the expense.")
+            Exit Sub
+        End If
         expenseamount = t_AddExp.Text 'convert to number to allow adding to proper location on disk
 
         ' A disabled Edit button is the edit-mode flag set by b_Edit_Click. If it is enabled, the
@@ -715,20 +724,25 @@ Public Class BusinessRevenue
             'we are adding a new expense here. Saving will occur at the end of this sub
             'first see if expense already exists
             searchstring = t_ExpDesc.Text 'the default for searching turned out to be ok
-            ' Duplicates are found by FindString's prefix match, so a new description that is the
-            ' start of an existing one, ignoring case, is also refused.
-            highchecknum = ListBox1.FindString(searchstring)
+            ' Duplicates are found by FindStringExact, so only the same description, ignoring case,
+            ' is refused.
+            highchecknum = ListBox1.FindStringExact(searchstring.Trim)
             If Not (highchecknum = ListBox1.NoMatches) Then
                 MsgBox("You are attempting to enter an expense that already exists. Please change the name or edit the existing expense.")
                 Exit Sub
             End If
             'increase expense num
             FileGet(6, Expenses, vloc - 10) 'get # expenses 
+            If Expenses = 50 Then
+                MsgBox("This quarter already holds 50 expenses, all it has room for. Please edit or remove one first.")
+                Exit Sub
+            End If
             Expenses = Expenses + 1 'add 1
             FilePut(6, Expenses, vloc - 10) 'save new expense # data to disk
             ' Append after the last record. Example: Q2 with 3 records raises the count to 4, puts
             ' the slot at 2330 + 3 * 40 = 2450 and the amount at 2470. Each quarter has room for
-            ' 50 slots (2000 bytes) before the next quarter's count, which is 2320 for Q1.
+            ' 50 slots (2000 bytes) before the next quarter's count, which is 2320 for Q1, so a
+            ' full quarter takes no more.
             vloc = vloc + ((Expenses - 1) * 40)
             FilePut(6, "                    ", vloc, False) 'erase descrip
             FilePut(6, t_ExpDesc.Text.Trim, vloc, False) 'descrip
@@ -756,7 +770,7 @@ Public Class BusinessRevenue
             FileGet(6, ExpenseDescription, vloc, False)
             ' ListBox1 gets every slot, blank or not, so its indexes stay equal to slot numbers.
             ' Only non-blank slots go into l_expense and the sum.
-            ListBox1.Items.Add(ExpenseDescription)
+            ListBox1.Items.Add(ExpenseDescription.Trim)
             If Not (ExpenseDescription.Trim = "") Then
                 l_expense.Items.Add(ExpenseDescription.Trim)
                 FileGet(6, temp5, vloc + 20)
@@ -879,7 +893,9 @@ Public Class BusinessRevenue
     Private Sub b_Edit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_Edit.Click
 
         ' b_ok_Click reads the disabled Edit button as the signal to overwrite instead of append.
-        ' The quarter radios are locked so the target quarter cannot change before OK.
+        ' The quarter radios are locked so the target quarter cannot change before OK. With no
+        ' expense selected (a quarter was picked since) there is no slot to overwrite.
+        If l_expense.SelectedIndex = -1 Then Exit Sub
         b_Edit.Enabled = False
 
         r_q1.Enabled = False

@@ -35,9 +35,9 @@ Public Class InventoryWarning
             hiddenbox.SelectedIndex = hiddenbox.SelectedIndex + 1
         End While
         searchstring = ListBox1.Text.Trim
-        ' FindString matches the first item starting with this text, ignoring case; -1 leaves
-        ' everything unchanged.
-        j = inventory.l_item.FindString(searchstring)
+        ' FindStringExact matches the whole padded description, ignoring case, so an item whose
+        ' name starts another one is not taken for it; -1 leaves everything unchanged.
+        j = inventory.l_item.FindStringExact(ListBox1.Text)
 
         If j <> -1 Then
             inventory.l_item.SetSelected(j, True)

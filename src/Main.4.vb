@@ -184,7 +184,7 @@ Partial Public Class Main
                 Exit Sub
             End If
         End If
-        If sc3Date <> " #12/30/1899#" And sc3Date <= Date.Now Then
+        If sc3Date <> "#12/30/1899#" And sc3Date <= Date.Now Then
             If sc3Date.AddSeconds(sc3Time) <= Date.Now Then
                 stemp1 = 3
                 ScheduleNotice.l_date.Text = sc3Date

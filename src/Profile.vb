@@ -108,13 +108,15 @@ Public Class profile
     Private Sub profile_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' If no saved logo exists, the designer's default image is written to logo.jpg so later
         ' loads from that path have a file to read.
+        ' The saved logo is read into memory, so the file is not held open and Ok can replace it.
         If File.Exists(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\AutoInvoice Accountant\logo.jpg") Then
-            p_logo.Image = Image.FromFile(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\AutoInvoice Accountant\logo.jpg")
+            p_logo.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\AutoInvoice Accountant\logo.jpg")))
         Else
             p_logo.Image.Save(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\AutoInvoice Accountant\logo.jpg")
         End If
 
-        b_cancel.Enabled = True
+        ' The first profile, opened over the first login, cannot be cancelled.
+        b_cancel.Enabled = Not login.Visible
         'prepare form fields with saved data
         load_data_dat()
         t_company_name.Text = cname.Trim()
@@ -168,7 +170,7 @@ Public Class profile
                 Main.Label1.Text = cname
 
                 If receipt.Created Then
-                    receipt.p_logo.Image = Image.FromFile(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\AutoInvoice Accountant\logo.jpg")
+                    receipt.p_logo.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\AutoInvoice Accountant\logo.jpg")))
                 End If
 
                 If envelope.Created Then
@@ -185,7 +187,7 @@ Public Class profile
                     newinvoice.l_from1.Text = caddr1.Trim()
                     newinvoice.l_from2.Text = caddr2.Trim()
                     newinvoice.l_from3.Text = cphone.Trim()
-                    newinvoice.p_logo.Image = Image.FromFile(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\AutoInvoice Accountant\logo.jpg")
+                    newinvoice.p_logo.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\AutoInvoice Accountant\logo.jpg")))
                 End If
 
                 If clients.Created And emailer.Created = False Then
@@ -193,7 +195,7 @@ Public Class profile
                 End If
 
                 If emailer.Created Then
-                    emailer.p_logo.Image = Image.FromFile(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\AutoInvoice Accountant\logo.jpg")
+                    emailer.p_logo.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\AutoInvoice Accountant\logo.jpg")))
                     emailer.Show()
                 End If
 
@@ -202,9 +204,13 @@ Public Class profile
                 '-----------END LOAD PROFILE AGAIN ------------------
             End Try
             Dim LImg As Image
-            ' The image is rebuilt from the stream kept by PictureBox1_Click.
+            ' The image is rebuilt from the stream kept by PictureBox1_Click, read again from its
+            ' start; the chosen file is then let go.
+            myStream.Position = 0
             LImg = DirectCast(Image.FromStream(myStream), Image)
             LImg.Save(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\AutoInvoice Accountant\logo.jpg")
+            LImg.Dispose()
+            myStream.Close()
         End If
 
         cname = t_company_name.Text
@@ -220,7 +226,7 @@ Public Class profile
 
         ' Each form is refreshed only if it has been created, so a closed form is never touched.
         If receipt.Created Then
-            receipt.p_logo.Image = Image.FromFile(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\AutoInvoice Accountant\logo.jpg")
+            receipt.p_logo.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\AutoInvoice Accountant\logo.jpg")))
         End If
 
         If envelope.Created Then
@@ -237,7 +243,7 @@ Public Class profile
             newinvoice.l_from1.Text = caddr1.Trim()
             newinvoice.l_from2.Text = caddr2.Trim()
             newinvoice.l_from3.Text = cphone.Trim()
-            newinvoice.p_logo.Image = Image.FromFile(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\AutoInvoice Accountant\logo.jpg")
+            newinvoice.p_logo.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\AutoInvoice Accountant\logo.jpg")))
         End If
 
         ' Clients is shown again only when the e-mail form is not open, because the e-mail form is
@@ -247,7 +253,7 @@ Public Class profile
         End If
 
         If emailer.Created Then
-            emailer.p_logo.Image = Image.FromFile(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\AutoInvoice Accountant\logo.jpg")
+            emailer.p_logo.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\AutoInvoice Accountant\logo.jpg")))
             emailer.Show()
         End If
 

@@ -63,9 +63,9 @@ Public Class receipt
         If l_email.Text <> "" Then
             l_email.Text = cemail
         End If
-        ' Image.FromFile throws if logo.jpg is missing and keeps the file locked while the image
-        ' is in use.
-        p_logo.Image = Image.FromFile(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\AutoInvoice Accountant\logo.jpg")
+        ' The logo is read into memory, so the profile can replace the file while this form is
+        ' open; without logo.jpg the designer's picture stays.
+        If File.Exists(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\AutoInvoice Accountant\logo.jpg") Then p_logo.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\AutoInvoice Accountant\logo.jpg")))
     End Sub
     Private Sub receipt_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         ' The status only shows Registered when both flags are set.
@@ -135,6 +135,10 @@ Public Class receipt
         ' envelope question is asked either way.
         If PageSetupDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             PrintReceipt.PrinterSettings = PageSetupDialog1.PrinterSettings
+            ' PrintForm prints with its printer settings' page layout: the page setup's choice goes there.
+            PrintReceipt.PrinterSettings.DefaultPageSettings.Landscape = PageSetupDialog1.PageSettings.Landscape
+            PrintReceipt.PrinterSettings.DefaultPageSettings.Margins = PageSetupDialog1.PageSettings.Margins
+            PrintReceipt.PrinterSettings.DefaultPageSettings.PaperSize = PageSetupDialog1.PageSettings.PaperSize
             If PrintReceipt.PrinterSettings.IsValid Then
                 PrintReceipt.Print()
             End If
@@ -182,7 +186,9 @@ Public Class receipt
         brt = New Bitmap(Me.Width, Me.Height, System.Drawing.Imaging.PixelFormat.Format32bppArgb)
         grt = Graphics.FromImage(brt)
         grt.CopyFromScreen(Me.Location.X, Me.Location.Y, 0, 0, Me.Size, CopyPixelOperation.SourceCopy)
-        brt.Save(System.IO.Path.Combine(System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "AutoInvoice Accountant\AAReceipt.jpg"))
+        brt.Save(System.IO.Path.Combine(System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "AutoInvoice Accountant\AAReceipt.jpg"), Imaging.ImageFormat.Jpeg)
+        grt.Dispose()
+        brt.Dispose()
         Dim emailmessage As New Net.Mail.MailMessage
         Dim emailmessage2 As New Net.Mail.MailMessage(New Net.Mail.MailAddress(cemail.Trim), New Net.Mail.MailAddress(clemail.Trim))
         With emailmessage
@@ -191,7 +197,7 @@ Public Class receipt
             .From = New Net.Mail.MailAddress(cemail.Trim)
 
             .Attachments.Add(New Net.Mail.Attachment(System.IO.Path.Combine(System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "AutoInvoice Accountant\AAReceipt.jpg")))
-            .Subject = "Testing"
+            .Subject = "Receipt from " & cname.Trim
             .Body = "This receipt was sent from " & cemail.Trim & " Please print or save it for your records."
             .Body.Insert(0, "AAInvoice.jpg")
         End With
@@ -208,8 +214,17 @@ Public Class receipt
             SendingMail.Close()
             MsgBox("The receipt was emailed successfully.")
         Catch ex As Exception
+            ' The receipt comes back as it was, to be printed, e-mailed again or cancelled.
+            SendingMail.Close()
+            b_print.Visible = True
+            b_cancel.Visible = True
+            b_email.Visible = True
+            StatusStrip1.Visible = True
             MsgBox("There was an error attempting to send the email. Please be sure the company email address and client email address are correct. If they are correct, please contact tech support for assistance.")
             Exit Sub
+        Finally
+            ' The message lets go of the attached picture, so the next receipt can be saved there.
+            emailmessage.Dispose()
         End Try
         ' When erprints is set, a successful send also prints the receipt through the same page
         ' setup steps as the Print button.
@@ -217,6 +232,10 @@ Public Class receipt
             PageSetupDialog1.Document = PrintDocument1
             If PageSetupDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 PrintReceipt.PrinterSettings = PageSetupDialog1.PrinterSettings
+                ' PrintForm prints with its printer settings' page layout: the page setup's choice goes there.
+                PrintReceipt.PrinterSettings.DefaultPageSettings.Landscape = PageSetupDialog1.PageSettings.Landscape
+                PrintReceipt.PrinterSettings.DefaultPageSettings.Margins = PageSetupDialog1.PageSettings.Margins
+                PrintReceipt.PrinterSettings.DefaultPageSettings.PaperSize = PageSetupDialog1.PageSettings.PaperSize
                 If PrintReceipt.PrinterSettings.IsValid Then
                     PrintReceipt.Print()
                 End If

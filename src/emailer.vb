@@ -161,51 +161,54 @@ Public Class emailer
         b_send.Enabled = False
         Dim SmtpMail As SmtpClient 'to use smtp
         Dim MyMessage As New MailMessage
-        Dim clientMessages As New MailMessage(New MailAddress(cemail.Trim), New MailAddress(clemail.Trim))
-
-        With MyMessage
-            temp = 0
-
-            ' ListBox1 is visible only while c_EmailGroup is checked. This chooses between the
-            ' group list and the single client in clemail.
-            If ListBox1.Visible Then
-                Do While temp <> ListBox1.Items.Count
-                    ' Each entry is selected in turn to read it. Every address goes into the To
-                    ' line of one message, so recipients see each other's addresses.
-                    ListBox1.SelectedIndex = temp
-                    temp += 1
-                    .To.Add(ListBox1.SelectedItem)
-                Loop
-            Else
-                .To.Add(clemail.Trim)
-            End If
-
-            'choose who message is from and who it is to
-            .From = (New MailAddress(cemail.Trim))
-
-            If c_SendLogo.Checked Then
-                'send logo
-                .Attachments.Add(New System.Net.Mail.Attachment(System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\AutoInvoice Accountant\logo.jpg"))
-            End If
-            .Subject = ("Message from " & cname)
-            .Body = ("This email was generated from " & cname & Environment.NewLine & cemail & Environment.NewLine & Environment.NewLine & RichTextBox1.Text.Trim) 'add email text
-            If c_SendLogo.Checked Then
-                .Body.Insert(0, "logo.jpg")
-            End If
-        End With
-        'smtp SERVER
-        SmtpMail = New SmtpClient(EMLsmtp.Trim)
-        SmtpMail.EnableSsl = True
-        SmtpMail.Port = EMLport 'why? idk but gmail uses it
-
-        SmtpMail.Credentials = New NetworkCredential(EMLusername.Trim, EMLpassword.Trim)
-        ' Refresh paints the sending window before Send blocks the UI thread.
-        SendingMail.Show()
-        SendingMail.Refresh()
-
-        'SMTP logic
-        MsgBox(EMLsmtp.Trim & EMLport & EMLusername.Trim)
+        ' The message is built inside the handler as well: a blank or wrong address, or a missing
+        ' logo.jpg, ends in the error message below instead of stopping the program.
         Try
+            With MyMessage
+                temp = 0
+
+                ' ListBox1 is visible only while c_EmailGroup is checked. This chooses between the
+                ' group list and the single client in clemail.
+                If ListBox1.Visible Then
+                    Do While temp <> ListBox1.Items.Count
+                        ' Each entry is selected in turn to read it. Every address goes into the To
+                        ' line of one message, so recipients see each other's addresses.
+                        ListBox1.SelectedIndex = temp
+                        temp += 1
+                        .To.Add(ListBox1.SelectedItem)
+                    Loop
+                Else
+                    ' A message to the one client alone, which needs that client's address; a group
+                    ' send does not read clemail.
+                    Dim clientMessages As New MailMessage(New MailAddress(cemail.Trim), New MailAddress(clemail.Trim))
+                    .To.Add(clemail.Trim)
+                End If
+
+                'choose who message is from and who it is to
+                .From = (New MailAddress(cemail.Trim))
+
+                If c_SendLogo.Checked Then
+                    'send logo
+                    .Attachments.Add(New System.Net.Mail.Attachment(System.Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\AutoInvoice Accountant\logo.jpg"))
+                End If
+                .Subject = ("Message from " & cname)
+                .Body = ("This email was generated from " & cname & Environment.NewLine & cemail & Environment.NewLine & Environment.NewLine & RichTextBox1.Text.Trim) 'add email text
+                If c_SendLogo.Checked Then
+                    .Body.Insert(0, "logo.jpg")
+                End If
+            End With
+            'smtp SERVER
+            SmtpMail = New SmtpClient(EMLsmtp.Trim)
+            SmtpMail.EnableSsl = True
+            SmtpMail.Port = EMLport 'why? idk but gmail uses it
+
+            SmtpMail.Credentials = New NetworkCredential(EMLusername.Trim, EMLpassword.Trim)
+            ' Refresh paints the sending window before Send blocks the UI thread.
+            SendingMail.Show()
+            SendingMail.Refresh()
+
+            'SMTP logic
+            MsgBox(EMLsmtp.Trim & EMLport & EMLusername.Trim)
             ' Any send failure shows one message and returns to the clients screen without
             ' retrying.
             SmtpMail.Send(MyMessage)
@@ -218,6 +221,10 @@ Public Class emailer
             clients.Show()
             Me.Close()
             Exit Sub
+        Finally
+            ' The message lets go of the attached logo file, and the client of its connection.
+            MyMessage.Dispose()
+            If SmtpMail IsNot Nothing Then SmtpMail.Dispose()
         End Try
 
 

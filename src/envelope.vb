@@ -25,6 +25,10 @@ Public Class envelope
         If PageSetupDialog1.ShowDialog = System.Windows.Forms.DialogResult.OK Then
 
             PrintEnvelope.PrinterSettings = PageSetupDialog1.PrinterSettings
+            ' PrintForm prints with its printer settings' page layout: the page setup's choice goes there.
+            PrintEnvelope.PrinterSettings.DefaultPageSettings.Landscape = PageSetupDialog1.PageSettings.Landscape
+            PrintEnvelope.PrinterSettings.DefaultPageSettings.Margins = PageSetupDialog1.PageSettings.Margins
+            PrintEnvelope.PrinterSettings.DefaultPageSettings.PaperSize = PageSetupDialog1.PageSettings.PaperSize
             If PrintEnvelope.PrinterSettings.IsValid Then
 
                 PrintEnvelope.Print()

@@ -384,8 +384,9 @@ Public Class inventory
 
             tempitem = t_description.Text
 
-            'first we must check if this entity already exists
-            index = ListBox1.FindString(tempitem)
+            'first we must check if this entity already exists (the whole 40-character
+            ' description; a name that only starts an existing one is a new item)
+            index = ListBox1.FindStringExact(tempitem.PadRight(40))
             If index <> -1 Then
                 MsgBox("It appears that you already have an item named " & tempitem & " in your inventory. You must either change the name or simply edit that item.")
                 t_description.Focus()
@@ -629,8 +630,9 @@ Public Class inventory
     Private Sub t_cost_per_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles t_cost_per.TextChanged
 
         ' Runs the same profit sum from the cost side, so changing either field refreshes the
-        ' figure.
-        If t_cost_per.Text = "" Or t_unit_price.Text = "" Then
+        ' figure. A cost that is not numeric is refused even while the price is empty, since the
+        ' price handler reads the cost.
+        If t_cost_per.Text = "" Or (t_unit_price.Text = "" And IsNumeric(t_cost_per.Text)) Then
             Exit Sub
         End If
 

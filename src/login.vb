@@ -90,8 +90,9 @@ Public Class login
         Main.l_cusername.Text = empfname.Trim()
         Main.Label2.Text = "Thank you for trying our software. You will not see this message again so please read it. This version is a work in progress. There will be many upgrades over the next several years, so please check our website periodically for fixes and updates. If you find an error or problem, please let us know immediately via our website. Though we've tested this program for weeks, there could still be bugs or problems we have not found."
         Main.Label2.ForeColor = Color.DarkRed
-        profile.ShowDialog()
+        ' The first profile is not to be cancelled; profile_Load keeps Cancel off while this form is up.
         profile.b_cancel.Enabled = False
+        profile.ShowDialog()
         Me.Close()
     End Sub
 

@@ -884,9 +884,9 @@ Partial Public Class Main
                 FilePut(6, TotalRefundsQ3, 230)
                 FilePut(6, TotalRefundsQ4, 240)
                 FilePut(6, Q1InvExpenses, 250)
-                FilePut(6, Q2InvExpenses, 250)
-                FilePut(6, Q3InvExpenses, 250)
-                FilePut(6, Q4InvExpenses, 250)
+                FilePut(6, Q2InvExpenses, 260)
+                FilePut(6, Q3InvExpenses, 270)
+                FilePut(6, Q4InvExpenses, 280)
                 'Store Expense Data
                 Expenses = 0
                 ' Same 20-space width as on first run. Each entry's amount still has to start

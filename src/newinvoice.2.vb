@@ -83,16 +83,16 @@ Partial Public Class newinvoice
 
             Label10.Text = "Tax " & taxes & "%"
 
-            ' Image.FromFile throws if logo.jpg is missing and keeps the file locked while the
-            ' image is in use.
-            p_logo.Image = Image.FromFile(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) + "\AutoInvoice Accountant\logo.jpg")
+            ' The logo is read into memory, so the profile can replace the file while this form
+            ' is open; without logo.jpg the designer's picture stays.
+            If IO.File.Exists(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) + "\AutoInvoice Accountant\logo.jpg") Then p_logo.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) + "\AutoInvoice Accountant\logo.jpg")))
         End If
     End Sub
 
     Private Sub b_print_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_print.Click
-        ' l_from1 shows the first address line from the profile, so blank means no company data
-        ' has been entered.
-        If l_from1.Text = "" Then
+        ' l_from1 shows the first address line from the profile, padded, so blank means no
+        ' company data has been entered.
+        If l_from1.Text.Trim = "" Then
             MsgBox("An administrator must enter your company name before you can proceed. To do so, click inside the 'ship from' box.", MsgBoxStyle.Information, "Missing from data")
             Exit Sub
         End If
@@ -136,6 +136,10 @@ Partial Public Class newinvoice
         ' the method here.
         If PageSetupDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             PrintInvoice.PrinterSettings = PageSetupDialog1.PrinterSettings
+            ' PrintForm prints with its printer settings' page layout: the page setup's choice goes there.
+            PrintInvoice.PrinterSettings.DefaultPageSettings.Landscape = PageSetupDialog1.PageSettings.Landscape
+            PrintInvoice.PrinterSettings.DefaultPageSettings.Margins = PageSetupDialog1.PageSettings.Margins
+            PrintInvoice.PrinterSettings.DefaultPageSettings.PaperSize = PageSetupDialog1.PageSettings.PaperSize
             If PrintInvoice.PrinterSettings.IsValid Then
 
                 temp1 = 0

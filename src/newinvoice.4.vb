@@ -7,7 +7,7 @@ Partial Public Class newinvoice
 
     Private Sub b_email_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_email.Click
 
-        If l_from1.Text = "" Then 'Check to see if enough data exists on the invoice that should exist before emailing.
+        If l_from1.Text.Trim = "" Then 'Check to see if enough data exists on the invoice that should exist before emailing.
 
             MsgBox("An administrator must enter your company name before you can proceed. To do so, click inside the 'ship from' box.", MsgBoxStyle.Information, "Missing from data")
             Exit Sub
@@ -57,7 +57,9 @@ Partial Public Class newinvoice
         ' CopyFromScreen copies whatever pixels are on screen at the form's outer corner, title
         ' bar and border included, so any window over the form lands in the picture too.
         ccg.CopyFromScreen(Me.Location.X, Me.Location.Y, 0, 0, Me.Size, CopyPixelOperation.SourceCopy)
-        mybmp.Save(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "AutoInvoice Accountant\AIA_Invoice.jpg"))
+        mybmp.Save(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "AutoInvoice Accountant\AIA_Invoice.jpg"), Imaging.ImageFormat.Jpeg)
+        ccg.Dispose()
+        mybmp.Dispose()
 
 
         'email------------------ Email Invoice-----------------------------
@@ -73,7 +75,7 @@ Partial Public Class newinvoice
             .To.Add(clemail) 'new address required for the "to", the client
             .From = New MailAddress(cemail.Trim) 'new address required for the "from", This is how the invoice will show you who sent it.
             .Attachments.Add(New Net.Mail.Attachment(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "AutoInvoice Accountant\AIA_Invoice.jpg")))
-            .Subject = "Testing"
+            .Subject = "Invoice from " & cname.Trim
             .Body = "This invoice was sent from " & cemail.Trim & " Please print or save it for your records."
             .Body.Insert(0, "AAInvoice.jpg")
         End With
@@ -104,10 +106,20 @@ Partial Public Class newinvoice
             ' stock and books untouched.
             response = MsgBox("There was an error attempting to send the email. Please be sure the company email address and client email address are correct. If they are correct, please contact tech support for assistance. Would you like to save this invoice without e-mailing or cancel?", MsgBoxStyle.Exclamation + MsgBoxStyle.YesNo, "Error emailing. Save and continue anyhow?")
             If response = MsgBoxResult.No Then
+                ' The invoice comes back as it was, to be e-mailed again, printed or cancelled.
+                l_change_them.Visible = True
+                b_help.Visible = True
+                b_email.Visible = True
+                b_print.Visible = True
+                b_SaveOnly.Visible = Not oldinvoice
+                b_cancel.Visible = True
+                Info.Visible = True
                 Exit Sub
             End If
 
-
+        Finally
+            ' The message lets go of the attached picture, so the next invoice can be saved there.
+            mail.Dispose()
         End Try
 
         'only do the rest of this if its a NEW invoice, not a saved one
@@ -492,6 +504,10 @@ Partial Public Class newinvoice
             If (PageSetupDialog1.ShowDialog() = DialogResult.OK) Then
 
                 PrintInvoice.PrinterSettings = PageSetupDialog1.PrinterSettings
+                ' PrintForm prints with its printer settings' page layout: the page setup's choice goes there.
+                PrintInvoice.PrinterSettings.DefaultPageSettings.Landscape = PageSetupDialog1.PageSettings.Landscape
+                PrintInvoice.PrinterSettings.DefaultPageSettings.Margins = PageSetupDialog1.PageSettings.Margins
+                PrintInvoice.PrinterSettings.DefaultPageSettings.PaperSize = PageSetupDialog1.PageSettings.PaperSize
 
                 If (PrintInvoice.PrinterSettings.IsValid) Then
 

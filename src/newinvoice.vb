@@ -33,7 +33,7 @@ Partial Public Class newinvoice
         FilePut(4, "          ", vloc, False)
         FilePut(4, inv_po, vloc, False)
         vloc = vloc + 10
-        FilePut(4, "          ", vloc, False)
+        FilePut(4, "                    ", vloc, False)
         FilePut(4, inv_terms, vloc, False)
         ' The terms slot advances by 20 bytes, while every other header slot advances by 10.
         ' Readers of this file depend on these exact offsets.
@@ -47,6 +47,7 @@ Partial Public Class newinvoice
         FilePut(4, "          ", vloc, False)
         FilePut(4, inv_opt4, vloc, False)
         vloc = vloc + 10
+        FilePut(4, "          ", vloc, False)
         FilePut(4, TheUser, vloc, False)
         vloc = vloc + 10
         FilePut(4, "          ", vloc, False)

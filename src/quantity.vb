@@ -24,12 +24,11 @@ Public Class quantity
         If Not IsNumeric(Me.t_quantity.Text) Then
             MsgBox("The quantity you have entered is invalid. You must enter a numeric amount from 1 to 32767.", 48, "Invalid")
         Else
-            ' CInt rounds to the nearest whole number, with halves going to the even one: "2.5"
-            ' becomes 2, "3.5" becomes 4 and "0.4" becomes 0, which the next test rejects.
-            Dim entered_quantity As Integer = CInt(Me.t_quantity.Text)
-            ' The range test uses the rounded entered_quantity. The stock test and the label write
-            ' below use the text as typed.
-            If entered_quantity > 32767 Or entered_quantity < 1 Then
+            ' A Double holds any numeric text, however large, for the range test.
+            Dim entered_quantity As Double = CDbl(Me.t_quantity.Text)
+            ' Only whole numbers from 1 to 32767 pass, so the stock test and the label write below
+            ' can use the text as typed: "2.5" and "0.4" are refused.
+            If entered_quantity > 32767 Or entered_quantity < 1 Or entered_quantity <> Int(entered_quantity) Then
                 MsgBox("The quantity you have entered is invalid. You must enter a numeric amount from 1 to 32767. " & _
                 "If you have a need to sell large quantities of items you will probably want to re-define your inventory items to sell them by box, crate, or pallet.", 48, "Invalid")
             Else

@@ -184,8 +184,8 @@ Public Class search_inv
                 End If
 
                 ' Stock check against the count read from the file. On a shortage, the line's
-                ' fields are cleared so nothing half-entered stays on the invoice, and the window
-                ' stays open.
+                ' fields are cleared so nothing half-entered stays on the invoice, the invoice total
+                ' is worked out again, and the window stays open.
                 If iquant < newinvoice.l_q1.Text Then
                     MsgBox("You have an insufficient number of " & desc.Trim & ". You currently have " & iquant & " available. You must first add to the number of these items in inventory before you can continue this order. The selected item was NOT added to your invoice.", MsgBoxStyle.Exclamation, "Insufficient supply of items")
                     newinvoice.l_q1.Text = ""
@@ -194,6 +194,7 @@ Public Class search_inv
                     newinvoice.l_p1.Text = ""
                     newinvoice.l_t1.Text = ""
                     newinvoice.l_total1.Text = ""
+                    newinvoice.calc_new_total()
                     Exit Sub
                 Else
                     ' Line total is tax plus price times quantity. With the numbers above, that is
@@ -234,6 +235,8 @@ Public Class search_inv
                     newinvoice.l_d2.Text = ""
                     newinvoice.l_p2.Text = ""
                     newinvoice.l_t2.Text = ""
+                    newinvoice.l_total2.Text = ""
+                    newinvoice.calc_new_total()
                     Exit Sub
                 Else
                     subtotal = tempitem1total + price * itemquantity
@@ -271,6 +274,8 @@ Public Class search_inv
                     newinvoice.l_d3.Text = ""
                     newinvoice.l_p3.Text = ""
                     newinvoice.l_t3.Text = ""
+                    newinvoice.l_total3.Text = ""
+                    newinvoice.calc_new_total()
                     Exit Sub
                 Else
                     subtotal = tempitem1total + price * itemquantity
@@ -308,6 +313,8 @@ Public Class search_inv
                     newinvoice.l_d4.Text = ""
                     newinvoice.l_p4.Text = ""
                     newinvoice.l_t4.Text = ""
+                    newinvoice.l_total4.Text = ""
+                    newinvoice.calc_new_total()
                     Exit Sub
                 Else
                     subtotal = tempitem1total + price * itemquantity
@@ -345,6 +352,8 @@ Public Class search_inv
                     newinvoice.l_d5.Text = ""
                     newinvoice.l_p5.Text = ""
                     newinvoice.l_t5.Text = ""
+                    newinvoice.l_total5.Text = ""
+                    newinvoice.calc_new_total()
                     Exit Sub
                 Else
                     subtotal = tempitem1total + price * itemquantity
@@ -382,6 +391,8 @@ Public Class search_inv
                     newinvoice.l_d6.Text = ""
                     newinvoice.l_p6.Text = ""
                     newinvoice.l_t6.Text = ""
+                    newinvoice.l_total6.Text = ""
+                    newinvoice.calc_new_total()
                     Exit Sub
                 Else
                     subtotal = tempitem1total + price * itemquantity
@@ -419,6 +430,8 @@ Public Class search_inv
                     newinvoice.l_d7.Text = ""
                     newinvoice.l_p7.Text = ""
                     newinvoice.l_t7.Text = ""
+                    newinvoice.l_total7.Text = ""
+                    newinvoice.calc_new_total()
                     Exit Sub
                 Else
                     subtotal = tempitem1total + price * itemquantity
@@ -456,6 +469,8 @@ Public Class search_inv
                     newinvoice.l_d8.Text = ""
                     newinvoice.l_p8.Text = ""
                     newinvoice.l_t8.Text = ""
+                    newinvoice.l_total8.Text = ""
+                    newinvoice.calc_new_total()
                     Exit Sub
                 Else
                     subtotal = tempitem1total + price * itemquantity
@@ -493,7 +508,12 @@ Public Class search_inv
                     newinvoice.l_d9.Text = ""
                     newinvoice.l_p9.Text = ""
                     newinvoice.l_t9.Text = ""
+                    newinvoice.calc_new_total()
                     Exit Sub
+                Else
+                    ' Row 9 has no total label of its own: its price and tax go into the invoice
+                    ' total in l_total9.
+                    newinvoice.calc_new_total()
                 End If
             End If
             ' Closes only after the item has passed the duplicate and stock checks for the chosen

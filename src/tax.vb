@@ -16,8 +16,8 @@ Public Class tax
             End If
             taxable = True
         End If
-        If Not IsNumeric(t_tax.Text) Then
-            ' Only the upper bound of 99 is checked. The designer limits the text to 5 characters.
+        If Not IsNumeric(t_tax.Text) OrElse CDec(t_tax.Text) < 0 Then
+            ' The designer limits the text to 5 characters; the rate must be from 0 to 99.
             MsgBox("The tax amount you've entered is invalid. It must be numeric value from 0.xx to 99.", MsgBoxStyle.Exclamation, "Invalid tax")
             Exit Sub
         End If

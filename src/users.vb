@@ -74,10 +74,32 @@ Public Class users
 
     Private Sub b_remove_user_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_remove_user.Click
         Dim temp3 As Short
+        ' The last administrator stays, as when editing.
+        FileGet(5, temp6, (ListBox1.SelectedIndex * 110) + 90)
+        If temp6 = True Then
+            FileGet(5, numusers, 10)
+            temp = 0
+            temp1 = 0
+            While (temp) <> (numusers)
+                vloc = (temp * 110) + 90
+                temp = temp + 1
+                FileGet(5, temp6, vloc)
+                If temp6 = True Then temp1 = temp1 + 1
+            End While
+            If temp1 < 2 Then
+                MsgBox("You would appear to be the only administrator at this time. There must always be at least 1 administrator!.")
+                Exit Sub
+            End If
+        End If
         temp3 = MsgBox("Are you sure you want to terminate this user's program access? Clicking yes will delete all information on this user.", 36, "Delete user access and information?")
         If temp3 = 6 Then
+            ' Name, user name and password are blanked and the admin flag cleared, so nothing of
+            ' the user is kept and the user no longer counts as an administrator.
             vloc = (ListBox1.SelectedIndex * 110) + 20
             FilePut(5, "          ", vloc)
+            FilePut(5, "                    ", vloc + 30)
+            FilePut(5, "                    ", vloc + 50)
+            FilePut(5, False, vloc + 70)
             l_e_name.Items.Remove(l_e_name.SelectedItem)
             MsgBox("User successfully removed.", 64, "Client removed")
             clear_fields()

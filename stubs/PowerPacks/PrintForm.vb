@@ -1,6 +1,7 @@
 ' Stand-in for the PowerPacks PrintForm component, which is not to be had here. It holds only
 ' the members the program's forms call, and prints the form as it is drawn: the form's client
-' area is copied to a bitmap and sent on one page through a PrintDocument to PrinterSettings.
+' area is copied to a bitmap and sent on one page through a PrintDocument to PrinterSettings, in
+' the page layout of PrinterSettings.DefaultPageSettings.
 Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Drawing.Printing
@@ -36,6 +37,7 @@ Namespace Microsoft.VisualBasic.PowerPacks.Printing
                 End Using
                 Using document As New PrintDocument()
                     document.PrinterSettings = PrinterSettings
+                    document.DefaultPageSettings = PrinterSettings.DefaultPageSettings
                     AddHandler document.PrintPage, Sub(sender As Object, e As PrintPageEventArgs)
                                                        Dim scale As Single = Math.Min(1.0F, Math.Min(e.MarginBounds.Width / image.Width, e.MarginBounds.Height / image.Height))
                                                        e.Graphics.DrawImage(image, e.MarginBounds.X, e.MarginBounds.Y, image.Width * scale, image.Height * scale)
