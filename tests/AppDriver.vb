@@ -252,6 +252,8 @@ Friend Module AppDriver
                                                            l.b_ok.PerformClick()
                                                        End Sub)
         OnForm(Of AutoInvoice_Accountant_2008.profile)(Sub(p)
+                                                             ' The first profile cannot be cancelled.
+                                                             Assert.False(p.b_cancel.Enabled)
                                                              p.t_company_name.Text = "Acme Tools"
                                                              p.t_address1.Text = "1 Main St"
                                                              p.t_address2.Text = "Springfield"

@@ -40,11 +40,14 @@ Public Class ClientTests
                                           c.b_save.PerformClick()
                                           c.t_client_name.Text = ""
                                           c.t_client_name.Text = "bob"
+                                          ' Entered month first, the date is kept in a day-first locale too.
+                                          Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
                                           DoubleClickOn(c.l_business_since)
                                           F.AA_clients_editclientbusiness.t_mm.Text = "03"
-                                          F.AA_clients_editclientbusiness.t_dd.Text = "04"
+                                          F.AA_clients_editclientbusiness.t_dd.Text = "25"
                                           F.AA_clients_editclientbusiness.t_yyyy.Text = "2020"
                                           F.AA_clients_editclientbusiness.b_save.PerformClick()
+                                          Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
                                           DoubleClickOn(c.l_total_client_revenue)
                                           F.AA_clients_editclientrevenue.t_rev.Text = "99.5"
                                           F.AA_clients_editclientrevenue.b_save.PerformClick()
@@ -56,7 +59,7 @@ Public Class ClientTests
                                           c.t_client_name.Text = ""
                                           c.t_client_name.Text = "bob"
                                           Assert.Equal("7 New Rd", c.t_address1.Text.Trim)
-                                          Assert.Equal("You have been doing business with this client since: 3/4/2020", c.l_business_since.Text)
+                                          Assert.Equal("You have been doing business with this client since: 3/25/2020", c.l_business_since.Text)
                                           Assert.Equal("Total revenue from this client to date: 99.50", c.l_total_client_revenue.Text)
                                           c.b_exit.PerformClick()
                                       End Sub)
@@ -136,6 +139,13 @@ Public Class InventoryTests
                        .b_save.PerformClick()
                        WaitSteps()
                        Assert.StartsWith("You must add to or set a value for inventory quantity.", Messages(0))
+                       ' A cost that is not a number is refused while the price is empty too.
+                       .t_unit_price.Text = ""
+                       OnMessage("OK")
+                       .t_cost_per.Text = "x"
+                       WaitSteps()
+                       .t_unit_price.Text = "1"
+                       .t_cost_per.Text = "0.5"
                        .t_add_inventory.Text = "3"
                        .b_save.PerformClick()
                        .b_exit.PerformClick()
@@ -155,6 +165,10 @@ Public Class InventoryTests
                    Assert.Equal("Current quantity: 8", StockOf("Nails"))
                    F.Main.b_inventory.PerformClick()
                    Assert.Empty(F.InventoryWarning.ListBox1.Items)
+                   F.inventory.b_exit.PerformClick()
+                   ' A name that only starts an existing one is a new item.
+                   AddItem("Nail", "N2", "2", "9", warnAt:="0")
+                   Assert.Equal("Current quantity: 9", StockOf("Nail"))
                End Sub)
     End Sub
 End Class
@@ -193,6 +207,13 @@ Public Class InvoiceBuildingTests
                    ' Each row keeps its own tax, whatever was picked or changed last.
                    PickItem(F.newinvoice.l_d2, "Labour")
                    ClickOn(F.newinvoice.l_q1)
+                   ' Only whole quantities from 1 to 32767 are taken.
+                   For Each refused As String In New String() {"2.5", "99999999999"}
+                       F.quantity.t_quantity.Text = refused
+                       OnMessage("OK")
+                       F.quantity.b_ok.PerformClick()
+                       WaitSteps()
+                   Next
                    F.quantity.t_quantity.Text = "3"
                    F.quantity.b_ok.PerformClick()
                    Assert.Equal("$71.80", F.newinvoice.l_total9.Text)
@@ -280,6 +301,40 @@ Public Class InvoiceBuildingTests
                    Assert.Equal("This client is paid in full.", Owes("bob"))
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub AShortStockPickAndRowNineReworkTheInvoiceTotal()
+        RunApp(Sub()
+                   FirstRun()
+                   isreg1 = True
+                   isreg2 = True
+                   AddClient("bob's garage", "bob@garage.test")
+                   For i As Integer = 1 To 9
+                       AddItem("Item " & i, "I" & i, "10", "20")
+                   Next
+                   AddItem("Drill", "D1", "50", "0")
+                   ' Without a saved logo the invoice still opens.
+                   File.Delete(DataFile("logo.jpg"))
+                   StartInvoice("bob", "PO-1")
+                   PickItem(F.newinvoice.l_d1, "Item 1")
+                   PickItem(F.newinvoice.l_d2, "Item 2")
+                   Assert.Equal("$21.20", F.newinvoice.l_total9.Text)
+                   ' A drill out of stock takes row 2's place: the row's old total goes with it.
+                   OnMessage("OK")
+                   PickItem(F.newinvoice.l_d2, "Drill")
+                   WaitSteps()
+                   F.search_inv.b_cancel.PerformClick()
+                   Assert.Equal("$10.60", F.newinvoice.l_total9.Text)
+                   ' Row 9, which has no total of its own, counts in the invoice total.
+                   Dim rows As Label() = {F.newinvoice.l_d2, F.newinvoice.l_d3, F.newinvoice.l_d4, F.newinvoice.l_d5, F.newinvoice.l_d6, F.newinvoice.l_d7, F.newinvoice.l_d8, F.newinvoice.l_d9}
+                   For i As Integer = 2 To 9
+                       PickItem(rows(i - 2), "Item " & i)
+                   Next
+                   Assert.Equal("$95.40", F.newinvoice.l_total9.Text)
+                   F.newinvoice.b_SaveOnly.PerformClick()
+                   Assert.Equal("This client currently owes: $95.40", Owes("bob"))
+               End Sub)
+    End Sub
 End Class
 
 Public Class SettingsTests
@@ -354,9 +409,13 @@ Public Class UserTests
                    LaterStart()
                    Assert.True(F.Main.b_users.Enabled)
                    OnForm(Of users)(Sub(u)
+                                        ' The only administrator cannot be removed either.
+                                        u.t_e_name.Text = "Ann"
+                                        u.b_remove_user.PerformClick()
                                         u.t_e_name.Text = "Bo"
                                         u.b_remove_user.PerformClick()
                                     End Sub)
+                   OnMessage("OK")
                    OnMessage("Yes")
                    OnMessage("OK")
                    F.Main.b_users.PerformClick()
@@ -374,7 +433,10 @@ Public Class UserTests
                                        End Sub)
                    F.Main.b_login.PerformClick()
                    WaitSteps()
+                   Assert.StartsWith("You would appear to be the only administrator", Messages(0))
                End Sub, keepFolder:=True)
+        ' Nothing of the removed user is kept.
+        Assert.DoesNotContain("pw2", Text.Encoding.ASCII.GetString(File.ReadAllBytes(DataFile("users.ccc"))))
     End Sub
 End Class
 
@@ -415,6 +477,68 @@ Public Class RevenueTests
                        .b_remove.PerformClick()
                        WaitSteps()
                        Assert.Empty(.l_expense.Items)
+                   End With
+               End Sub)
+    End Sub
+End Class
+
+Public Class ExpenseTests
+    <Fact>
+    Public Sub AnExpenseIsFoundByItsWholeNameAndEditsStayInTheirQuarterOfFifty()
+        RunApp(Sub()
+                   FirstRun()
+                   F.Main.b_view_company_revenue.PerformClick()
+                   With F.BusinessRevenue
+                       .r_q1.Checked = True
+                       ClickOn(.r_q1)
+                       .t_ExpDesc.Text = "Rental"
+                       .t_AddExp.Text = "100"
+                       .b_ok.PerformClick()
+                       ' A name that starts an existing one is its own expense, found by its own name.
+                       .t_ExpDesc.Text = "Rent"
+                       .t_AddExp.Text = "50"
+                       .b_ok.PerformClick()
+                       .l_expense.SelectedIndex = .l_expense.Items.IndexOf("Rent")
+                       Assert.Equal("50", .t_AddExp.Text)
+                       ' Edit, then Remove instead of OK, leaves the quarters free.
+                       .b_Edit.PerformClick()
+                       OnMessage("Yes")
+                       .b_remove.PerformClick()
+                       WaitSteps()
+                       Assert.True(.r_q2.Enabled)
+                       ' With another quarter picked since, Edit has nothing to overwrite: OK adds there.
+                       .l_expense.SelectedIndex = 0
+                       .r_q2.Checked = True
+                       ClickOn(.r_q2)
+                       .b_Edit.PerformClick()
+                       .t_ExpDesc.Text = "Phone"
+                       .t_AddExp.Text = "30"
+                       .b_ok.PerformClick()
+                       Assert.Equal(New Object() {"Phone"}, .l_expense.Items.Cast(Of Object).ToArray())
+                       .r_q1.Checked = True
+                       ClickOn(.r_q1)
+                       Assert.Equal(New Object() {"Rental"}, .l_expense.Items.Cast(Of Object).ToArray())
+                       ' An amount that is not a number is refused.
+                       .t_ExpDesc.Text = "Gas"
+                       .t_AddExp.Text = "abc"
+                       OnMessage("OK")
+                       .b_ok.PerformClick()
+                       WaitSteps()
+                       ' A quarter holds 50 expenses; the 51st is refused and the next quarter is untouched.
+                       For i As Integer = 2 To 50
+                           .t_ExpDesc.Text = "Bill " & i
+                           .t_AddExp.Text = "1"
+                           .b_ok.PerformClick()
+                       Next
+                       .t_ExpDesc.Text = "Bill 51"
+                       .t_AddExp.Text = "1"
+                       OnMessage("OK")
+                       .b_ok.PerformClick()
+                       WaitSteps()
+                       Assert.Equal(50, .l_expense.Items.Count)
+                       .r_q2.Checked = True
+                       ClickOn(.r_q2)
+                       Assert.Equal(New Object() {"Phone"}, .l_expense.Items.Cast(Of Object).ToArray())
                    End With
                End Sub)
     End Sub
