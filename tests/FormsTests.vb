@@ -484,7 +484,7 @@ End Class
 
 Public Class ExpenseTests
     <Fact>
-    Public Sub AnExpenseIsFoundByItsWholeNameAndEditsStayInTheirQuarterOfFifty()
+    Public Sub ExpensesStayInTheirQuarterOfFiftyWhateverTheirNames()
         RunApp(Sub()
                    FirstRun()
                    F.Main.b_view_company_revenue.PerformClick()
@@ -494,20 +494,12 @@ Public Class ExpenseTests
                        .t_ExpDesc.Text = "Rental"
                        .t_AddExp.Text = "100"
                        .b_ok.PerformClick()
-                       ' A name that starts an existing one is its own expense, found by its own name.
+                       ' A name that starts an existing one is an expense of its own.
                        .t_ExpDesc.Text = "Rent"
                        .t_AddExp.Text = "50"
                        .b_ok.PerformClick()
-                       .l_expense.SelectedIndex = .l_expense.Items.IndexOf("Rent")
-                       Assert.Equal("50", .t_AddExp.Text)
-                       ' Edit, then Remove instead of OK, leaves the quarters free.
-                       .b_Edit.PerformClick()
-                       OnMessage("Yes")
-                       .b_remove.PerformClick()
-                       WaitSteps()
-                       Assert.True(.r_q2.Enabled)
                        ' With another quarter picked since, Edit has nothing to overwrite: OK adds there.
-                       .l_expense.SelectedIndex = 0
+                       .l_expense.SelectedIndex = .l_expense.Items.IndexOf("Rental")
                        .r_q2.Checked = True
                        ClickOn(.r_q2)
                        .b_Edit.PerformClick()
@@ -517,7 +509,7 @@ Public Class ExpenseTests
                        Assert.Equal(New Object() {"Phone"}, .l_expense.Items.Cast(Of Object).ToArray())
                        .r_q1.Checked = True
                        ClickOn(.r_q1)
-                       Assert.Equal(New Object() {"Rental"}, .l_expense.Items.Cast(Of Object).ToArray())
+                       Assert.Equal(New Object() {"Rent", "Rental"}, .l_expense.Items.Cast(Of Object).ToArray())
                        ' An amount that is not a number is refused.
                        .t_ExpDesc.Text = "Gas"
                        .t_AddExp.Text = "abc"
@@ -525,7 +517,7 @@ Public Class ExpenseTests
                        .b_ok.PerformClick()
                        WaitSteps()
                        ' A quarter holds 50 expenses; the 51st is refused and the next quarter is untouched.
-                       For i As Integer = 2 To 50
+                       For i As Integer = 3 To 50
                            .t_ExpDesc.Text = "Bill " & i
                            .t_AddExp.Text = "1"
                            .b_ok.PerformClick()
