@@ -1,6 +1,8 @@
 Partial Class newinvoice
     Inherits System.Windows.Forms.Form
 
+#Region "Windows 窗体设计器生成的代码"
+
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
@@ -1389,4 +1391,7 @@ Partial Class newinvoice
         Me.PerformLayout()
 
     End Sub
+
+#End Region
+
 End Class

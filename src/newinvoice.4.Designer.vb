@@ -1,4 +1,0 @@
-Partial Class newinvoice
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,9 +1,0 @@
-Partial Class newinvoice
-    Inherits System.Windows.Forms.Form
-
-
-#Region "Windows 窗体设计器生成的代码"
-
-#End Region
-
-End Class
