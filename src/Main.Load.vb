@@ -23,14 +23,14 @@ Partial Public Class Main
         ' The guard keeps both removals inside the menu; with two or fewer items, the second index
         ' could go below zero or point at an item that is not one of the last two.
         If menuItemCount > 2 Then
-            ' &H1400 is MF_BYPOSITION (&H400) combined with MF_REMOVE (&H1000), so the second
-            ' argument is a position and not a command ID. The last item is removed first so that
-            ' menuItemCount - 2 still points at the old second-to-last item. Reversing the two
-            ' calls would make the second call hit a position that no longer exists. On a standard
+            ' MF_BYPOSITION makes the second argument a position and not a command ID. The last
+            ' item is removed first so that menuItemCount - 2 still points at the old
+            ' second-to-last item. Reversing the two calls would make the second call hit a
+            ' position that no longer exists. On a standard
             ' system menu these two entries are the separator and Close, and taking Close away
             ' also disables the title-bar close button.
-            RemoveMenu(hMenu, menuItemCount - 1, &H1400)
-            RemoveMenu(hMenu, menuItemCount - 2, &H1400)
+            RemoveMenu(hMenu, menuItemCount - 1, MF_BYPOSITION Or MF_REMOVE)
+            RemoveMenu(hMenu, menuItemCount - 2, MF_BYPOSITION Or MF_REMOVE)
             ' The caption bar is redrawn so the close button reflects the changed menu right away
             ' and not on the next repaint.
             DrawMenuBar(Me.Handle)

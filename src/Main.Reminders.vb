@@ -68,10 +68,9 @@ Partial Public Class Main
     End Sub
 
     Private Sub b_login_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_login.Click
-        ' MsgBox returns 7 when the user clicks No. In that case the current user stays logged in
-        ' and nothing is cleared.
+        ' On No the current user stays logged in and nothing is cleared.
         temp = MsgBox("Are you sure you want to logout? Click yes to proceed.", vbQuestion + vbYesNo, "Logout")
-        If temp = 7 Then Exit Sub
+        If temp = vbNo Then Exit Sub
         ' The name label is cleared before the modal login dialog, so it stays empty if the dialog
         ' sets no new name.
         l_cusername.Text = ""

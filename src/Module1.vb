@@ -100,7 +100,7 @@ Module Module1
     Public ds As Boolean
     ''' <summary>
     ''' temp is a Long so that it can hold the MsgBox result. For example, the logout prompt
-    ''' compares it with 7.
+    ''' compares it with vbNo.
     ''' </summary>
     Public temp As Long
     Public temp1 As Integer

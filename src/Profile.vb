@@ -207,7 +207,7 @@ Public Class profile
             ' The image is rebuilt from the stream kept by PictureBox1_Click, read again from its
             ' start; the chosen file is then let go.
             myStream.Position = 0
-            LImg = DirectCast(Image.FromStream(myStream), Image)
+            LImg = Image.FromStream(myStream)
             LImg.Save(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\AutoInvoice Accountant\logo.jpg")
             LImg.Dispose()
             myStream.Close()
@@ -263,7 +263,7 @@ Public Class profile
     Private Sub t_company_name_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles t_address2.KeyPress, t_address1.KeyPress, t_phone.KeyPress, t_email.KeyPress, t_fax.KeyPress, t_company_name.KeyPress
         ' Enter moves to the next field like Tab. Marking the key handled stops the Enter key from
         ' being processed further.
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             SendKeys.Send("{tab}")
             e.Handled = True
         End If

@@ -144,8 +144,7 @@ Public Class receipt
             End If
         End If
         temp = MsgBox("Would you like to print an envelope as well?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Print an envelope?")
-        ' 7 is the No result of MsgBox.
-        If temp = 7 Then
+        If temp = vbNo Then
             Me.Close()
             Exit Sub
         End If

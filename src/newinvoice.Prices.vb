@@ -66,8 +66,8 @@ Partial Public Class newinvoice
             search_clients.Close()
             tax.Close()
             temp = MsgBox("Are you sure you want to cancel this invoice?", MsgBoxStyle.YesNo + MsgBoxStyle.Information, "Cancel, are you sure?")
-            ' 6 is the value MsgBox returns for Yes, and any other answer leaves the invoice open.
-            If temp = 6 Then
+            ' Any answer but Yes leaves the invoice open.
+            If temp = vbYes Then
                 Me.Close()
                 Main.Show()
             End If

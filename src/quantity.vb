@@ -22,7 +22,7 @@ Public Class quantity
         ' IsNumeric also accepts decimals and signs, so the range test below still has to reject
         ' values such as "-3" or "0.4".
         If Not IsNumeric(Me.t_quantity.Text) Then
-            MsgBox("The quantity you have entered is invalid. You must enter a numeric amount from 1 to 32767.", 48, "Invalid")
+            MsgBox("The quantity you have entered is invalid. You must enter a numeric amount from 1 to 32767.", MsgBoxStyle.Exclamation, "Invalid")
         Else
             ' A Double holds any numeric text, however large, for the range test.
             Dim entered_quantity As Double = CDbl(Me.t_quantity.Text)
@@ -30,7 +30,7 @@ Public Class quantity
             ' can use the text as typed: "2.5" and "0.4" are refused.
             If entered_quantity > 32767 Or entered_quantity < 1 Or entered_quantity <> Int(entered_quantity) Then
                 MsgBox("The quantity you have entered is invalid. You must enter a numeric amount from 1 to 32767. " & _
-                "If you have a need to sell large quantities of items you will probably want to re-define your inventory items to sell them by box, crate, or pallet.", 48, "Invalid")
+                "If you have a need to sell large quantities of items you will probably want to re-define your inventory items to sell them by box, crate, or pallet.", MsgBoxStyle.Exclamation, "Invalid")
             Else
                 ' temp chooses which of the nine rows is being edited. Each branch checks only
                 ' that row's available stock and writes only that row's quantity label. The other
@@ -40,7 +40,7 @@ Public Class quantity
                     ' The comparison is between the raw text and the stock value, so its result
                     ' depends on the type of tempitem1quantity.
                     If t_quantity.Text > tempitem1quantity Then
-                        MsgBox("The quantity you are attempting to enter is greater than the available quantity. The available quantity for this item is " & tempitem1quantity & ".", 48, "Insufficient available quantity.")
+                        MsgBox("The quantity you are attempting to enter is greater than the available quantity. The available quantity for this item is " & tempitem1quantity & ".", MsgBoxStyle.Exclamation, "Insufficient available quantity.")
                         ' Leaves without closing, so the typed value stays in the box for
                         ' correction and the invoice is not touched.
                         Exit Sub
@@ -51,7 +51,7 @@ Public Class quantity
                 End If
                 If temp = 2 Then
                     If t_quantity.Text > tempitem2quantity Then
-                        MsgBox("The quantity you are attempting to enter is greater than the available quantity. The available quantity for this item is " & tempitem2quantity & ".", 48, "Insufficient available quantity.")
+                        MsgBox("The quantity you are attempting to enter is greater than the available quantity. The available quantity for this item is " & tempitem2quantity & ".", MsgBoxStyle.Exclamation, "Insufficient available quantity.")
                         Exit Sub
                     Else
                         newinvoice.l_q2.Text = t_quantity.Text
@@ -59,7 +59,7 @@ Public Class quantity
                 End If
                 If temp = 3 Then
                     If t_quantity.Text > tempitem3quantity Then
-                        MsgBox("The quantity you are attempting to enter is greater than the available quantity. The available quantity for this item is " & tempitem3quantity & ".", 48, "Insufficient available quantity.")
+                        MsgBox("The quantity you are attempting to enter is greater than the available quantity. The available quantity for this item is " & tempitem3quantity & ".", MsgBoxStyle.Exclamation, "Insufficient available quantity.")
                         Exit Sub
                     Else
                         newinvoice.l_q3.Text = t_quantity.Text
@@ -67,7 +67,7 @@ Public Class quantity
                 End If
                 If temp = 4 Then
                     If t_quantity.Text > tempitem4quantity Then
-                        MsgBox("The quantity you are attempting to enter is greater than the available quantity. The available quantity for this item is " & tempitem4quantity & ".", 48, "Insufficient available quantity.")
+                        MsgBox("The quantity you are attempting to enter is greater than the available quantity. The available quantity for this item is " & tempitem4quantity & ".", MsgBoxStyle.Exclamation, "Insufficient available quantity.")
                         Exit Sub
                     Else
                         newinvoice.l_q4.Text = t_quantity.Text
@@ -75,7 +75,7 @@ Public Class quantity
                 End If
                 If temp = 5 Then
                     If t_quantity.Text > tempitem5quantity Then
-                        MsgBox("The quantity you are attempting to enter is greater than the available quantity. The available quantity for this item is " & tempitem5quantity & ".", 48, "Insufficient available quantity.")
+                        MsgBox("The quantity you are attempting to enter is greater than the available quantity. The available quantity for this item is " & tempitem5quantity & ".", MsgBoxStyle.Exclamation, "Insufficient available quantity.")
                         Exit Sub
                     Else
                         newinvoice.l_q5.Text = t_quantity.Text
@@ -83,7 +83,7 @@ Public Class quantity
                 End If
                 If temp = 6 Then
                     If t_quantity.Text > tempitem6quantity Then
-                        MsgBox("The quantity you are attempting to enter is greater than the available quantity. The available quantity for this item is " & tempitem6quantity & ".", 48, "Insufficient available quantity.")
+                        MsgBox("The quantity you are attempting to enter is greater than the available quantity. The available quantity for this item is " & tempitem6quantity & ".", MsgBoxStyle.Exclamation, "Insufficient available quantity.")
                         Exit Sub
                     Else
                         newinvoice.l_q6.Text = t_quantity.Text
@@ -91,7 +91,7 @@ Public Class quantity
                 End If
                 If temp = 7 Then
                     If t_quantity.Text > tempitem7quantity Then
-                        MsgBox("The quantity you are attempting to enter is greater than the available quantity. The available quantity for this item is " & tempitem7quantity & ".", 48, "Insufficient available quantity.")
+                        MsgBox("The quantity you are attempting to enter is greater than the available quantity. The available quantity for this item is " & tempitem7quantity & ".", MsgBoxStyle.Exclamation, "Insufficient available quantity.")
                         Exit Sub
                     Else
                         newinvoice.l_q7.Text = t_quantity.Text
@@ -99,7 +99,7 @@ Public Class quantity
                 End If
                 If temp = 8 Then
                     If t_quantity.Text > tempitem8quantity Then
-                        MsgBox("The quantity you are attempting to enter is greater than the available quantity. The available quantity for this item is " & tempitem8quantity & ".", 48, "Insufficient available quantity.")
+                        MsgBox("The quantity you are attempting to enter is greater than the available quantity. The available quantity for this item is " & tempitem8quantity & ".", MsgBoxStyle.Exclamation, "Insufficient available quantity.")
                         Exit Sub
                     Else
                         newinvoice.l_q8.Text = t_quantity.Text
@@ -107,7 +107,7 @@ Public Class quantity
                 End If
                 If temp = 9 Then
                     If t_quantity.Text > tempitem9quantity Then
-                        MsgBox("The quantity you are attempting to enter is greater than the available quantity. The available quantity for this item is " & tempitem9quantity & ".", 48, "Insufficient available quantity.")
+                        MsgBox("The quantity you are attempting to enter is greater than the available quantity. The available quantity for this item is " & tempitem9quantity & ".", MsgBoxStyle.Exclamation, "Insufficient available quantity.")
                         Exit Sub
                     Else
                         newinvoice.l_q9.Text = t_quantity.Text
@@ -128,11 +128,9 @@ Public Class quantity
     ''' </summary>
     Private Sub b_void_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b_void.Click
         Dim response As Short
-        ' 52 is the exclamation icon (48) plus the Yes/No buttons (4).
-        response = MsgBox("Are you sure you want to void this item?", 52, "Void item?")
-        ' 6 is the Yes button. Any other answer skips the removal, but the dialog still closes
-        ' below.
-        If response = 6 Then
+        response = MsgBox("Are you sure you want to void this item?", MsgBoxStyle.Exclamation + MsgBoxStyle.YesNo, "Void item?")
+        ' Any answer but Yes skips the removal, but the dialog still closes below.
+        If response = vbYes Then
             ' Rows are copied in ascending order so that each source row is read before it is
             ' overwritten, each row's stock record (tempitemN) with its labels. Copying from the bottom up would spread one row's values down the rest
             ' of the invoice.

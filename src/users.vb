@@ -91,8 +91,8 @@ Public Class users
                 Exit Sub
             End If
         End If
-        temp3 = MsgBox("Are you sure you want to terminate this user's program access? Clicking yes will delete all information on this user.", 36, "Delete user access and information?")
-        If temp3 = 6 Then
+        temp3 = MsgBox("Are you sure you want to terminate this user's program access? Clicking yes will delete all information on this user.", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Delete user access and information?")
+        If temp3 = vbYes Then
             ' Name, user name and password are blanked and the admin flag cleared, so nothing of
             ' the user is kept and the user no longer counts as an administrator.
             vloc = (ListBox1.SelectedIndex * 110) + 20
