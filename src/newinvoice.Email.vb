@@ -30,7 +30,7 @@ Partial Public Class newinvoice
         End If
 
         Dim ccg As Graphics
-        Dim a, b, d, e1, f, g, h, i, j, k, l As Decimal
+        Dim qrev, qtax, temptax1, temptax2, temptax3, temptax4, temptax5, temptax6, temptax7, temptax8, temptax9 As Decimal
 
 
         'set all buttons, labels, and stuff invisible
@@ -136,7 +136,7 @@ Partial Public Class newinvoice
         'now we go, record and save data
         'remove inventory!
 
-        Dim x6, q1, q2, q3, q4, q5, q6, q7, q8, q9 As Short
+        Dim quarter, q1, q2, q3, q4, q5, q6, q7, q8, q9 As Short
 
         ' Row 1 is read without an empty check; the earlier check on l_d1 and l_total1 is what
         ' stands in for it.
@@ -369,7 +369,7 @@ Partial Public Class newinvoice
         'Also, save the money made to this quarter's allowance
 
 
-        x6 = CShort((Date.Today.Month - 1) \ 3 + 1) 'takes todays month, and figures out what quarter is in (taking away 1 to account for the fact that Janurary is the first month and not 0 but DOES require rounding to cover the "months of rows" easier (which is 3, since there are 3 months in one quarter)
+        quarter = (Date.Today.Month - 1) \ 3 + 1 'takes todays month, and figures out what quarter is in (taking away 1 to account for the fact that Janurary is the first month and not 0 but DOES require rounding to cover the "months of rows" easier (which is 3, since there are 3 months in one quarter)
 
         'get all the data we need
 
@@ -379,16 +379,17 @@ Partial Public Class newinvoice
 
         ' Each quarter holds two records 20 apart, cash advanced then 10 later the tax amount.
         ' Quarter 1 uses 130 and 140, quarter 4 uses 190 and 200.
-        vloc = ((((x6 - 1) * 20) + 130)) 'Sets location of LASTEST CASH ADVANCED base on what quarter it is
+        vloc = ((((quarter - 1) * 20) + 130)) 'Sets location of LASTEST CASH ADVANCED base on what quarter it is
 
         ' Read, add, write back: the old values must be read before anything is written for this
         ' quarter.
-        FileGet(6, a, vloc) 'get this quarters data since that is rowz there
+        FileGet(6, qrev, vloc) 'get this quarters data since that is rowz there
 
         vloc += 10
-        FileGet(6, b, vloc)
-        ' a gets the full invoice total, while b gets only the sum of the row taxes (added below).
-        a = a + temp5 'a is latest cash advanced at that location, b is the total revese for that particular company, + the new amount of everyone owes the company
+        FileGet(6, qtax, vloc)
+        ' qrev gets the full invoice total, while qtax gets only the sum of the row taxes (added
+        ' below).
+        qrev = qrev + temp5
 
         'figure out taxes
         'take invoice taxes charged at the time of sale
@@ -398,79 +399,79 @@ Partial Public Class newinvoice
 
             ' CDec on an empty string throws, so unused tax labels become 0 before being summed.
             ' This also changes what the labels show.
-            l_t1.Text = CStr(0)
+            l_t1.Text = "0"
 
         End If
         If l_t2.Text = "" Then
 
-            l_t2.Text = CStr(0)
+            l_t2.Text = "0"
 
         End If
         If l_t3.Text = "" Then
 
-            l_t3.Text = CStr(0)
+            l_t3.Text = "0"
 
         End If
         If l_t4.Text = "" Then
 
-            l_t4.Text = CStr(0)
+            l_t4.Text = "0"
 
         End If
         If l_t5.Text = "" Then
 
-            l_t5.Text = CStr(0)
+            l_t5.Text = "0"
 
         End If
         If l_t6.Text = "" Then
 
-            l_t6.Text = CStr(0)
+            l_t6.Text = "0"
 
         End If
         If l_t7.Text = "" Then
 
-            l_t7.Text = CStr(0)
+            l_t7.Text = "0"
 
         End If
         If l_t8.Text = "" Then
 
-            l_t8.Text = CStr(0)
+            l_t8.Text = "0"
 
         End If
         If l_t9.Text = "" Then
 
-            l_t9.Text = CStr(0)
+            l_t9.Text = "0"
 
         End If
 
 
         'to take away from grand total
-        d = CDec(l_t1.Text)
-        e1 = CDec(l_t2.Text)
-        f = CDec(l_t3.Text)
-        g = CDec(l_t4.Text)
-        h = CDec(l_t5.Text)
-        i = CDec(l_t6.Text)
-        j = CDec(l_t7.Text)
-        k = CDec(l_t8.Text)
-        l = CDec(l_t9.Text)
-        b = b + (d + e1 + f + g + h + i + j + k + l)
+        temptax1 = CDec(l_t1.Text)
+        temptax2 = CDec(l_t2.Text)
+        temptax3 = CDec(l_t3.Text)
+        temptax4 = CDec(l_t4.Text)
+        temptax5 = CDec(l_t5.Text)
+        temptax6 = CDec(l_t6.Text)
+        temptax7 = CDec(l_t7.Text)
+        temptax8 = CDec(l_t8.Text)
+        temptax9 = CDec(l_t9.Text)
+        qtax = qtax + (temptax1 + temptax2 + temptax3 + temptax4 + temptax5 + temptax6 + temptax7 + temptax8 + temptax9)
 
 
         GrandCompanyRevenue += temp5 'new gross, a gain
 
         'set(to add it to grand total.. ' we LOSE from grand total. tax = loss
-        GrandCompanyTaxes += d + e1 + f + g + h + i + j + k + l
+        GrandCompanyTaxes += temptax1 + temptax2 + temptax3 + temptax4 + temptax5 + temptax6 + temptax7 + temptax8 + temptax9
 
         FilePut(6, GrandCompanyRevenue, 30) 'save new grossrevenues
         FilePut(6, GrandCompanyTaxes, 50) 'save new taxes
 
-        ' Recomputed because vloc was moved on by 10 when b was read.
-        vloc = ((((x6 - 1) * 20) + 130)) 'location of latest data cash advanced
+        ' Recomputed because vloc was moved on by 10 when qtax was read.
+        vloc = ((((quarter - 1) * 20) + 130)) 'location of latest data cash advanced
 
-        'Put the total cash advanced and revenue back into file
-        FilePut(6, a, vloc) 'save amount in cash advanced
+        'Put the quarter's cash advanced and tax back into file
+        FilePut(6, qrev, vloc) 'save amount in cash advanced
         vloc = vloc + 10
-        FilePut(6, b, vloc) 'save amount in revenue
+        FilePut(6, qtax, vloc) 'save amount in taxes
 
         'incase expense values is toggled on
 
@@ -581,7 +582,7 @@ Partial Public Class newinvoice
 
             ' taxes is a percentage. At 8 with price 10 and quantity 3 the tax is 0.08 * 10 * 3 =
             ' 2.4, stored as currency text.
-            l_t1.Text = CDbl(taxes / 100) * CDbl(l_p1.Text) * CDbl(l_q1.Text)
+            l_t1.Text = taxes / 100 * CDbl(l_p1.Text) * CDbl(l_q1.Text)
             l_t1.Text = FormatCurrency(l_t1.Text)
 
 
@@ -611,7 +612,7 @@ Partial Public Class newinvoice
 
         If taxable Then
 
-            l_t2.Text = CDbl(taxes / 100) * CDbl(l_p2.Text) * CDbl(l_q2.Text)
+            l_t2.Text = taxes / 100 * CDbl(l_p2.Text) * CDbl(l_q2.Text)
             l_t2.Text = FormatCurrency(l_t2.Text)
 
 
@@ -637,7 +638,7 @@ Partial Public Class newinvoice
 
         If taxable Then
 
-            l_t3.Text = CDbl(taxes / 100) * CDbl(l_p3.Text) * CDbl(l_q3.Text)
+            l_t3.Text = taxes / 100 * CDbl(l_p3.Text) * CDbl(l_q3.Text)
             l_t3.Text = FormatCurrency(l_t3.Text)
 
 

@@ -395,27 +395,27 @@ Partial Public Class newinvoice
         vloc = cmoney_location
         FilePut(2, cmoney, vloc)
 
-        Dim pasq As Short
+        Dim quarter As Short
 
         ' Maps the month to a quarter 1 to 4, e.g. August: (8 - 1) \ 3 + 1 = 3.
-        pasq = (Date.Today.Month - 1) \ 3 + 1
+        quarter = (Date.Today.Month - 1) \ 3 + 1
 
         ' All-time revenue sits at position 30 and all-time tax at 50 in file 6.
         FileGet(6, GrandCompanyRevenue, 30) 'read them from the totalandtax file
         FileGet(6, GrandCompanyTaxes, 50)
 
-        Dim redubrev As Decimal
-        Dim redubtax As Decimal
+        Dim qrev As Decimal
+        Dim qtax As Decimal
 
         ' Each quarter has a 20-byte block from 130, with revenue first and tax 10 bytes later;
         ' quarter 3 uses 170 and 180.
-        vloc = 130 + (((pasq - 1) * 20))
-        FileGet(6, redubrev, vloc)
+        vloc = 130 + (((quarter - 1) * 20))
+        FileGet(6, qrev, vloc)
 
         vloc = vloc + 10
-        FileGet(6, redubtax, vloc)
+        FileGet(6, qtax, vloc)
 
-        redubrev = redubrev + temp5
+        qrev = qrev + temp5
 
         ' Blank tax labels become 0 so the Decimal conversions below do not throw.
         If l_t1.Text = "" Then
@@ -446,31 +446,31 @@ Partial Public Class newinvoice
             l_t9.Text = 0
         End If
 
-        Dim ttemp1 As Decimal = l_t1.Text
-        Dim ttemp2 As Decimal = l_t2.Text
-        Dim ttemp3 As Decimal = l_t3.Text
-        Dim ttemp4 As Decimal = l_t4.Text
-        Dim ttemp5 As Decimal = l_t5.Text
-        Dim ttemp6 As Decimal = l_t6.Text
-        Dim ttemp7 As Decimal = l_t7.Text
-        Dim ttemp8 As Decimal = l_t8.Text
-        Dim ttemp9 As Decimal = l_t9.Text
+        Dim temptax1 As Decimal = l_t1.Text
+        Dim temptax2 As Decimal = l_t2.Text
+        Dim temptax3 As Decimal = l_t3.Text
+        Dim temptax4 As Decimal = l_t4.Text
+        Dim temptax5 As Decimal = l_t5.Text
+        Dim temptax6 As Decimal = l_t6.Text
+        Dim temptax7 As Decimal = l_t7.Text
+        Dim temptax8 As Decimal = l_t8.Text
+        Dim temptax9 As Decimal = l_t9.Text
 
         ' The same tax sum goes into the quarter and into the all-time total.
-        redubtax = redubtax + (ttemp1 + ttemp2 + ttemp3 + ttemp4 + ttemp5 + ttemp6 + ttemp7 + ttemp8 + ttemp9)
+        qtax = qtax + (temptax1 + temptax2 + temptax3 + temptax4 + temptax5 + temptax6 + temptax7 + temptax8 + temptax9)
 
         GrandCompanyRevenue = GrandCompanyRevenue + temp5
-        GrandCompanyTaxes = GrandCompanyTaxes + (ttemp1 + ttemp2 + ttemp3 + ttemp4 + ttemp5 + ttemp6 + ttemp7 + ttemp8 + ttemp9)
+        GrandCompanyTaxes = GrandCompanyTaxes + (temptax1 + temptax2 + temptax3 + temptax4 + temptax5 + temptax6 + temptax7 + temptax8 + temptax9)
 
         FilePut(6, GrandCompanyRevenue, 30) 'write them to the file totalandtax file
         FilePut(6, GrandCompanyTaxes, 50)
 
         ' The position is recomputed because vloc was moved to the tax slot above.
-        vloc = 130 + (((pasq - 1) * 20))
-        FilePut(6, redubrev, vloc)
+        vloc = 130 + (((quarter - 1) * 20))
+        FilePut(6, qrev, vloc)
 
         vloc = vloc + 10
-        FilePut(6, redubtax, vloc)
+        FilePut(6, qtax, vloc)
 
         If SaveInvExp = True Then
             DetermineHowMuchIsAddedAsExpense()

@@ -19,11 +19,11 @@ Partial Public Class newinvoice
                 If Not l_q4.Text = "" Then
 
                     If taxable = True Then
-                        ' Tax is TAXES percent of price times quantity. For example, TAXES 8,
+                        ' Tax is taxes percent of price times quantity. For example, taxes 8,
                         ' price 12.50 and quantity 4 give 0.08 * 50 = 4, shown as "$4.00". The
                         ' formatted tax text is then read back by CDbl on the next line, so the
                         ' total uses the tax as displayed.
-                        l_t4.Text = TAXES / 100 * (l_p4.Text) * (l_q4.Text)
+                        l_t4.Text = taxes / 100 * (l_p4.Text) * (l_q4.Text)
                         l_t4.Text = FormatCurrency(l_t4.Text)
 
                         temp5 = CDbl(l_q4.Text) * CDbl(l_p4.Text) + CDbl(l_t4.Text)
@@ -51,7 +51,7 @@ Partial Public Class newinvoice
                 If Not l_q5.Text = "" Then
 
                     If taxable = True Then
-                        l_t5.Text = TAXES / 100 * (l_p5.Text) * (l_q5.Text)
+                        l_t5.Text = taxes / 100 * (l_p5.Text) * (l_q5.Text)
                         l_t5.Text = FormatCurrency(l_t5.Text)
                         temp5 = CDbl(l_q5.Text) * CDbl(l_p5.Text) + CDbl(l_t5.Text)
 
@@ -75,7 +75,7 @@ Partial Public Class newinvoice
                 If Not l_q6.Text = "" Then
 
                     If taxable = True Then
-                        l_t6.Text = TAXES / 100 * (l_p6.Text) * (l_q6.Text)
+                        l_t6.Text = taxes / 100 * (l_p6.Text) * (l_q6.Text)
                         l_t6.Text = FormatCurrency(l_t6.Text)
                         temp5 = CDbl(l_q6.Text) * CDbl(l_p6.Text) + CDbl(l_t6.Text)
                     Else
@@ -98,7 +98,7 @@ Partial Public Class newinvoice
                 If Not l_q7.Text = "" Then
 
                     If taxable = True Then
-                        l_t7.Text = TAXES / 100 * (l_p7.Text) * (l_q7.Text)
+                        l_t7.Text = taxes / 100 * (l_p7.Text) * (l_q7.Text)
                         l_t7.Text = FormatCurrency(l_t7.Text)
                         temp5 = CDbl(l_q7.Text) * CDbl(l_p7.Text) + CDbl(l_t7.Text)
                     Else
@@ -120,7 +120,7 @@ Partial Public Class newinvoice
                 If Not l_q8.Text = "" Then
 
                     If taxable = True Then
-                        l_t8.Text = TAXES / 100 * (l_p8.Text) * (l_q8.Text)
+                        l_t8.Text = taxes / 100 * (l_p8.Text) * (l_q8.Text)
                         l_t8.Text = FormatCurrency(l_t8.Text)
                         temp5 = CDbl(l_q8.Text) * CDbl(l_p8.Text) + CDbl(l_t8.Text)
                     Else
@@ -152,7 +152,7 @@ Partial Public Class newinvoice
                     Dim total8 As Decimal = CDec(l_total8.Text)
 
                     If taxable = True Then
-                        l_t9.Text = TAXES / 100 * (l_p9.Text) * (l_q9.Text)
+                        l_t9.Text = taxes / 100 * (l_p9.Text) * (l_q9.Text)
                         l_t9.Text = FormatCurrency(l_t9.Text)
 
 
@@ -176,9 +176,9 @@ Partial Public Class newinvoice
     End Sub
 
     Private Sub t_date_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles t_date.KeyPress, t_invoice.KeyPress, t_po.KeyPress, t_terms.KeyPress, t_user.KeyPress, t_option2.KeyPress, t_option3.KeyPress, t_option4.KeyPress
-        ' Enter (character 13) moves focus to the next control as Tab would. Marking it handled
+        ' Enter moves focus to the next control as Tab would. Marking it handled
         ' keeps the key from reaching the text box.
-        If e.KeyChar = Chr(13) Then
+        If e.KeyChar = ChrW(Keys.Enter) Then
             SendKeys.Send("{tab}")
             e.Handled = True
         End If

@@ -280,10 +280,10 @@ Partial Public Class newinvoice
 
         'add taxes for each item. If none, then subtotal is same as subtotal :)
 
-        Dim Qx As Short
+        Dim quarter As Short
         ' Integer division maps months to quarters: January to March give 1, April to June give 2,
         ' July to September give 3, and October to December give 4. For May, (5 - 1) \ 3 + 1 = 2.
-        Qx = ((Date.Today.Month - 1) \ 3) + 1
+        quarter = ((Date.Today.Month - 1) \ 3) + 1
         'quarter number... full beginning
 
 
@@ -299,21 +299,20 @@ Partial Public Class newinvoice
         FileGet(6, GrandCompanyTaxes, 50)
 
         'starting record of the current quarter
-        vloc = 130 + ((Qx - 1) * 20)
+        vloc = 130 + ((quarter - 1) * 20)
 
         'quarter revenue
         Dim qrev As Decimal
 
-        ' The quarter block starts at 130 + (Qx - 1) * 20, which gives 130, 150, 170 and 190. The
-        ' quarter revenue is at the block start and the second value is 10 after it.
+        ' The quarter block starts at 130 + (quarter - 1) * 20, which gives 130, 150, 170 and 190.
+        ' The quarter revenue is at the block start and the second value is 10 after it.
         FileGet(6, qrev, vloc)
         vloc = vloc + 10
 
-        Dim swl As Decimal
-        'SAVE WITH LOSS - profit sum of unsold items.
-        'this does not mean that they made an inv_z for these items
+        'quarter taxes
+        Dim qtax As Decimal
 
-        FileGet(6, swl, vloc)
+        FileGet(6, qtax, vloc)
         qrev = qrev + temp5
 
 
@@ -321,39 +320,39 @@ Partial Public Class newinvoice
         ' inv_taxN flags must be taken before this point, because after it every tax label is
         ' non-empty.
         If l_t1.Text = "" Then
-            l_t1.Text = CStr(0)
+            l_t1.Text = "0"
         End If
 
         If l_t2.Text = "" Then
-            l_t2.Text = CStr(0)
+            l_t2.Text = "0"
         End If
 
         If l_t3.Text = "" Then
-            l_t3.Text = CStr(0)
+            l_t3.Text = "0"
         End If
 
         If l_t4.Text = "" Then
-            l_t4.Text = CStr(0)
+            l_t4.Text = "0"
         End If
 
         If l_t5.Text = "" Then
-            l_t5.Text = CStr(0)
+            l_t5.Text = "0"
         End If
 
         If l_t6.Text = "" Then
-            l_t6.Text = CStr(0)
+            l_t6.Text = "0"
         End If
 
         If l_t7.Text = "" Then
-            l_t7.Text = CStr(0)
+            l_t7.Text = "0"
         End If
 
         If l_t8.Text = "" Then
-            l_t8.Text = CStr(0)
+            l_t8.Text = "0"
         End If
 
         If l_t9.Text = "" Then
-            l_t9.Text = CStr(0)
+            l_t9.Text = "0"
         End If
 
 
@@ -371,7 +370,7 @@ Partial Public Class newinvoice
 
         ' The value 10 after the quarter revenue receives this invoice's total tax, the sum of the
         ' nine item tax labels.
-        swl = swl + (temptax1 + temptax2 + temptax3 + temptax4 + temptax5 + temptax6 + temptax7 + temptax8 + temptax9)
+        qtax = qtax + (temptax1 + temptax2 + temptax3 + temptax4 + temptax5 + temptax6 + temptax7 + temptax8 + temptax9)
 
 
         GrandCompanyRevenue = GrandCompanyRevenue + temp5
@@ -383,10 +382,10 @@ Partial Public Class newinvoice
 
         ' vloc was moved forward by 10 after the read, so it is recomputed here to write back to
         ' the same two positions.
-        vloc = 130 + ((Qx - 1) * 20)
+        vloc = 130 + ((quarter - 1) * 20)
         FilePut(6, qrev, vloc)
         vloc = vloc + 10
-        FilePut(6, swl, vloc)
+        FilePut(6, qtax, vloc)
 
         ' The cost of goods is booked only when SaveInvExp is set, and it uses the current
         ' quarter.

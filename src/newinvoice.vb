@@ -175,7 +175,7 @@ Partial Public Class newinvoice
 
         Dim ind1, ind2, ind3, ind4, ind5, ind6, ind7, ind8, ind9 As Decimal
 
-        Dim t_1, temp1 As Decimal
+        Dim price9, tax9 As Decimal
 
         Dim s_total As Decimal
 
@@ -222,14 +222,14 @@ Partial Public Class newinvoice
         ' The sum takes rows 1 to 8 from l_total1..l_total8, and the last two terms come from l_p9
         ' and l_t9 rather than from l_total9.
         If l_p9.Text <> "" Then
-            t_1 = l_p9.Text
+            price9 = l_p9.Text
         End If
 
         If l_t9.Text <> "" Then
-            temp1 = l_t9.Text
+            tax9 = l_t9.Text
         End If
 
-        s_total = ind1 + ind2 + ind3 + ind4 + ind5 + ind6 + ind7 + ind8 + t_1 + temp1
+        s_total = ind1 + ind2 + ind3 + ind4 + ind5 + ind6 + ind7 + ind8 + price9 + tax9
         ' The total is written back into l_total9 and then reformatted as currency. The next call
         ' parses this formatted text again.
         l_total9.Text = s_total
