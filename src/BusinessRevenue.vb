@@ -644,7 +644,7 @@ Public Class BusinessRevenue
         ' starts another one maps to its own slot. If nothing matches, ListBox1 keeps its previous
         ' selection.
         founditem = ListBox1.FindStringExact(searchstring) 'see if the search string is found in any items
-        If Not (founditem = ListBox1.NoMatches) Then
+        If Not (founditem = ListBox.NoMatches) Then
             ListBox1.SetSelected(founditem, True)
         End If
 
@@ -727,7 +727,7 @@ Public Class BusinessRevenue
             ' Duplicates are found by FindStringExact, so only the same description, ignoring case,
             ' is refused.
             highchecknum = ListBox1.FindStringExact(searchstring.Trim)
-            If Not (highchecknum = ListBox1.NoMatches) Then
+            If Not (highchecknum = ListBox.NoMatches) Then
                 MsgBox("You are attempting to enter an expense that already exists. Please change the name or edit the existing expense.")
                 Exit Sub
             End If
