@@ -26,9 +26,8 @@ Partial Public Class Main
             ' MF_BYPOSITION makes the second argument a position and not a command ID. The last
             ' item is removed first so that menuItemCount - 2 still points at the old
             ' second-to-last item. Reversing the two calls would make the second call hit a
-            ' position that no longer exists. On a standard
-            ' system menu these two entries are the separator and Close, and taking Close away
-            ' also disables the title-bar close button.
+            ' position that no longer exists. On a standard system menu these two entries are the
+            ' separator and Close, and taking Close away also disables the title-bar close button.
             RemoveMenu(hMenu, menuItemCount - 1, MF_BYPOSITION Or MF_REMOVE)
             RemoveMenu(hMenu, menuItemCount - 2, MF_BYPOSITION Or MF_REMOVE)
             ' The caption bar is redrawn so the close button reflects the changed menu right away
