@@ -211,6 +211,7 @@ Public Class profile
             LImg.Save(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\AutoInvoice Accountant\logo.jpg")
             LImg.Dispose()
             myStream.Close()
+            myStream = Nothing
         End If
 
         cname = t_company_name.Text

@@ -146,6 +146,20 @@ Friend Module AppDriver
                End Function)
     End Sub
 
+    ''' <summary>Queues a file dialog's answer: the file's full path typed in the name box, then the button.</summary>
+    Public Sub OnFileDialog(ByVal button As String, Optional ByVal file As String = "")
+        Answer(Function()
+                   For Each open As Form In Application.OpenForms
+                       Dim b As Button = If(open.Visible AndAlso open.GetType().Name = "DialogForm", FindButton(open, button), Nothing)
+                       If b IsNot Nothing Then Return Sub()
+                                                          If file <> "" Then open.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                                                          b.PerformClick()
+                                                      End Sub
+                   Next
+                   Return Nothing
+               End Function)
+    End Sub
+
     Private Function FindButton(ByVal parent As Control, ByVal text As String) As Button
         For Each c As Control In parent.Controls
             If TypeOf c Is Button AndAlso c.Text.Replace("&", "") = text Then Return CType(c, Button)
