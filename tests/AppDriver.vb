@@ -135,19 +135,11 @@ Friend Module AppDriver
 
     ''' <summary>Queues OK on the next page setup dialog.</summary>
     Public Sub OnPageSetupOK()
-        Answer(Function()
-                   For Each open As Form In Application.OpenForms
-                       If open.Visible AndAlso open.GetType().Name = "DialogForm" Then
-                           Dim ok As Button = FindButton(open, "OK")
-                           If ok IsNot Nothing Then Return Sub() ok.PerformClick()
-                       End If
-                   Next
-                   Return Nothing
-               End Function)
+        OnDialog("OK")
     End Sub
 
-    ''' <summary>Queues a file dialog's answer: the file's full path typed in the name box, then the button.</summary>
-    Public Sub OnFileDialog(ByVal button As String, Optional ByVal file As String = "")
+    ''' <summary>Queues the answer to the next common dialog: a file's full path typed in its name box where one is given, then the button.</summary>
+    Public Sub OnDialog(ByVal button As String, Optional ByVal file As String = "")
         Answer(Function()
                    For Each open As Form In Application.OpenForms
                        Dim b As Button = If(open.Visible AndAlso open.GetType().Name = "DialogForm", FindButton(open, button), Nothing)
